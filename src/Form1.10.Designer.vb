@@ -1,0 +1,62 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Button22 As System.Windows.Forms.Button
+    Friend WithEvents GroupBox25 As System.Windows.Forms.GroupBox
+    Friend WithEvents CheckBox11 As System.Windows.Forms.CheckBox
+    Friend WithEvents NumericUpDown9 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents CheckBox17 As System.Windows.Forms.CheckBox
+    Friend WithEvents TabPage20 As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox28 As System.Windows.Forms.GroupBox
+    Friend WithEvents CheckBox18 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox7 As System.Windows.Forms.ComboBox
+    Friend WithEvents GroupBox27 As System.Windows.Forms.GroupBox
+    Friend WithEvents CheckBox19 As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBox26 As System.Windows.Forms.GroupBox
+    Friend WithEvents CheckBox20 As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBox31 As System.Windows.Forms.GroupBox
+    Friend WithEvents F2_CheckBox1 As System.Windows.Forms.CheckBox
+    Friend WithEvents Button31 As System.Windows.Forms.Button
+    Friend WithEvents Button32 As System.Windows.Forms.Button
+    Friend WithEvents Free_TextBox2 As System.Windows.Forms.TextBox
+    Friend WithEvents F2_NumericUpDown1 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents F2_NumericUpDown2 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents GroupBox30 As System.Windows.Forms.GroupBox
+    Friend WithEvents F1_CheckBox1 As System.Windows.Forms.CheckBox
+    Friend WithEvents Button29 As System.Windows.Forms.Button
+    Friend WithEvents Button30 As System.Windows.Forms.Button
+    Friend WithEvents Free_TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents F1_NumericUpDown1 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents F1_NumericUpDown2 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents GroupBox32 As System.Windows.Forms.GroupBox
+    Friend WithEvents F1_TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents F1_TextBox2 As System.Windows.Forms.TextBox
+    Friend WithEvents F1_TextBox3 As System.Windows.Forms.TextBox
+    Friend WithEvents F1_TextBox4 As System.Windows.Forms.TextBox
+    Friend WithEvents F1_TextBox5 As System.Windows.Forms.TextBox
+    Friend WithEvents F1_TextBox6 As System.Windows.Forms.TextBox
+    Friend WithEvents F1_TextBox7 As System.Windows.Forms.TextBox
+    Friend WithEvents F1_TextBox8 As System.Windows.Forms.TextBox
+    Friend WithEvents F1_TextBox9 As System.Windows.Forms.TextBox
+    Friend WithEvents F1_TextBox10 As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBox33 As System.Windows.Forms.GroupBox
+    Friend WithEvents F2_TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents F2_TextBox2 As System.Windows.Forms.TextBox
+    Friend WithEvents F2_TextBox3 As System.Windows.Forms.TextBox
+    Friend WithEvents F2_TextBox4 As System.Windows.Forms.TextBox
+    Friend WithEvents F2_TextBox5 As System.Windows.Forms.TextBox
+    Friend WithEvents F2_TextBox6 As System.Windows.Forms.TextBox
+    Friend WithEvents F2_TextBox7 As System.Windows.Forms.TextBox
+    Friend WithEvents F2_TextBox8 As System.Windows.Forms.TextBox
+    Friend WithEvents F2_TextBox9 As System.Windows.Forms.TextBox
+    Friend WithEvents F2_TextBox10 As System.Windows.Forms.TextBox
+    Friend WithEvents PictureBox38 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox39 As System.Windows.Forms.PictureBox
+    Friend WithEvents Button33 As System.Windows.Forms.Button
+    Friend WithEvents CheckBox25 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox24 As System.Windows.Forms.CheckBox
+    Friend WithEvents TextBox162 As System.Windows.Forms.TextBox
+    Friend WithEvents Button43 As System.Windows.Forms.Button
+
+End Class
