@@ -10,8 +10,6 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
     '2018/10/11
-    Private Const THW_REMARKS2 As Integer = 14
-    Private Const THW_ALL As Integer = 15
 
     '2018/10/21
 
@@ -263,6 +261,29 @@ Partial Public Class Form1
 
         Catch ex As Exception
 
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Today's QSLp list: each card file that appears in the watched QSLpSave folder is listed,
+    ''' and a click on a name shows that card in Form3.
+    ''' </summary>
+    Private Sub FileSystemWatcher1_Created(sender As Object, e As System.IO.FileSystemEventArgs) Handles FileSystemWatcher1.Created
+        ListBox1.Items.Add(e.Name)
+    End Sub
+
+    Private Sub ListBox1_MouseClick(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles ListBox1.MouseClick
+        Try
+            If ListBox1.SelectedItem Is Nothing Then Exit Sub
+
+            Dim fs As New System.IO.FileStream(FileSystemWatcher1.Path + "\" + ListBox1.SelectedItem, System.IO.FileMode.Open)
+            Form3.PictureBox1.Image = Image.FromStream(fs)
+            fs.Close()
+
+            Form3.Show()
+
+        Catch ex As Exception
+            MessageBox.Show(ex.Message & "          QSLp List ")
         End Try
     End Sub
 
@@ -626,6 +647,77 @@ Partial Public Class Form1
 
     Private Sub Pic2_LainX_Click(sender As Object, e As EventArgs)
 
+    End Sub
+
+    Private Sub Pic1a_Click(sender As Object, e As EventArgs)
+        ' Index 3 is the fourth tab.
+        TabControl1.SelectedIndex = 3
+        GroupBox26.BackColor = Color.Pink
+    End Sub
+
+    Private Sub LoadPic1A_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Pic1PicA = Pic1_LoadA(Pic1PicA)
+    End Sub
+
+    Private Sub LoadColor1A_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        If Pic1ColorA = MyPath Then Pic1ColorA = MyPath_exe + "\QSL"
+        Pic1ColorA = Pic1_LoadA(Pic1ColorA)
+    End Sub
+
+    ''' <summary>
+    ''' Shared by the File Load and Color Load items: the picked picture becomes the card
+    ''' (PictureBox1) and its copy 1010pM.bmp. Returns the folder of the picked file, to be kept in
+    ''' Pic1PicA or Pic1ColorA; Color Load starts in the QSL folder of colour images.
+    ''' </summary>
+    Private Function Pic1_LoadA(ByVal Pic1Folder As String) As String
+        Try
+            OpenFileDialog1.InitialDirectory = Pic1Folder
+
+            OpenFileDialog1.FileName = "*.jpg;*.bmp;*png"
+            OpenFileDialog1.Filter = "Picture Files (*.jpg; *.bmp;*png)|*.jpg;*.bmp;*png"
+
+            If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
+                If PictureBox1.Image IsNot Nothing Then
+                    PictureBox1.Image.Dispose()
+                    PictureBox1.Image = Nothing
+                End If
+
+                Pic1Folder = Path.GetDirectoryName(OpenFileDialog1.FileName)
+                Dim fs As New System.IO.FileStream(OpenFileDialog1.FileName, System.IO.FileMode.Open)
+
+                PictureBox1.Image = Image.FromStream(fs)
+
+                System.IO.File.Copy(OpenFileDialog1.FileName, MyPath_exe + "\1010pM.bmp", True)
+
+                fs.Close()
+            End If
+
+        Catch ex As Exception
+
+        End Try
+        Return Pic1Folder
+    End Function
+
+    Private Sub PestPic1A_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Pic1_PestA()
+    End Sub
+    Private Sub Pic1_PestA()
+        Try
+            If PictureBox1.Image IsNot Nothing Then
+                PictureBox1.Image.Dispose()
+                PictureBox1.Image = Nothing
+            End If
+
+            Dim myData As IDataObject = Clipboard.GetDataObject()
+            Dim myBitmap As Image = CType(myData.GetData(DataFormats.Bitmap), Image)
+            If Not myBitmap Is Nothing Then
+                PictureBox1.Image = myBitmap
+                Clipboard.SetDataObject(New DataObject())
+            End If
+
+        Catch ex As Exception
+
+        End Try
     End Sub
 
     Private Sub Button46_MouseClick(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles Button46.MouseClick

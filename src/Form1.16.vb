@@ -8,7 +8,6 @@ Imports trmHandle
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Const THW_ALL = THW_QSL + 5
 
     Private Sub Button62_MouseClick(sender As Object, e As MouseEventArgs) Handles Button62.MouseClick
         Try

@@ -122,11 +122,6 @@ Partial Public Class Form1
     Private DX_Msg As Integer = 0
     Private DX_QTH As Integer = 0
 
-    ''' <summary>
-    ''' Being a Const, this one value sets the starting X and Y of every picture position below
-    ''' except Pic1X and Pic1Y, which start at 0. Changing it moves all of those defaults together.
-    ''' </summary>
-    Private Const THW_QSL As Integer = 10
 
 
     Private Yobi_1 As String = ""
@@ -304,7 +299,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Pic1_LainX As System.Windows.Forms.ToolStripMenuItem = _
                      New System.Windows.Forms.ToolStripMenuItem("--------------------", _
-                                       Nothing, AddressOf Me.Pic1_LainX_Click)
+                                       Nothing, AddressOf Me.Pic2_LainX_Click)
 
     Private LoadPic1A As System.Windows.Forms.ToolStripMenuItem = _
                      New System.Windows.Forms.ToolStripMenuItem("File  Load (File 貼付)", _

@@ -1,11 +1,6 @@
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    ''' <summary>
-    ''' This is used only as the Y coordinate for both NumericUpDown pairs in
-    ''' Rig_CheckBox2_CheckedChanged. Changing it moves whichever pair is being shown.
-    ''' </summary>
-    Private Const THW_Get_CODE As Integer = 108
 
     ''' <summary>
     ''' This lets the user pick a colour for Rig_TextBox9 and shows a friendly name for it. Any

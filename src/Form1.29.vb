@@ -3,7 +3,6 @@ Imports System.Drawing.Drawing2D
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Private Const THW_Get_CALL As Integer = 100
 
 
 #Region " TH FORM - Qth settings, Qsl settings "

@@ -9,10 +9,6 @@ Partial Public Class Form1
     ''' </summary>
     Private Const WM_COPYDATA As Integer = &H4A
 
-    Private Const THW_SAVE As Integer = 18 'New SAVE
-    Private Const THW_TEISEI As Integer = 20 'Get Temp
-    Private Const THW_PTTONOFF As Integer = 22 'PTT ON / OFF
-    Private Const THW_Get_MY As Integer = 105 '自局情報取得
 
     ''' <summary>
     ''' Runs when the user drops PictureBox47. It stores the position under the selected template

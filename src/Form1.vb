@@ -388,7 +388,6 @@ Partial Public Class Form1
     Private QSLpLoadAD As String
     Private QSLpFileName As String
 
-    Private Bmoji As String
 
     Private LogText As String
     Private TimYMDHMS As String
