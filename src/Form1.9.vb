@@ -111,10 +111,9 @@ Partial Public Class Form1
 
     Private Sub CheckBox13_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBox13.CheckedChanged
         Try
-            CheckBox14.Checked = False
-            ' When the other box was checked, clearing it runs that handler first.
-            ' QSLp_Tate_Yoko_SET then runs twice for one click, and the last call sees at most one
-            ' box checked.
+            ' Only a ticked box clears the other, so the other's handler, run by that change,
+            ' leaves this one ticked. QSLp_Tate_Yoko_SET then runs twice for one click.
+            If CheckBox13.Checked = True Then CheckBox14.Checked = False
             QSLp_Tate_Yoko_SET()
         Catch ex As Exception
             MessageBox.Show("Error !! CheckBox13.CheckedChanged " + vbNewLine + "Error:" + ex.Message)
@@ -125,7 +124,7 @@ Partial Public Class Form1
     Private Sub CheckBox14_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBox14.CheckedChanged
         Try
             ' Same order as in CheckBox13: the other box is cleared before the layout call.
-            CheckBox13.Checked = False
+            If CheckBox14.Checked = True Then CheckBox13.Checked = False
             QSLp_Tate_Yoko_SET()
         Catch ex As Exception
             MessageBox.Show("Error !! CheckBox14.CheckedChanged " + vbNewLine + "Error:" + ex.Message)
@@ -487,4 +486,87 @@ Partial Public Class Form1
             MessageBox.Show("Error !! CheckBox31.CheckedChanged " + vbNewLine + "Error:" + ex.Message)
         End Try
     End Sub
+    ''' <summary>
+    ''' After the start, lays out each text group's shadow ("Zure") or outline ("Futi") spinners
+    ''' for its *_CheckBox2 as loaded, as the handler does when the box is clicked.
+    ''' </summary>
+    Private Sub Font_ZureFuti()
+        Conf_Conf_CheckBox2_CheckedChanged(Nothing, Nothing)
+        My_CheckBox2_CheckedChanged(Nothing, Nothing)
+        Ur_CheckBox2_MouseClick(Nothing, Nothing)
+        ALL_CheckBox2_MouseClick(Nothing, Nothing)
+        Rem_CheckBox2_CheckedChanged(Nothing, Nothing)
+        Rig_CheckBox2_CheckedChanged(Nothing, Nothing)
+        Qth_CheckBox2_CheckedChanged(Nothing, Nothing)
+        F1_CheckBox2_CheckedChanged(Nothing, Nothing)
+        F2_CheckBox2_CheckedChanged(Nothing, Nothing)
+    End Sub
+
+    ''' <summary>
+    ''' Portrait card (CheckBox14, Tate, 397 x 583) or landscape card (CheckBox13, Yoko, 583 x 397):
+    ''' the card size, the ticked box in red, and the six JARL boxes, 28 x 40 in a row along the
+    ''' top or 40 x 28 in a column up the left side, call sign letter 1 (PictureBox61) first.
+    ''' </summary>
+    Private Sub QSLp_Tate_Yoko_SET()
+        Dim JARL() As PictureBox = {PictureBox61, PictureBox62, PictureBox63, PictureBox64, PictureBox65, PictureBox66}
+
+        If CheckBox14.Checked = True Then
+            PictureBox1.Size = New Size(397, 583)
+            For i As Integer = 0 To 5
+                JARL(i).Size = New Size(28, 40)
+                JARL(i).Location = New Point(6 + 36 * i, 6)
+            Next
+        Else
+            PictureBox1.Size = New Size(583, 397)
+            For i As Integer = 0 To 5
+                JARL(i).Size = New Size(40, 28)
+                JARL(i).Location = New Point(6, 200 - 36 * i)
+            Next
+        End If
+
+        If CheckBox13.Checked = True Then CheckBox13.ForeColor = Color.Red Else CheckBox13.ForeColor = Color.Black
+        If CheckBox14.Checked = True Then CheckBox14.ForeColor = Color.Red Else CheckBox14.ForeColor = Color.Black
+        PictureBox1.Invalidate()
+    End Sub
+
+    ''' <summary>
+    ''' JARL forwarding frame: each of PictureBox61 to PictureBox66 gets the picture of its letter
+    ''' of the recipient's call (TextBox261 to TextBox266) from the JARL_CALL folder, e.g. A.bmp
+    ''' or 1.bmp. An empty box, or a sign with no picture, stays blank.
+    ''' </summary>
+    Private Sub JARL_CALL_SET()
+        Dim JARL() As PictureBox = {PictureBox61, PictureBox62, PictureBox63, PictureBox64, PictureBox65, PictureBox66}
+        Dim Moji() As TextBox = {TextBox261, TextBox262, TextBox263, TextBox264, TextBox265, TextBox266}
+
+        For i As Integer = 0 To 5
+            Dim FileName As String = MyPath_JARL + "\" + Moji(i).Text + ".bmp"
+            If Moji(i).Text <> "" AndAlso IO.File.Exists(FileName) Then
+                Dim fs As New IO.FileStream(FileName, IO.FileMode.Open, IO.FileAccess.Read)
+                JARL(i).Image = New Bitmap(Image.FromStream(fs))
+                fs.Close()
+            Else
+                JARL(i).Image = New Bitmap(JARL(i).Width, JARL(i).Height)
+            End If
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Rig auto choice: selects the first RIG tab whose band list (TextBoxRig1A to TextBoxRig10A,
+    ''' e.g. "50.#144#430#") has a band that the QSO's band (TextBox10) starts with. With no match
+    ''' the tab stays as it is.
+    ''' </summary>
+    Private Sub MusenSetubiTAB()
+        Dim RigA() As TextBox = {TextBoxRig1A, TextBoxRig2A, TextBoxRig3A, TextBoxRig4A, TextBoxRig5A,
+                                 TextBoxRig6A, TextBoxRig7A, TextBoxRig8A, TextBoxRig9A, TextBoxRig10A}
+
+        For i As Integer = 0 To 9
+            For Each Band As String In RigA(i).Text.Split("#"c)
+                If Band <> "" AndAlso TextBox10.Text.StartsWith(Band) Then
+                    TabControl4.SelectedIndex = i
+                    Exit Sub
+                End If
+            Next
+        Next
+    End Sub
+
 End Class

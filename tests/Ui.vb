@@ -2,6 +2,9 @@ Imports System.Reflection
 Imports System.Threading
 Imports WindowsApplication1
 
+' All forms live on the one UI thread below, so the tests take turns.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>
 ''' Runs the program's forms on one UI thread with its own message loop, as the program does, so
 ''' that the default instances (Form1, Form3) are the ones the code joins. A call that leaves a
@@ -9,9 +12,9 @@ Imports WindowsApplication1
 ''' </summary>
 Public NotInheritable Class Ui
 
-    Private Shared ReadOnly Pump As Control = Start()
+    Private Shared ReadOnly Pump As Control = StartPump()
 
-    Private Shared Function Start() As Control
+    Private Shared Function StartPump() As Control
         Dim ready As New ManualResetEvent(False)
         Dim c As Control = Nothing
         Dim t As New Thread(Sub()
@@ -27,8 +30,11 @@ Public NotInheritable Class Ui
         Return c
     End Function
 
-    ''' <summary>Runs the action on the UI thread and hands back its result or its error.</summary>
-    Public Shared Function Run(Of T)(action As Func(Of T), Optional seconds As Integer = 30) As T
+    ''' <summary>
+    ''' Runs the action on the UI thread and hands back its result or its error. A modal box that
+    ''' opens meanwhile is closed; its text is added to boxes, or, with no list given, fails the call.
+    ''' </summary>
+    Public Shared Function Run(Of T)(action As Func(Of T), Optional boxes As List(Of String) = Nothing) As T
         Dim result As T = Nothing
         Dim err As Exception = Nothing
         Dim done = Pump.BeginInvoke(New MethodInvoker(Sub()
@@ -38,10 +44,16 @@ Public NotInheritable Class Ui
                                                               err = ex
                                                           End Try
                                                       End Sub))
-        If Not done.AsyncWaitHandle.WaitOne(seconds * 1000) Then
-            Dim boxes = CloseModal()
-            done.AsyncWaitHandle.WaitOne(seconds * 1000)
-            Throw New Exception("A modal window stayed open: " & boxes)
+        Dim seen As New List(Of String)
+        Dim until = DateTime.Now.AddSeconds(60)
+        Do Until done.AsyncWaitHandle.WaitOne(100)
+            seen.AddRange(CloseModal())
+            If DateTime.Now > until Then Throw New TimeoutException("The UI thread did not come back")
+        Loop
+        If boxes IsNot Nothing Then
+            boxes.AddRange(seen)
+        ElseIf seen.Count > 0 Then
+            Throw New Exception("A modal window opened: " & String.Join(" | ", seen))
         End If
         If err IsNot Nothing Then Throw New Exception("UI thread: " & err.ToString(), err)
         Return result
@@ -54,46 +66,78 @@ Public NotInheritable Class Ui
             End Function)
     End Sub
 
-    ''' <summary>Closes the modal windows (its nested loop still serves Invoke) and gives their texts.</summary>
-    Private Shared Function CloseModal() As String
-        Return CStr(Pump.Invoke(New Func(Of String)(Function()
-                                                         Dim texts = ""
-                                                         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                                             If f.Modal Then
-                                                                 texts &= f.Text & ": " & String.Join(" ", f.Controls.Cast(Of Control).Select(Function(c) c.Text)) & " | "
-                                                                 f.Close()
-                                                             End If
-                                                         Next
-                                                         Return texts
-                                                     End Function)))
+    ''' <summary>Closes the message boxes open on the UI thread (its nested loop still serves Invoke).</summary>
+    Private Shared Function CloseModal() As List(Of String)
+        Return CType(Pump.Invoke(New Func(Of List(Of String))(
+            Function()
+                Dim texts As New List(Of String)
+                For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                    If f.Modal AndAlso f.GetType().Name = "MessageBoxForm" Then
+                        texts.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(f)))
+                        f.Close()
+                    End If
+                Next
+                Return texts
+            End Function)), List(Of String))
     End Function
 
-    ''' <summary>
-    ''' The running Form1 (the program's default instance), shown once. Its program folder
-    ''' (MyPath, otherwise the test host's folder) is a fresh copy of the build output's data.
-    ''' </summary>
+    ''' <summary>The running Form1 (the program's default instance), started once.</summary>
     Public Shared Function Main() As Form1
         Return Run(Function()
                        Dim f = WindowsApplication1.My.MyProject.Forms.Form1
-                       If Not f.Visible Then
-                           f.GetType().GetField("MyPath", BindingFlags.Instance Or BindingFlags.NonPublic).SetValue(f, NewAppFolder())
-                           f.Show()
-                       End If
+                       If Not f.Visible Then Start(f, NewAppFolder())
                        Return f
                    End Function)
+    End Function
+
+    ''' <summary>
+    ''' Starts a Form1 whose program folder (MyPath, otherwise the test host's folder) is the
+    ''' given one, with an ini of this version and a call sign there unless one exists, so
+    ''' that the start shows no first-run message. Call on the UI thread.
+    ''' </summary>
+    Public Shared Function Start(f As Form1, folder As String) As Form1
+        Dim ini = IO.Path.Combine(folder, "0928-1010p.ini")
+        If Not IO.File.Exists(ini) Then IO.File.WriteAllText(ini, "Version=" & f.Label45.Text & vbCrLf & "MyCALL=JA1ZZZ" & vbCrLf)
+        f.GetType().GetField("MyPath", BindingFlags.Instance Or BindingFlags.NonPublic).SetValue(f, folder)
+        f.Show()
+        Return f
     End Function
 
     ''' <summary>A new program folder holding what the build ships beside the exe.</summary>
     Public Shared Function NewAppFolder() As String
         Dim dir = IO.Path.Combine(IO.Path.GetTempPath(), "1010p-" & Guid.NewGuid().ToString("N"))
-        Dim src = AppDomain.CurrentDomain.BaseDirectory.TrimEnd("/"c)
-        For Each file In IO.Directory.GetFiles(IO.Path.Combine(src, "QSLpBMP"), "*", IO.SearchOption.AllDirectories)
-            Dim target = dir & file.Substring(src.Length)
-            IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(target))
-            IO.File.Copy(file, target)
+        Dim src = AppDomain.CurrentDomain.BaseDirectory.TrimEnd("\/".ToCharArray())
+        For Each shipped In {"QSLpBMP", "JARL_CALL"}
+            For Each file In IO.Directory.GetFiles(IO.Path.Combine(src, shipped), "*", IO.SearchOption.AllDirectories)
+                Dim target = dir & file.Substring(src.Length)
+                IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(target))
+                IO.File.Copy(file, target)
+            Next
         Next
         Return dir
     End Function
+
+    ''' <summary>Calls one of the form's own private methods, as the program's code does.</summary>
+    Public Shared Sub Invoke(target As Object, name As String)
+        target.GetType().GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(target, Nothing)
+    End Sub
+
+    Public Shared Sub SetField(target As Object, name As String, value As Object)
+        target.GetType().GetField(name, BindingFlags.Instance Or BindingFlags.NonPublic).SetValue(target, value)
+    End Sub
+
+    ''' <summary>Brings the tab pages that hold the control to the front, so that it can be seen.</summary>
+    Public Shared Sub ShowTab(c As Control)
+        Do While c IsNot Nothing
+            If TypeOf c Is TabPage Then CType(c.Parent, TabControl).SelectedTab = CType(c, TabPage)
+            c = c.Parent
+        Loop
+    End Sub
+
+    ''' <summary>A key released in the control, which raises its KeyUp handlers.</summary>
+    Public Shared Sub KeyUp(c As Control)
+        GetType(Control).GetMethod("OnKeyUp", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {New KeyEventArgs(Keys.A)})
+    End Sub
 
     ''' <summary>
     ''' Answers the next file dialog that opens on the UI thread with the given file, as a user
