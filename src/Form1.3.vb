@@ -366,7 +366,8 @@ Partial Public Class Form1   'Part_1
                     IO.NotifyFilters.LastWrite
 
                 '監視するパスを指定
-                .Path = MyPath_exe + "\QSLpSave"
+                ' Path.Combine: Mono's watcher does not map a backslash path (MONO_IOMAP).
+                .Path = Path.Combine(MyPath_exe, "QSLpSave")
 
             End With
 

@@ -11,16 +11,21 @@ Public Class DesignTests
         f.Hide()
     End Sub
 
+    ''' <summary>Starts a Form1 in the folder as it is (no ini prepared), noting the boxes it shows.</summary>
+    Private Shared Function StartAsIs(folder As String, boxes As List(Of String)) As Form1
+        Return Ui.Run(Function()
+                          Dim f As New Form1()
+                          Ui.SetField(f, "MyPath", folder)
+                          f.Show()
+                          Return f
+                      End Function, boxes)
+    End Function
+
     <Fact>
     Public Sub FirstStart_ShowsItsMessagesWritesIniAndFolders_SecondStartShowsNone()
         Dim folder = Ui.NewAppFolder()
         Dim boxes As New List(Of String)
-        Dim f = Ui.Run(Function()
-                           Dim first As New Form1()
-                           Ui.SetField(first, "MyPath", folder)
-                           first.Show()
-                           Return first
-                       End Function, boxes)
+        Dim f = StartAsIs(folder, boxes)
         Assert.Contains("0928-1010p.ini", Assert.Single(boxes))
         Assert.True(IO.File.Exists(IO.Path.Combine(folder, "0928-1010p.ini")))
         Assert.True(IO.File.Exists(IO.Path.Combine(folder, "QSL", "White.bmp")))
@@ -33,12 +38,7 @@ Public Class DesignTests
               End Sub)
 
         boxes.Clear()
-        Dim again = Ui.Run(Function()
-                               Dim second As New Form1()
-                               Ui.SetField(second, "MyPath", folder)
-                               second.Show()
-                               Return second
-                           End Function, boxes)
+        Dim again = StartAsIs(folder, boxes)
         Assert.Empty(boxes)
         Ui.Do(Sub()
                   Assert.Equal("JA1ZZZ", again.MyT_TextBox1.Text)

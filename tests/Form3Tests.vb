@@ -62,11 +62,7 @@ Public Class Form3Tests
     <Fact>
     Public Sub NewCardFile_IsListedAndOpensInForm3OnAClick()
         Dim f = Ui.Main()
-        Dim dir = Ui.NewAppFolder()
-        Ui.Do(Sub()
-                  f.FileSystemWatcher1.Path = dir
-                  f.FileSystemWatcher1.EnableRaisingEvents = True
-              End Sub)
+        Dim dir = IO.Path.Combine(Ui.Run(Function() Ui.Field(Of String)(f, "MyPath_exe")), "QSLpSave")
         Using bm As New Bitmap(200, 100)
             bm.Save(IO.Path.Combine(dir, "JA1ZZZ_QSLp.bmp"))
         End Using
