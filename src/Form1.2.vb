@@ -429,7 +429,6 @@ Partial Public Class Form1
     ''' </summary>
     Public Sub New()
         InitializeComponent()
-        QSLp_ContextMenu_SET()
     End Sub
 
     'フォームがコンポーネントの一覧をクリーンアップするために dispose をオーバーライドします。
