@@ -429,6 +429,7 @@ Partial Public Class Form1
     ''' </summary>
     Public Sub New()
         InitializeComponent()
+        QSLp_ContextMenu_SET()
     End Sub
 
     'フォームがコンポーネントの一覧をクリーンアップするために dispose をオーバーライドします。

@@ -1,0 +1,54 @@
+Partial Public Class Form1
+    Inherits System.Windows.Forms.Form
+
+    '===================================================================== 右クリックメニュー
+
+    ''' <summary>
+    ''' Gives each picture of the card and its drag marker the right-click menu of its items
+    ''' (Form1.2.vb). The card's own menu is ContextMenuStrip1. Called once, when the form is made.
+    ''' </summary>
+    Private Sub QSLp_ContextMenu_SET()
+        ContextMenuStrip1.Items.AddRange({Pic1a, QSLp_Check, Copy1A, CopyHY, Pic1_LainX, LoadPic1A, PestPic1A, LoadColor1A})
+        PictureBox1.ContextMenuStrip = ContextMenuStrip1
+
+        QSLp_Menu({Pic2a, Pic2_Load, Pic2_Pest}, PictureBox2, PictureBox48)
+        QSLp_Menu({Pic3a, Pic3_Load, Pic3_Pest}, PictureBox3, PictureBox49)
+        QSLp_Menu({Pic4a}, PictureBox4)
+        QSLp_Menu({Pic5a}, PictureBox5, PictureBox32)
+        QSLp_Menu({Pic6a}, PictureBox6)
+        QSLp_Menu({QSO_ALLa}, PictureBox10, PictureBox11, PictureBox12, PictureBox13, PictureBox14, PictureBox15,
+                  PictureBox16, PictureBox17, PictureBox20, PictureBox21, PictureBox22, PictureBox23)
+        QSLp_Menu({Pic24_25a}, PictureBox24, PictureBox25)
+        QSLp_Menu({Pic26_27a}, PictureBox26, PictureBox27, PictureBox51)
+        QSLp_Menu({Pic28_29a}, PictureBox28, PictureBox29, PictureBox53)
+        QSLp_Menu({Pic38a}, PictureBox38)
+        QSLp_Menu({Pic39a}, PictureBox39)
+        QSLp_Menu({Pic40a, Pic40_Load, Pic40_Pest}, PictureBox40, PictureBox50)
+        QSLp_Menu({Pic42a, Pic42_Load, Pic42_Pest}, PictureBox42, PictureBox52)
+        QSLp_Menu({Pic47a}, PictureBox47)
+    End Sub
+
+    ''' <summary>One right-click menu with these items, shared by these boxes.</summary>
+    Private Sub QSLp_Menu(Items() As ToolStripItem, ParamArray Boxes() As Control)
+        Dim Menu As New ContextMenuStrip(components)
+        Menu.Items.AddRange(Items)
+        For Each Box As Control In Boxes
+            Box.ContextMenuStrip = Menu
+        Next
+    End Sub
+
+    '===================================================================== TOP_Waku (GroupBox26) の画像ボタン
+
+    Private Sub Button79_MouseClick(sender As Object, e As MouseEventArgs) Handles Button79.MouseClick
+        LoadPic1A_Click(sender, e)
+    End Sub
+
+    Private Sub Button80_MouseClick(sender As Object, e As MouseEventArgs) Handles Button80.MouseClick
+        Pic1_PestA()
+    End Sub
+
+    Private Sub Button81_MouseClick(sender As Object, e As MouseEventArgs) Handles Button81.MouseClick
+        LoadColor1A_Click(sender, e)
+    End Sub
+
+End Class
