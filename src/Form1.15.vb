@@ -568,9 +568,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub Pic2_LoadA()
         Try
-            ' The Environment.CurrentDirectory = Pic2PicA on the right is evaluated as a
-            ' comparison in Visual Basic, not as a second assignment.
-            OpenFileDialog1.InitialDirectory = Environment.CurrentDirectory = Pic2PicA  '2015/12/28
+            OpenFileDialog1.InitialDirectory = Pic2PicA  '2015/12/28
 
             OpenFileDialog1.FileName = "*.jpg;*.bmp;*png"
             OpenFileDialog1.Filter = "Picture Files (*.jpg; *.bmp;*png)|*.jpg;*.bmp;*png"
@@ -587,9 +585,7 @@ Partial Public Class Form1
                     PictureBox2.Image = Nothing
                 End If
 
-                ' Read after the dialog closes, which by default leaves the current directory at
-                ' the folder the user picked, so this records that folder.
-                Pic2PicA = IO.Directory.GetCurrentDirectory() '2015/12/28 "Path2
+                Pic2PicA = IO.Path.GetDirectoryName(OpenFileDialog1.FileName) '2015/12/28 "Path2
                 Dim fs As New System.IO.FileStream(OpenFileDialog1.FileName, System.IO.FileMode.Open)
 
                 PictureBox2.Image = Image.FromStream(fs)

@@ -325,7 +325,7 @@ Partial Public Class Form1
     End Sub
     Private Sub Pic3_LoadA()
         Try
-            OpenFileDialog1.InitialDirectory = System.Environment.CurrentDirectory = Pic3PicA
+            OpenFileDialog1.InitialDirectory = Pic3PicA
             OpenFileDialog1.FileName = "*.jpg;*.bmp;*png"
             OpenFileDialog1.Filter = "Picture Files (*.jpg; *.bmp;*png)|*.jpg;*.bmp;*png"
 
@@ -342,9 +342,7 @@ Partial Public Class Form1
                     PictureBox3.Image = Nothing
                 End If
 
-                ' This is read after the dialog, since the file dialog may move the process
-                ' current directory to the chosen folder.
-                Pic3PicA = IO.Directory.GetCurrentDirectory
+                Pic3PicA = IO.Path.GetDirectoryName(OpenFileDialog1.FileName)
 
                 Dim Myfile As New IO.FileStream(OpenFileDialog1.FileName, IO.FileMode.Open)
                 PictureBox3.Image = Image.FromStream(Myfile)

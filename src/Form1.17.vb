@@ -112,7 +112,7 @@ Partial Public Class Form1
 
     Private Sub Button4_MouseClick(sender As Object, e As MouseEventArgs) Handles Button4.MouseClick
         Try
-            OpenFileDialog1.InitialDirectory = System.Environment.CurrentDirectory = Pic40PicA
+            OpenFileDialog1.InitialDirectory = Pic40PicA
             OpenFileDialog1.FileName = "*.jpg;*.bmp;*png"
             OpenFileDialog1.Filter = "Picture Files (*.jpg; *.bmp;*png)|*.jpg;*.bmp;*png"
             Dim btn As DialogResult = OpenFileDialog1.ShowDialog()
@@ -122,7 +122,7 @@ Partial Public Class Form1
                     PictureBox40.Image.Dispose()
                     PictureBox40.Image = Nothing
                 End If
-                Pic40PicA = Directory.GetCurrentDirectory()                '------------- Load PictureBox40
+                Pic40PicA = IO.Path.GetDirectoryName(OpenFileDialog1.FileName)                '------------- Load PictureBox40
                 Dim newStream As New IO.FileStream(OpenFileDialog1.FileName, IO.FileMode.Open)          'SAVE 色紙
                 PictureBox40.Image = Image.FromStream(newStream)
                 ' Pic40T1_Scroll reloads this copy in the exe folder for transparency, and True
@@ -141,7 +141,7 @@ Partial Public Class Form1
 
     Private Sub Pic40_LoadA()
         Try
-            OpenFileDialog1.InitialDirectory = System.Environment.CurrentDirectory = Pic40PicA
+            OpenFileDialog1.InitialDirectory = Pic40PicA
             OpenFileDialog1.FileName = "*.jpg;*.bmp;*png"
             OpenFileDialog1.Filter = "Picture Files (*.jpg; *.bmp;*png)|*.jpg;*.bmp;*png"
             Dim btn As DialogResult = OpenFileDialog1.ShowDialog()
@@ -151,7 +151,7 @@ Partial Public Class Form1
                     PictureBox40.Image.Dispose()
                     PictureBox40.Image = Nothing
                 End If
-                Pic40PicA = Directory.GetCurrentDirectory()                '------------- Load PictureBox40
+                Pic40PicA = IO.Path.GetDirectoryName(OpenFileDialog1.FileName)                '------------- Load PictureBox40
                 Dim newStream As New IO.FileStream(OpenFileDialog1.FileName, IO.FileMode.Open)          'SAVE 色紙
                 PictureBox40.Image = Image.FromStream(newStream)
                 File.Copy(OpenFileDialog1.FileName, MyPath_exe & "\1010pD40.bmp", True)
@@ -338,7 +338,7 @@ Partial Public Class Form1
 
     Private Sub Pic42_LoadA()
         Try
-            OpenFileDialog1.InitialDirectory = System.Environment.CurrentDirectory = Pic42PicA
+            OpenFileDialog1.InitialDirectory = Pic42PicA
             OpenFileDialog1.FileName = "*.jpg;*.bmp;*png"
             OpenFileDialog1.Filter = "Picture Files (*.jpg; *.bmp;*png)|*.jpg;*.bmp;*png"
             Dim btn As DialogResult = OpenFileDialog1.ShowDialog()
@@ -348,7 +348,7 @@ Partial Public Class Form1
                     PictureBox42.Image.Dispose()
                     PictureBox42.Image = Nothing
                 End If
-                Pic42PicA = Directory.GetCurrentDirectory()                '------------- Load PictureBox42
+                Pic42PicA = IO.Path.GetDirectoryName(OpenFileDialog1.FileName)                '------------- Load PictureBox42
                 Dim newStream As New IO.FileStream(OpenFileDialog1.FileName, IO.FileMode.Open)          'SAVE 色紙
                 PictureBox42.Image = Image.FromStream(newStream)
                 File.Copy(OpenFileDialog1.FileName, MyPath_exe & "\1010pD42.bmp", True)

@@ -14,9 +14,13 @@ Public NotInheritable Class Ui
 
     Private Shared ReadOnly Pump As Control = StartPump()
 
+    ' An error in a UI event would otherwise end the program (Application.Exit, then Form1's End).
+    Private Shared UiError As Exception
+
     Private Shared Function StartPump() As Control
         Dim ready As New ManualResetEvent(False)
         Dim c As Control = Nothing
+        AddHandler Application.ThreadException, Sub(s, e) UiError = e.Exception
         Dim t As New Thread(Sub()
                                 c = New Control()
                                 Dim h = c.Handle
@@ -55,6 +59,7 @@ Public NotInheritable Class Ui
         ElseIf seen.Count > 0 Then
             Throw New Exception("A modal window opened: " & String.Join(" | ", seen))
         End If
+        If err Is Nothing Then err = Interlocked.Exchange(UiError, Nothing)
         If err IsNot Nothing Then Throw New Exception("UI thread: " & err.ToString(), err)
         Return result
     End Function
@@ -178,6 +183,13 @@ Public NotInheritable Class Ui
     ''' <summary>Clicks a control with the mouse, which raises its MouseClick and Click handlers.</summary>
     Public Shared Sub MouseClick(c As Control)
         GetType(Control).GetMethod("OnMouseClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0)})
+    End Sub
+
+    ''' <summary>A right click on the control (WM_CONTEXTMENU), which opens its right-click menu.</summary>
+    Public Shared Sub RightClick(c As Control)
+        Dim p = c.PointToScreen(New Point(2, 2))
+        Dim m = Message.Create(c.Handle, &H7B, c.Handle, New IntPtr((p.Y << 16) Or p.X))
+        GetType(Control).GetMethod("WndProc", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {m})
     End Sub
 
     ''' <summary>Lets the UI thread work until the condition holds or the time is up.</summary>
