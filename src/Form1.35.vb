@@ -51,4 +51,68 @@ Partial Public Class Form1
         LoadColor1A_Click(sender, e)
     End Sub
 
+    '===================================================================== QSLp 発行 (E-mail)
+
+    ''' <summary>QSL_ON !!: the E-mail and FTP-Up buttons can be pressed only while it is ticked.</summary>
+    Private Sub CheckBox1_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox1.CheckedChanged
+        If CheckBox1.Checked = True Then
+            CheckBox1.ForeColor = Color.Red
+            Button50.BackColor = Color.Red
+            Button50.Enabled = True
+            Button51.BackColor = Color.Red
+            Button51.Enabled = True
+        Else
+            CheckBox1.ForeColor = Color.Black
+            Button50.BackColor = Color.LightGray
+            Button50.Enabled = False
+            Button51.BackColor = Color.LightGray
+            Button51.Enabled = False
+        End If
+    End Sub
+
+    Private Sub Button50_MouseClick(sender As Object, e As MouseEventArgs) Handles Button50.MouseClick
+        QSLpEmai_SET()
+    End Sub
+
+    Private Sub Button22_MouseClick(sender As Object, e As MouseEventArgs) Handles Button22.MouseClick
+        TextBox16.Text = ""
+    End Sub
+
+    Private Sub Button33_MouseClick(sender As Object, e As MouseEventArgs) Handles Button33.MouseClick
+        TextBox16.Paste()
+    End Sub
+
+    ''' <summary>The card is sent as _QSLp.bmp (CheckBox29) or _QSLp.jpg (CheckBox28); each click switches.</summary>
+    Private Sub Button54_MouseClick(sender As Object, e As MouseEventArgs) Handles Button54.MouseClick
+        If CheckBox28.Checked = True Then
+            CheckBox28.Checked = False
+            CheckBox29.Checked = True
+            Button54.Text = "_QSLp.bmp"
+        Else
+            CheckBox28.Checked = True
+            CheckBox29.Checked = False
+            Button54.Text = "_QSLp.jpg"
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Saves the card just drawn by QSLp_Print_SET (PictureBox1) into QSLpSave as TextBox17 &amp;
+    ''' "_QSLp.jpg" or ".bmp": the file that the mail attaches (E_QSLp_Name) and FTP uploads (F_QSLp_Name).
+    ''' </summary>
+    Private Sub QSLp_SAVE_SET()
+        Try
+            Dim Kind As Imaging.ImageFormat = Imaging.ImageFormat.Bmp
+            Dim Ext As String = ".bmp"
+            If CheckBox28.Checked = True Then
+                Kind = Imaging.ImageFormat.Jpeg
+                Ext = ".jpg"
+            End If
+            E_QSLp_Name = TextBox17.Text & "_QSLp" & Ext
+            F_QSLp_Name = E_QSLp_Name
+            PictureBox1.Image.Save(IO.Path.Combine(MyPath_exe, "QSLpSave", E_QSLp_Name), Kind)
+        Catch ex As Exception
+            MessageBox.Show("QSLp SAVE          Error ! !" & "QSLp_SAVE_SET()" & vbCrLf & "Error:" & ex.Message)
+        End Try
+    End Sub
+
 End Class

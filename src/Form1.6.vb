@@ -563,7 +563,7 @@ Partial Public Class Form1
                 TabControl2.SelectedTab = TabPage7
             End If
 
-            ProgressBar1.Value = 16
+            ProgressBar1.Value = 15
             Me.Refresh()
             System.Threading.Thread.Sleep(THW_Get_CALL)
         Catch ex As Exception
