@@ -115,4 +115,38 @@ Partial Public Class Form1
         End Try
     End Sub
 
+    '===================================================================== HAMLOG から QSO 取り込み
+
+    ''' <summary>GET-1 and GET-2 take the QSO from HAMLOG (CheckBox46: WM_COPYDATA, else the clipboard).</summary>
+    Private Sub Button23_MouseClick(sender As Object, e As MouseEventArgs) Handles Button23.MouseClick
+        HamData()
+    End Sub
+
+    Private Sub Button28_MouseClick(sender As Object, e As MouseEventArgs) Handles Button28.MouseClick
+        HamData()
+    End Sub
+
+    ''' <summary>The date format that HamData2 writes: A, B, C, D and back to A.</summary>
+    Private Sub Button36_MouseClick(sender As Object, e As MouseEventArgs) Handles Button36.MouseClick
+        Select Case Button36.Text
+            Case "A" : Button36.Text = "B"
+            Case "B" : Button36.Text = "C"
+            Case "C" : Button36.Text = "D"
+            Case Else : Button36.Text = "A"
+        End Select
+    End Sub
+
+    ''' <summary>Rig/Ant-AUTO: while ticked, the RIG tab follows the band of the QSO (MusenSetubiTAB).</summary>
+    Private Sub Rig_CheckBox3_CheckedChanged(sender As Object, e As EventArgs) Handles Rig_CheckBox3.CheckedChanged
+        If Rig_CheckBox3.Checked = True Then
+            Rig_CheckBox3.ForeColor = Color.Red
+            MusenSetubiTAB()
+        Else
+            Rig_CheckBox3.ForeColor = Color.Black
+        End If
+        Rig_CheckBox1_CheckedChanged(sender, e)
+        PictureBox26.Invalidate()
+        PictureBox27.Invalidate()
+    End Sub
+
 End Class

@@ -53,10 +53,13 @@ Public Class LayoutTests
                   f.TextBoxRig3A.Text = "144#430#"
                   f.TabControl4.SelectedIndex = 0
                   f.TextBox10.Text = "144.450"
-                  Ui.Invoke(f, "MusenSetubiTAB")
+                  f.Rig_CheckBox3.Checked = False
+                  f.Rig_CheckBox3.Checked = True
                   Assert.Equal(2, f.TabControl4.SelectedIndex)
+                  Assert.Equal(Color.LightSkyBlue, f.TextBoxRig3A.BackColor)
                   f.TextBox10.Text = "1200.1"
-                  Ui.Invoke(f, "MusenSetubiTAB")
+                  f.Rig_CheckBox3.Checked = False
+                  f.Rig_CheckBox3.Checked = True
                   Assert.Equal(2, f.TabControl4.SelectedIndex)
               End Sub)
     End Sub
