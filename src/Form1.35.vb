@@ -149,4 +149,14 @@ Partial Public Class Form1
         PictureBox27.Invalidate()
     End Sub
 
+    '===================================================================== QSLp 発行 (FTP) / My QSLp
+
+    Private Sub Button51_MouseClick(sender As Object, e As MouseEventArgs) Handles Button51.MouseClick
+        QSLpFTP_SET()
+    End Sub
+
+    Private Sub Button53_MouseClick(sender As Object, e As MouseEventArgs) Handles Button53.MouseClick
+        Form2.Show()
+    End Sub
+
 End Class
