@@ -159,4 +159,102 @@ Partial Public Class Form1
         Form2.Show()
     End Sub
 
+    '===================================================================== QSO表の枠 / RIG 文字
+
+    ''' <summary>The QSO frame of the chosen layout (ComboBox3, A-F) one step thicker: the mirror of Button43.</summary>
+    Private Sub Button42_MouseClick(sender As Object, e As MouseEventArgs) Handles Button42.MouseClick
+        Try
+            If ComboBox3.SelectedIndex = 0 Then
+                QsoWakuF_A = QsoWakuF_A + 1
+                TextBox162.Text = QsoWakuF_A
+            End If
+            If ComboBox3.SelectedIndex = 1 Then
+                QsoWakuF_B = QsoWakuF_B + 1
+                TextBox162.Text = QsoWakuF_B
+            End If
+            If ComboBox3.SelectedIndex = 2 Then
+                QsoWakuF_C = QsoWakuF_C + 1
+                TextBox162.Text = QsoWakuF_C
+            End If
+            If ComboBox3.SelectedIndex = 3 Then
+                QsoWakuF_D = QsoWakuF_D + 1
+                TextBox162.Text = QsoWakuF_D
+            End If
+            If ComboBox3.SelectedIndex = 4 Then
+                QsoWakuF_E = QsoWakuF_E + 1
+                TextBox162.Text = QsoWakuF_E
+            End If
+            If ComboBox3.SelectedIndex = 5 Then
+                QsoWakuF_F = QsoWakuF_F + 1
+                TextBox162.Text = QsoWakuF_F
+            End If
+            TextBox162.Refresh()
+            PictureBox1.Invalidate()
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    ''' <summary>The QSO frame colour of the chosen layout, by name as Button62 names its colour.</summary>
+    Private Sub Button64_MouseClick(sender As Object, e As MouseEventArgs) Handles Button64.MouseClick
+        Try
+            If Me.ColorDialog1.ShowDialog() = DialogResult.OK Then
+                TextBox213.BackColor = ColorDialog1.Color
+                TextBox213.Text = QSLp_ColorName(ColorDialog1.Color)
+                If ComboBox3.SelectedIndex = 0 Then QsoWakuColor_A = TextBox213.Text
+                If ComboBox3.SelectedIndex = 1 Then QsoWakuColor_B = TextBox213.Text
+                If ComboBox3.SelectedIndex = 2 Then QsoWakuColor_C = TextBox213.Text
+                If ComboBox3.SelectedIndex = 3 Then QsoWakuColor_D = TextBox213.Text
+                If ComboBox3.SelectedIndex = 4 Then QsoWakuColor_E = TextBox213.Text
+                If ComboBox3.SelectedIndex = 5 Then QsoWakuColor_F = TextBox213.Text
+                PictureBox1.Invalidate()
+            End If
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' The name of a picked colour; the ColorDialog's custom colours, which have no name, get the
+    ''' name that Button62 gives them, since the frame is drawn with Color.FromName.
+    ''' </summary>
+    Private Shared Function QSLp_ColorName(ByVal c As Color) As String
+        Select Case c.Name
+            Case "ffff8080", "ffff8040" : Return "Orange"
+            Case "ff804040" : Return "SaddleBrown"
+            Case "ff400000", "ff804000" : Return "Brown"
+            Case "ffffff80" : Return "Yellow"
+            Case "ffff8000" : Return "OrangeRed"
+            Case "ff80ff80", "ff00ff40" : Return "Lime"
+            Case "ff80ff00" : Return "LightGreen"
+            Case "ff004000", "ff004040", "ff000000", "ff000040", "ff400040" : Return "Black"
+            Case "ff808040" : Return "Gray"
+            Case "ff00ff80" : Return "MediumSpringGreen"
+            Case "ff008040" : Return "Teal"
+            Case "ff80ffff" : Return "Skyblue"
+            Case "ff004080" : Return "DarkGreen"
+            Case "ff408080" : Return "DarkOliveGreen"
+            Case "ff0080ff" : Return "Blue"
+            Case "ff0080c0" : Return "DeepSkyBlue"
+            Case "ff8080ff" : Return "RoyalBlue"
+            Case "ffff80c0", "ffff80ff" : Return "Pink"
+            Case "ff8080c0" : Return "MediumBlue"
+            Case "ff800040" : Return "Maroon"
+            Case "ffff0080" : Return "Red"
+            Case "ff8000ff", "ff400080" : Return "Purple"
+        End Select
+        Return c.Name
+    End Function
+
+    ''' <summary>The RIG/ANT text's offsets: redraw it, as the QTH spinners do.</summary>
+    Private Sub Rig_NumericUpDown1_ValueChanged(sender As Object, e As EventArgs) Handles Rig_NumericUpDown1.ValueChanged, Rig_NumericUpDown2.ValueChanged, Rig_NumericUpDown3.ValueChanged, Rig_NumericUpDown4.ValueChanged
+        Try
+            PictureBox26.Invalidate()
+            PictureBox27.Invalidate()
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub TextBox114_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBox114.KeyUp
+        PictureBox1.Invalidate()
+    End Sub
+
 End Class

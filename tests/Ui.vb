@@ -149,16 +149,21 @@ Public NotInheritable Class Ui
     ''' who types the name and presses Open.
     ''' </summary>
     Public Shared Sub AnswerFileDialog(file As String)
+        AnswerDialog("Open", Sub(d) d.Controls.OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = file)
+    End Sub
+
+    ''' <summary>Presses the named button of the next modal dialog that opens, after filling it in.</summary>
+    Public Shared Sub AnswerDialog(button As String, Optional fill As Action(Of Form) = Nothing)
         Dim t As New Thread(Sub()
                                 For i = 1 To 100
                                     Thread.Sleep(100)
                                     Dim answered = CBool(Pump.Invoke(New Func(Of Boolean)(
                                         Function()
                                             For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                                Dim open = f.Controls.OfType(Of Button).FirstOrDefault(Function(b) b.Text = "Open")
-                                                If f.Modal AndAlso open IsNot Nothing Then
-                                                    f.Controls.OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = file
-                                                    open.PerformClick()
+                                                Dim press = FindButton(f, button)
+                                                If f.Modal AndAlso press IsNot Nothing Then
+                                                    If fill IsNot Nothing Then fill(f)
+                                                    press.PerformClick()
                                                     Return True
                                                 End If
                                             Next
@@ -170,6 +175,15 @@ Public NotInheritable Class Ui
         t.IsBackground = True
         t.Start()
     End Sub
+
+    Private Shared Function FindButton(parent As Control, text As String) As Button
+        For Each c As Control In parent.Controls
+            If TypeOf c Is Button AndAlso c.Text = text Then Return CType(c, Button)
+            Dim inner = FindButton(c, text)
+            If inner IsNot Nothing Then Return inner
+        Next
+        Return Nothing
+    End Function
 
     Public Shared Function Form3() As Form3
         Return Run(Function() WindowsApplication1.My.MyProject.Forms.Form3)
