@@ -18,7 +18,7 @@ Public Class FtpTests
         start.WorkingDirectory = AppDomain.CurrentDomain.BaseDirectory
         Using server = Process.Start(start)
             Try
-                Assert.True(Ui.WaitFor(Function() IO.Directory.Exists(cards)))
+                Assert.True(Ui.WaitFor(Function() Listening(port)))
                 Dim f = Ui.Main()
                 Dim saved = Ui.Run(Function()
                                        Ui.SetField(f, "FtpUrl", "ftp://127.0.0.1:" & port)
@@ -42,6 +42,16 @@ Public Class FtpTests
             End Try
         End Using
     End Sub
+
+    Private Shared Function Listening(port As Integer) As Boolean
+        Try
+            Using client As New TcpClient("127.0.0.1", port)
+                Return True
+            End Using
+        Catch ex As SocketException
+            Return False
+        End Try
+    End Function
 
     <Fact>
     Public Sub MyQSLp_OpensTheWebWindow()
