@@ -26,6 +26,9 @@ Partial Public Class Form1
         "TextBoxRig6", "TextBoxRig7", "TextBoxRig8", "TextBoxRig9", "TextBoxRig10",
         "TextBox54", "TextBox55", "TextBox56", "TextBox57"}
 
+    ''' <summary>The prefixes of the card's text groups, each with its spinners 1-4 and font and colour boxes 1-9.</summary>
+    Private Shared ReadOnly QSLpGroups() As String = {"My_", "Ur_", "Conf_", "F1_", "F2_", "Rem_", "Rig_", "Qth_", "ALL_"}
+
     Private Shared Function QSLpNames() As String()
         Dim Names As New List(Of String) From {
             "My_CheckBox1", "My_CheckBox2", "My_CheckBox3", "My_CheckBox4", "Ur_CheckBox1", "Ur_CheckBox2", "Ur_CheckBox3",
@@ -37,7 +40,7 @@ Partial Public Class Form1
             "NumericUpDown16", "NumericUpDown17", "NumericUpDown18", "NumericUpDown19",
             "TextBox163", "TextBox164", "TextBox165", "TextBox210", "TextBox211", "TextBox212", "TextBox213", "MyT_TextBox2"}
 
-        For Each Group As String In {"My_", "Ur_", "Conf_", "F1_", "F2_", "Rem_", "Rig_", "Qth_", "ALL_"}
+        For Each Group As String In QSLpGroups
             For No As Integer = 1 To 4
                 Names.Add(Group & "NumericUpDown" & No)
             Next
@@ -205,7 +208,7 @@ Partial Public Class Form1
         Next
 
         Dim Swatches As New List(Of String) From {"TextBox210", "TextBox211", "TextBox212", "TextBox213"}
-        For Each Group As String In {"My_", "Ur_", "Conf_", "F1_", "F2_", "Rem_", "Rig_", "Qth_", "ALL_"}
+        For Each Group As String In QSLpGroups
             Swatches.AddRange({Group & "TextBox3", Group & "TextBox8", Group & "TextBox9"})
         Next
         For Each Name As String In Swatches
