@@ -260,7 +260,7 @@ Partial Public Class Form1
             Dim g As Graphics = Graphics.FromImage(bmp)
             ' The strip is always rebuilt from the saved copy, not from the image in the box, so
             ' each slider step starts again from full opacity instead of compounding.
-            Dim img As Image = Image.FromFile(MyPath_exe & "\1010pD40.bmp")
+            Dim img As Image = Image.FromFile(IO.Path.Combine(MyPath_exe, "1010pD40.bmp"))
             Dim cm As New ColorMatrix
             ' The alpha scale is 1 minus a tenth of the trackbar value. A value of 3 gives 0.3, so
             ' the strip is drawn 70 percent opaque, and a value of 10 would make it fully
@@ -440,7 +440,7 @@ Partial Public Class Form1
             value /= 10
             Dim bmp As New Bitmap(PictureBox42.Width, PictureBox42.Height)
             Dim g As Graphics = Graphics.FromImage(bmp)
-            Dim img As Image = Image.FromFile(MyPath_exe & "\1010pD42.bmp")
+            Dim img As Image = Image.FromFile(IO.Path.Combine(MyPath_exe, "1010pD42.bmp"))
             Dim cm As New ColorMatrix
             cm.Matrix33 = 1 - value
             Dim ia As New ImageAttributes()
