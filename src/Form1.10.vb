@@ -124,6 +124,10 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub CheckBox60_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox60.CheckedChanged '20170401
         Try
+            If Not CheckBox60.Checked Then
+                CheckBox60.ForeColor = Color.Black
+                Exit Sub
+            End If
             CheckBox60.ForeColor = Color.Red
             '20170305
             CheckBox61.Checked = False
@@ -138,6 +142,10 @@ Partial Public Class Form1
 
     Private Sub CheckBox61_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox61.CheckedChanged  '20170320
         Try
+            If Not CheckBox61.Checked Then
+                CheckBox61.ForeColor = Color.Black
+                Exit Sub
+            End If
             CheckBox61.ForeColor = Color.Red
             CheckBox60.Checked = False
             CheckBox60.ForeColor = Color.Black
@@ -151,6 +159,10 @@ Partial Public Class Form1
 
     Private Sub CheckBox62_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox62.CheckedChanged  '20170401
         Try
+            If Not CheckBox62.Checked Then
+                CheckBox62.ForeColor = Color.Black
+                Exit Sub
+            End If
             CheckBox62.ForeColor = Color.Red
             CheckBox61.Checked = False
             CheckBox61.ForeColor = Color.Black
@@ -167,6 +179,10 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub CheckBox63_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox63.CheckedChanged '20170410
         Try
+            If Not CheckBox63.Checked Then
+                CheckBox63.ForeColor = Color.Black
+                Exit Sub
+            End If
             '20170401 change
             CheckBox63.ForeColor = Color.Red
             ToolTip1.Active = False
