@@ -13,9 +13,10 @@ Partial Public Class Form1
 
     Private Sub CheckBox64_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles CheckBox64.CheckedChanged
         ' Switches hover help to Japanese: ToolTip1 carries the Japanese text and ToolTip2 is
-        ' turned off. The body runs on every change of CheckBox64, whether it became checked or
-        ' unchecked, because Checked is never tested. It can run many times, since each SetToolTip
+        ' turned off. The body runs only when CheckBox64 becomes checked; clearing the box does
+        ' nothing here. It can run many times, since each SetToolTip
         ' call replaces that control's earlier text rather than adding another.
+        If Not CheckBox64.Checked Then Exit Sub
         Try
             ' Clearing a box that was checked raises its own CheckedChanged event, so CheckBox63's
             ' handler runs before the rest of this one. Setting it when it is already False raises
