@@ -4,9 +4,11 @@ Partial Public Class Form1
     ''' <summary>
     ''' Makes the English tips current: CheckBox65 is marked red, CheckBox63 and CheckBox64 are
     ''' cleared and set back to black, ToolTip1 is switched off and ToolTip2 is filled with English
-    ''' text. Checked is never read, so unchecking CheckBox65 runs the same steps.
+    ''' text. These steps run only when CheckBox65 becomes checked; unchecking it changes nothing here.
     ''' </summary>
     Private Sub CheckBox65_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox65.CheckedChanged
+
+        If Not CheckBox65.Checked Then Exit Sub
 
         Try
             ' The Integer values convert to Boolean, where 0 is False and 1 is True. Changing
