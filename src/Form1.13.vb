@@ -179,8 +179,8 @@ Partial Public Class Form1
             ' index is already 0 by then.
             ComboBox3.SelectedIndex = 0
             PictureBox47.Location = New Point(50, 50)
-            Pic47X = QsoWakuX_A
-            Pic47Y = QsoWakuY_A
+            Pic47X = 50
+            Pic47Y = 50
             If CheckBox17.Checked = True Then
                 CheckBox8.Checked = True
                 CheckBox9.Checked = False
@@ -375,8 +375,8 @@ Partial Public Class Form1
                 request.Credentials = ftpCredential
             End If
             request.Method = WebRequestMethods.Ftp.UploadFile
-            Dim upStream = request.GetRequestStream()
-            Dim fileStream = New FileStream(upfilePath, FileMode.Open, FileAccess.Read)
+            Using upStream = request.GetRequestStream()
+            Using fileStream = New FileStream(upfilePath, FileMode.Open, FileAccess.Read)
 
             Dim mbyt(1023) As Byte
             Dim size As Integer
@@ -393,6 +393,8 @@ Partial Public Class Form1
             ' Both streams must be closed before GetResponse. FtpWebRequest reads the server's
             ' completion reply only after the request stream is closed.
             upStream.Close()
+            End Using
+            End Using
 
             ' The response is fetched and disposed only to wait for the transfer reply. An FTP
             ' error reply surfaces here as a WebException.
