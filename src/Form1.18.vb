@@ -106,7 +106,12 @@ Partial Public Class Form1
             ' The shadow is drawn at 0,0 first, and the text at the offset goes over it.
             gg.DrawString(TextBox1.Text, ff, ss, 0, 0)
             gg.DrawString(TextBox1.Text, ff, sb, chX, chY)
+            gg.Dispose()
+            ff.Dispose()
+            sb.Dispose()
+            ss.Dispose()
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
     Private Sub Button16_MouseClick(sender As Object, e As MouseEventArgs) Handles Button16.MouseClick
@@ -317,6 +322,7 @@ Partial Public Class Form1
                         e.Graphics.DrawString("de " & MyT_TextBox1.Text, ff2, sb, xX + PY, xY + PY)
                     End If
                 End Using
+                yb.Dispose()
             End If
 
             ' The box is sized from a measurement with the plain font, without the style flags or
@@ -338,6 +344,13 @@ Partial Public Class Form1
                 PictureBox5.Width = CInt(sizF.Width + 10)
                 PictureBox5.Height = CInt(sizF.Height + 3)
             End If
+            g.Dispose()
+            sf.Dispose()
+            bmp.Dispose()
+            ff3.Dispose()
+            ff.Dispose()
+            sb.Dispose()
+            ss.Dispose()
             ' The caption stays above other controls after every repaint.
             PictureBox5.BringToFront()
         Catch ex As Exception
