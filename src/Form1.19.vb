@@ -98,6 +98,10 @@ Partial Public Class Form1
                 g.DrawString(MyT_TextBox1.Text, myFNT2, Index_BackColor, 0, 0)
                 g.DrawString(MyT_TextBox1.Text, myFNT2, FontColor, NewX, NewY)
             End If
+            g.Dispose()
+            myFNT2.Dispose()
+            FontColor.Dispose()
+            Index_BackColor.Dispose()
         Catch ex As Exception
 
         End Try
@@ -375,11 +379,12 @@ Partial Public Class Form1
                     ' It is shifted by My_NumericUpDown4 on both axes.
                     e.Graphics.DrawString(MyT_TextBox2.Text, MyFont2, FontColor, Iks + NewY, Igrek + NewY)
                 End Using
+                Index_BackColor2.Dispose()
             End If
 
-            ' The measuring font has no style argument, so it is regular. Bold or italic text can
-            ' therefore be wider than the size computed here.
-            Dim myFNT2 As New Font(FontName, Size_Text)
+            ' The measuring font uses the same style as the drawn text, so bold or italic text is
+            ' measured at its real width.
+            Dim myFNT2 As New Font(FontName, Size_Text, Index_Style)
             Dim objBitmap As Bitmap
             Dim objString As StringFormat
             Dim objGraphic As Graphics
@@ -394,6 +399,13 @@ Partial Public Class Form1
             ' The measured width is capped at 580 px, and longer text wraps, which makes the
             ' measured box taller.
             Dim oSize As SizeF = objGraphic.MeasureString(MyT_TextBox2.Text, myFNT2, Velikost_XY, objString)
+            objGraphic.Dispose()
+            objBitmap.Dispose()
+            objString.Dispose()
+            myFNT2.Dispose()
+            myFNT.Dispose()
+            FontColor.Dispose()
+            Index_BackColor.Dispose()
             ' Resizing follows My_CheckBox4 only, so in outline mode with the overlay off the old
             ' size is kept.
             If My_CheckBox4.Checked Then
@@ -424,6 +436,7 @@ Partial Public Class Form1
     End Sub
     Private Sub MyT_TextBox2_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyT_TextBox2.KeyUp
         PictureBox1.Invalidate()
+        PictureBox32.Invalidate()
     End Sub
     Private Sub MyT_TextBox2_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyT_TextBox2.MouseClick
         ' Selecting all on click lets the next keystroke replace the whole overlay text.
