@@ -67,7 +67,11 @@ Partial Public Class Form1
                         e.Graphics.DrawString(TextBox5.Text, Myfont2, ColorBrush, w + z1, z + z1)
                     End If
                 End Using
+                ColorOutLine2.Dispose()
             End If
+            myfont.Dispose()
+            ColorBrush.Dispose()
+            ColorOutLine.Dispose()
 
             Dim font As New Font(fntName, fntSize)
             Dim controlBounds As New Bitmap(580, 580)
@@ -80,6 +84,10 @@ Partial Public Class Form1
             ' not wider. The measuring font has no bold, italic or underline style and no "To"
             ' prefix.
             Dim sz As SizeF = gr.MeasureString(TextBox5.Text, font, maxWidth, strFormat)
+            gr.Dispose()
+            controlBounds.Dispose()
+            font.Dispose()
+            strFormat.Dispose()
             If Ur_CheckBox3.Checked Then
                 ' The extra 50 pixels leave room for the "To " prefix, which is not measured. For
                 ' example, a 200 × 30 measurement gives a 250 × 33 box here, or 210 × 33 without
@@ -128,12 +136,13 @@ Partial Public Class Form1
             If Ur_TextBox6.Text = "True" Then fntstyle = fntstyle Or FontStyle.Underline Else fntstyle = fntstyle And Not FontStyle.Underline
 
             Dim fontDialog As New Windows.Forms.FontDialog()
-            fontDialog.Font = New Font(fntName, fntSize, fntstyle)
+            Dim initFont As New Font(fntName, fntSize, fntstyle)
+            fontDialog.Font = initFont
             fontDialog.Color = Color.FromName(fntColor)
             fontDialog.ShowColor = True
 
             ' Cancelling leaves every setting as it was.
-            If fontDialog.ShowDialog() = Windows.Forms.DialogResult.Cancel Then Exit Sub
+            If fontDialog.ShowDialog() = Windows.Forms.DialogResult.Cancel Then initFont.Dispose() : fontDialog.Dispose() : Exit Sub
 
             Dim myfont As Font = fontDialog.Font
             Ur_TextBox1.Text = myfont.Name
@@ -196,6 +205,13 @@ Partial Public Class Form1
                 gr.DrawString(TextBox5.Text, myfont2, ColorOutLine, 0, 0)
                 gr.DrawString(TextBox5.Text, myfont2, ColorBrush, x, y)
             End If
+            gr.Dispose()
+            ColorBrush.Dispose()
+            ColorOutLine.Dispose()
+            myfont2.Dispose()
+            myfont.Dispose()
+            initFont.Dispose()
+            fontDialog.Dispose()
 
 
 
