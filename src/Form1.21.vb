@@ -77,16 +77,20 @@ Partial Public Class Form1
             End If
 
             'サイズを変更するために、何もペイントされていないPictureBoxを用意する
-            Dim myDummyFont As New Font(MyFontName, MyFontSize)
+            Dim myDummyFont As New Font(MyFontName, MyFontSize, FontStyles)
             Dim dbmp As New Bitmap(580, 580)
             Dim sf As New StringFormat()
             Dim dummyW As Integer = 580
             Dim dg As Graphics = Graphics.FromImage(dbmp)
             dg.DrawString(TextBox100.Text, myDummyFont, Brushes.Black, 0, 0, sf)
             ' The size is measured on an off-screen 580 x 580 bitmap with a wrap width of 580, so
-            ' the measured width never goes past 580. The font used here carries no bold, italic
-            ' or underline style.
+            ' the measured width never goes past 580. The font used here carries the same style
+            ' as the drawn text.
             Dim szf As SizeF = dg.MeasureString(TextBox100.Text, myDummyFont, dummyW, sf)
+            dg.Dispose()
+            dbmp.Dispose()
+            sf.Dispose()
+            myDummyFont.Dispose()
 
             ' Changing the size here during Paint can queue one more paint. That pass measures the
             ' same text, so the size stays the same and the repaints stop. Example: a measured
@@ -146,6 +150,7 @@ Partial Public Class Form1
                     ' 文字影、表示
                     e.Graphics.DrawString(TextBox5.Text, ShadowFont, FontB, bx + shasay, by + shasay)
                 End Using
+                rectShadowBrush.Dispose()
             End If
 
             'サイズを変更するために、何もペイントされていないPictureBoxを用意する
@@ -156,11 +161,18 @@ Partial Public Class Form1
             Dim dg As Graphics = Graphics.FromImage(dbmp)
             dg.DrawString(TextBox5.Text, myDummyFont, Brushes.Black, 0, 0, sf)
             Dim szf As SizeF = dg.MeasureString(TextBox5.Text, myDummyFont, dummyW, sf)
+            dg.Dispose()
+            dbmp.Dispose()
+            sf.Dispose()
+            myDummyFont.Dispose()
 
             PictureBox11.Width = CInt(szf.Width + 3)
             PictureBox11.Height = CInt(szf.Height + 3)
 
             PictureBox11.BringToFront()
+            MyFont.Dispose()
+            FontB.Dispose()
+            FontBk.Dispose()
 
         Catch ex As Exception
         End Try
@@ -271,7 +283,7 @@ Partial Public Class Form1
             fontDialog1.ShowColor = True
 
             ' If the dialog is cancelled, every setting is left as it was.
-            If fontDialog1.ShowDialog() = DialogResult.Cancel Then Return
+            If fontDialog1.ShowDialog() = DialogResult.Cancel Then fontDialog1.Dispose() : Return
 
             MyFont = fontDialog1.Font
             ALL_TextBox1.Text = MyFont.Name
@@ -407,6 +419,11 @@ Partial Public Class Form1
 
             DesktopView.DrawString(TextBox26.Text, MyFont0, FontBk, 0, 0)
             DesktopView.DrawString(TextBox26.Text, MyFont0, FontB, MyLeft, MyTop)
+            DesktopView.Dispose()
+            MyFont0.Dispose()
+            FontB.Dispose()
+            FontBk.Dispose()
+            fontDialog1.Dispose()
 
         Catch ex As Exception
         End Try
@@ -443,7 +460,7 @@ Partial Public Class Form1
                 If ALL_TextBox8.Text = "ff008040" Then ALL_TextBox8.Text = ("Teal")
                 If ALL_TextBox8.Text = "ff004040" Then ALL_TextBox8.Text = ("Black")
                 If ALL_TextBox8.Text = "ff80ffff" Then ALL_TextBox8.Text = ("Skyblue")
-                If ALL_TextBox8.Text = "ff004080" Then ALL_TextBox8.Text = ("DarkGreen")
+                If ALL_TextBox8.Text = "ff004080" Then ALL_TextBox8.Text = ("DarkBlue")
                 If ALL_TextBox8.Text = "ff408080" Then ALL_TextBox8.Text = ("DarkOliveGreen")
                 If ALL_TextBox8.Text = "ff0080ff" Then ALL_TextBox8.Text = ("Blue")
                 If ALL_TextBox8.Text = "ff0080c0" Then ALL_TextBox8.Text = ("DeepSkyBlue")
