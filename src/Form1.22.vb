@@ -33,7 +33,7 @@ Partial Public Class Form1
                 If ALL_TextBox9.Text = "ff008040" Then ALL_TextBox9.Text = "Teal"
                 If ALL_TextBox9.Text = "ff004040" Then ALL_TextBox9.Text = "Black"
                 If ALL_TextBox9.Text = "ff80ffff" Then ALL_TextBox9.Text = "Skyblue"
-                If ALL_TextBox9.Text = "ff004080" Then ALL_TextBox9.Text = "DarkGreen"
+                If ALL_TextBox9.Text = "ff004080" Then ALL_TextBox9.Text = "Navy"
                 If ALL_TextBox9.Text = "ff408080" Then ALL_TextBox9.Text = "DarkOliveGreen"
                 If ALL_TextBox9.Text = "ff0080ff" Then ALL_TextBox9.Text = "Blue"
                 If ALL_TextBox9.Text = "ff0080c0" Then ALL_TextBox9.Text = "DeepSkyBlue"
@@ -352,11 +352,12 @@ Partial Public Class Form1
                     ' same amount in both x and y.
                     e.Graphics.DrawString(TextBox102.Text, _fontShadow, sbrhere2, xxx3 + shadowsizey3, yyy3 + shadowsizey3)
                 End Using
+                shadhere3.Dispose()
             End If
 
 
             '---
-            Dim _font As Font = New Font(aaa, ddd)
+            Dim _font As Font = New Font(aaa, ddd, _fs)
 
             ' The bitmap only supplies a Graphics for measuring, and nothing drawn on it is shown.
             ' 580 is also the wrap width, so text wider than 580 wraps and the box grows taller
@@ -373,6 +374,13 @@ Partial Public Class Form1
             PictureBox12.Height = size444.Height + 3
             ' This keeps the caption above other controls it has been dragged over.
             PictureBox12.BringToFront()
+            g444.Dispose()
+            bmptemp1.Dispose()
+            sf4.Dispose()
+            _font.Dispose()
+            _font2.Dispose()
+            sbrhere2.Dispose()
+            shadhere2.Dispose()
 
         Catch ex As Exception
 
@@ -436,6 +444,7 @@ Partial Public Class Form1
                     Next
                     e.Graphics.DrawString(TextBox6.Text, _fontShadow, sbrhere2, xxx3 + shadowsizey3, yyy3 + shadowsizey3)
                 End Using
+                shadhere3.Dispose()
             End If
 
 
@@ -452,6 +461,13 @@ Partial Public Class Form1
             PictureBox13.Width = size444.Width + 3
             PictureBox13.Height = size444.Height + 3
             PictureBox13.BringToFront()
+            g444.Dispose()
+            bmptemp1.Dispose()
+            sf4.Dispose()
+            _font.Dispose()
+            _font2.Dispose()
+            sbrhere2.Dispose()
+            shadhere2.Dispose()
         Catch ex As Exception
 
         End Try
@@ -541,6 +557,7 @@ Partial Public Class Form1
                     Next
                     e.Graphics.DrawString(TextBox104.Text, _fontShadow, sbrhere2, xxx3 + shadowsizey3, yyy3 + shadowsizey3)
                 End Using
+                shadhere3.Dispose()
             End If
 
 
@@ -556,6 +573,13 @@ Partial Public Class Form1
             PictureBox14.Width = size444.Width + 3
             PictureBox14.Height = size444.Height + 3
             PictureBox14.BringToFront()
+            g444.Dispose()
+            bmptemp1.Dispose()
+            sf4.Dispose()
+            _font.Dispose()
+            _font2.Dispose()
+            sbrhere2.Dispose()
+            shadhere2.Dispose()
         Catch ex As Exception
 
         End Try
