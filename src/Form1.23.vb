@@ -89,7 +89,11 @@ Partial Public Class Form1
                     ' outline's centre.
                     e.Graphics.DrawString(TextBox7.Text, font3, foreb, ab + lx, ac + lx)
                 End Using
+                outp.Dispose()
             End If
+            fonto.Dispose()
+            foreb.Dispose()
+            backb.Dispose()
             ' The box is sized from a regular-style measurement. Bold, italic, underline, the
             ' outline width and the (x,y) or lx offsets do not count towards the size.
             font4 = New Font(fontname, fontsize)
@@ -101,6 +105,10 @@ Partial Public Class Form1
             ' Text wider than 580 px wraps at that width, so long captions grow taller instead of
             ' wider.
             textsize2 = mem_g.MeasureString(TextBox7.Text, font4, i, mem_sf)
+            mem_g.Dispose()
+            mem.Dispose()
+            mem_sf.Dispose()
+            font4.Dispose()
             ' The box gets 3 px of slack on each axis. The Single result is rounded to an Integer,
             ' so a measured width of 101.6 becomes 105.
             PictureBox15.Width = textsize2.Width + 3
@@ -213,7 +221,11 @@ Partial Public Class Form1
                     Next
                     e.Graphics.DrawString(TextBox106.Text, font3, foreb, ab + lx, ac + lx)
                 End Using
+                outp.Dispose()
             End If
+            fonto.Dispose()
+            foreb.Dispose()
+            backb.Dispose()
             font4 = New Font(fontname, fontsize)
             mem = New Bitmap(580, 580)
             mem_sf = New StringFormat()
@@ -221,6 +233,10 @@ Partial Public Class Form1
             mem_g = Graphics.FromImage(mem)
             mem_g.DrawString(TextBox106.Text, font4, Brushes.Black, 0, 0, mem_sf)
             textsize2 = mem_g.MeasureString(TextBox106.Text, font4, i, mem_sf)
+            mem_g.Dispose()
+            mem.Dispose()
+            mem_sf.Dispose()
+            font4.Dispose()
             PictureBox16.Width = textsize2.Width + 3
             PictureBox16.Height = textsize2.Height + 3
             PictureBox16.BringToFront()
@@ -295,7 +311,11 @@ Partial Public Class Form1
                     Next
                     e.Graphics.DrawString(TextBox8.Text, font3, foreb, ab + lx, ac + lx)
                 End Using
+                outp.Dispose()
             End If
+            fonto.Dispose()
+            foreb.Dispose()
+            backb.Dispose()
             font4 = New Font(fontname, fontsize)
             mem = New Bitmap(580, 580)
             mem_sf = New StringFormat()
@@ -303,6 +323,10 @@ Partial Public Class Form1
             mem_g = Graphics.FromImage(mem)
             mem_g.DrawString(TextBox8.Text, font4, Brushes.Black, 0, 0, mem_sf)
             textsize2 = mem_g.MeasureString(TextBox8.Text, font4, i, mem_sf)
+            mem_g.Dispose()
+            mem.Dispose()
+            mem_sf.Dispose()
+            font4.Dispose()
             PictureBox17.Width = textsize2.Width + 3
             PictureBox17.Height = textsize2.Height + 3
             PictureBox17.BringToFront()
@@ -399,7 +423,11 @@ Partial Public Class Form1
                     Next
                     e.Graphics.DrawString(TextBox110.Text, font3, foreb, ab + lx, ac + lx)
                 End Using
+                outp.Dispose()
             End If
+            fonto.Dispose()
+            foreb.Dispose()
+            backb.Dispose()
             font4 = New Font(fontname, fontsize)
             mem = New Bitmap(580, 580)
             mem_sf = New StringFormat()
@@ -407,6 +435,10 @@ Partial Public Class Form1
             mem_g = Graphics.FromImage(mem)
             mem_g.DrawString(TextBox110.Text, font4, Brushes.Black, 0, 0, mem_sf)
             textsize2 = mem_g.MeasureString(TextBox110.Text, font4, i, mem_sf)
+            mem_g.Dispose()
+            mem.Dispose()
+            mem_sf.Dispose()
+            font4.Dispose()
             PictureBox20.Width = textsize2.Width + 3
             PictureBox20.Height = textsize2.Height + 3
             PictureBox20.BringToFront()
@@ -481,7 +513,11 @@ Partial Public Class Form1
                     Next
                     e.Graphics.DrawString(TextBox10.Text, font3, foreb, ab + lx, ac + lx)
                 End Using
+                outp.Dispose()
             End If
+            fonto.Dispose()
+            foreb.Dispose()
+            backb.Dispose()
             font4 = New Font(fontname, fontsize)
             mem = New Bitmap(580, 580)
             mem_sf = New StringFormat()
@@ -489,6 +525,10 @@ Partial Public Class Form1
             mem_g = Graphics.FromImage(mem)
             mem_g.DrawString(TextBox10.Text, font4, Brushes.Black, 0, 0, mem_sf)
             textsize2 = mem_g.MeasureString(TextBox10.Text, font4, i, mem_sf)
+            mem_g.Dispose()
+            mem.Dispose()
+            mem_sf.Dispose()
+            font4.Dispose()
             PictureBox21.Width = textsize2.Width + 3
             PictureBox21.Height = textsize2.Height + 3
             PictureBox21.BringToFront()
