@@ -82,10 +82,11 @@ Partial Public Class Form1
                     e.Graphics.DrawString(TextBox112.Text, fw, b1, w1 + w4, w2 + w4)
 
                 End Using
+                bb.Dispose()
             End If
-            ' The size is measured with family and size only, so Style, the shadow offset and the
+            ' The size is measured with family, size and Style; the shadow offset and the
             ' outline width do not enter the box size.
-            Dim z As New Font(F, i)
+            Dim z As New Font(F, i, Style)
             Dim bitMap As New Bitmap(580, 580)
             Dim stringFormat As New StringFormat()
             ' Captions wider than 580 pixels wrap when measured, so the box grows taller instead
@@ -98,6 +99,13 @@ Partial Public Class Form1
             ' becomes 123 by 22.
             PictureBox22.Width = CInt(e1.Width + 3)
             PictureBox22.Height = CInt(e1.Height + 3)
+            G.Dispose()
+            bitMap.Dispose()
+            stringFormat.Dispose()
+            z.Dispose()
+            fa.Dispose()
+            b1.Dispose()
+            b2.Dispose()
             PictureBox22.BringToFront()
         Catch ex As Exception
         End Try
@@ -156,6 +164,7 @@ Partial Public Class Form1
                     e.Graphics.DrawString(TextBox11.Text, fw, b1, w1 + w4, w2 + w4)
 
                 End Using
+                bb.Dispose()
             End If
             Dim z As New Font(F, i)
             Dim bitMap As New Bitmap(580, 580)
@@ -166,6 +175,13 @@ Partial Public Class Form1
             Dim e1 As SizeF = G.MeasureString(TextBox11.Text, z, maxWidth, stringFormat)
             PictureBox23.Width = CInt(e1.Width + 3)
             PictureBox23.Height = CInt(e1.Height + 3)
+            G.Dispose()
+            bitMap.Dispose()
+            stringFormat.Dispose()
+            z.Dispose()
+            fa.Dispose()
+            b1.Dispose()
+            b2.Dispose()
             PictureBox23.BringToFront()
         Catch ex As Exception
         End Try
@@ -277,6 +293,7 @@ Partial Public Class Form1
                     e.Graphics.DrawString(TextBox118.Text, fw, b1, w1 + w4, w2 + w4)
 
                 End Using
+                bb.Dispose()
 
             End If
             Dim z As New Font(F, i)
@@ -288,6 +305,13 @@ Partial Public Class Form1
             Dim e1 As SizeF = G.MeasureString(TextBox118.Text, z, maxWidth, stringFormat)
             PictureBox24.Width = CInt(e1.Width + 3)
             PictureBox24.Height = CInt(e1.Height + 3)
+            G.Dispose()
+            bitMap.Dispose()
+            stringFormat.Dispose()
+            z.Dispose()
+            fa.Dispose()
+            b1.Dispose()
+            b2.Dispose()
             PictureBox24.BringToFront()
 
         Catch ex As Exception
@@ -349,6 +373,7 @@ Partial Public Class Form1
                     e.Graphics.DrawString(TextBox15.Text, fw, b1, w1 + w4, w2 + w4)
 
                 End Using
+                bb.Dispose()
             End If
             Dim z As New Font(F, i)
             Dim bitMap As New Bitmap(580, 580)
@@ -359,6 +384,13 @@ Partial Public Class Form1
             Dim e1 As SizeF = G.MeasureString(TextBox15.Text, z, maxWidth, stringFormat)
             PictureBox25.Width = CInt(e1.Width + 3)
             PictureBox25.Height = CInt(e1.Height + 3)
+            G.Dispose()
+            bitMap.Dispose()
+            stringFormat.Dispose()
+            z.Dispose()
+            fa.Dispose()
+            b1.Dispose()
+            b2.Dispose()
             PictureBox25.BringToFront()
         Catch ex As Exception
         End Try
@@ -423,8 +455,11 @@ Partial Public Class Form1
             FD.ShowColor = True
             ' Cancel leaves every Rem_ text box untouched.
             If FD.ShowDialog = System.Windows.Forms.DialogResult.Cancel Then
+                FD.Dispose()
+                A.Dispose()
                 Exit Sub
             End If
+            A.Dispose()
             A = FD.Font
             Rem_TextBox1.Text = A.Name
             ' Size is written with the current culture, and Convert.ToSingle reads it back with
@@ -480,6 +515,12 @@ Partial Public Class Form1
             P.DrawString(TextBox118.Text, az, BM_CO, s1, s2)
             P.DrawString(TextBox15.Text, az, BM_CO2, 0, 0)
             P.DrawString(TextBox15.Text, az, BM_CO, s1, s2)
+            P.Dispose()
+            az.Dispose()
+            BM_CO.Dispose()
+            BM_CO2.Dispose()
+            A.Dispose()
+            FD.Dispose()
         Catch ex As Exception
         End Try
 
