@@ -390,8 +390,12 @@ Partial Public Class Form1
                     ' (5,5).
                     e.Graphics.DrawString(TextBox114.Text, Font1, Brush1, PosX + Pos_Y2, PosY + Pos_Y2)
                 End Using
+                Brush3.Dispose()
 
             End If
+            fnt.Dispose()
+            Brush1.Dispose()
+            Brush2.Dispose()
 
             ' The size is measured with the plain style at the same size, with a 580-pixel wrap
             ' width. Outline spread and offsets are not added, only the 3-pixel margin.
@@ -402,6 +406,10 @@ Partial Public Class Form1
             graph = Graphics.FromImage(b)
             graph.DrawString(TextBox114.Text, aFont, Brushes.Black, 0, 0, sFormat)
             rectf = graph.MeasureString(TextBox114.Text, aFont, MaxWidth, sFormat)
+            graph.Dispose()
+            b.Dispose()
+            aFont.Dispose()
+            sFormat.Dispose()
             ' This resizes PictureBox26 from inside its own Paint, which triggers another paint
             ' until the size stops changing. For example, a measure of 120.4 × 18.6 gives
             ' CInt(123.4) = 123 by CInt(21.6) = 22.
