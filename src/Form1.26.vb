@@ -101,13 +101,14 @@ Partial Public Class Form1
                     Next
                     e.Graphics.DrawString(Rig_TextBox10.Text, shadowFont, fontcolor, shadowxpos + LBxpos, shadowypos + LBxpos)
                 End Using
+                shadowshowncolor.Dispose()
 
             End If
 
-            ' The label box is sized from unstyled text measured against a 580 pixel width, so
+            ' The label box is sized from the styled text measured against a 580 pixel width, so
             ' longer text wraps and grows the height. For example, a measured size of 120.4 x 18.2
             ' gives a box of CInt(126.4) = 126 by CInt(21.2) = 21.
-            Dim DrawFont As New Font(LBfontx, sizex)
+            Dim DrawFont As New Font(LBfontx, sizex, fontstyle1)
             Dim bitmap As New Bitmap(580, 580)
             Dim stringFormat As New StringFormat()
             ' Specify constraining width for text.
@@ -118,6 +119,13 @@ Partial Public Class Form1
             Dim size As SizeF = g.MeasureString(Rig_TextBox10.Text, DrawFont, width, stringFormat)
             PictureBox27.Width = CInt(size.Width + 6)
             PictureBox27.Height = CInt(size.Height + 3)
+            g.Dispose()
+            bitmap.Dispose()
+            stringFormat.Dispose()
+            DrawFont.Dispose()
+            usedfont.Dispose()
+            fontcolor.Dispose()
+            shadowcolor.Dispose()
 
             PictureBox27.BringToFront()
 
@@ -153,6 +161,8 @@ Partial Public Class Form1
         Dim TextY As Single = -1
 
         e.Graphics.DrawString("RIG", myFont3, myBrush4, 1, TextY)
+        myFont3.Dispose()
+        myBrush4.Dispose()
 
         PictureBox51.BringToFront()
 
@@ -245,6 +255,8 @@ Partial Public Class Form1
 
             ' Cancel leaves every stored setting untouched.
             If Fontview.ShowDialog() = DialogResult.Cancel Then
+                Fontview.Dispose()
+                DefaultFont.Dispose()
                 Exit Sub
             End If
 
@@ -345,6 +357,12 @@ Partial Public Class Form1
                     LBgfx.DrawString(TextBoxRig10.Text, usedfont, shadowcolor, 0, 0)
                     LBgfx.DrawString(TextBoxRig10.Text, usedfont, fontcolor, LBxpos, LBypos)
             End Select
+            LBgfx.Dispose()
+            usedfont.Dispose()
+            fontcolor.Dispose()
+            shadowcolor.Dispose()
+            Fontview.Dispose()
+            DefaultFont.Dispose()
 
 
             '  End write button 19
@@ -385,7 +403,7 @@ Partial Public Class Form1
                 If Rig_TextBox8.Text = "ff008040" Then Rig_TextBox8.Text = "Teal"
                 If Rig_TextBox8.Text = "ff004040" Then Rig_TextBox8.Text = "Black"
                 If Rig_TextBox8.Text = "ff80ffff" Then Rig_TextBox8.Text = "Skyblue"
-                If Rig_TextBox8.Text = "ff004080" Then Rig_TextBox8.Text = "DarkGreen"
+                If Rig_TextBox8.Text = "ff004080" Then Rig_TextBox8.Text = "DarkBlue"
                 If Rig_TextBox8.Text = "ff408080" Then Rig_TextBox8.Text = "DarkOliveGreen"
                 If Rig_TextBox8.Text = "ff0080ff" Then Rig_TextBox8.Text = "Blue"
                 If Rig_TextBox8.Text = "ff0080c0" Then Rig_TextBox8.Text = "DeepSkyBlue"
