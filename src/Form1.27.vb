@@ -180,6 +180,7 @@ Partial Public Class Form1
                         TextBoxRig8A.Visible = False
                         TextBoxRig9A.Visible = False
                         TextBoxRig10A.Visible = False
+                        TextBoxRig2A.Enabled = True
                         If Rig_CheckBox3.Checked = True Then
                             TextBoxRig2A.BackColor = Color.LightSkyBlue
                         Else
@@ -196,6 +197,7 @@ Partial Public Class Form1
                         TextBoxRig8A.Visible = False
                         TextBoxRig9A.Visible = False
                         TextBoxRig10A.Visible = False
+                        TextBoxRig3A.Enabled = True
                         If Rig_CheckBox3.Checked = True Then
                             TextBoxRig3A.BackColor = Color.LightSkyBlue
                         Else
@@ -212,6 +214,7 @@ Partial Public Class Form1
                         TextBoxRig8A.Visible = False
                         TextBoxRig9A.Visible = False
                         TextBoxRig10A.Visible = False
+                        TextBoxRig4A.Enabled = True
                         If Rig_CheckBox3.Checked = True Then
                             TextBoxRig4A.BackColor = Color.LightSkyBlue
                         Else
@@ -228,6 +231,7 @@ Partial Public Class Form1
                         TextBoxRig8A.Visible = False
                         TextBoxRig9A.Visible = False
                         TextBoxRig10A.Visible = False
+                        TextBoxRig5A.Enabled = True
                         If Rig_CheckBox3.Checked = True Then
                             TextBoxRig5A.BackColor = Color.LightSkyBlue
                         Else
@@ -244,6 +248,7 @@ Partial Public Class Form1
                         TextBoxRig8A.Visible = False
                         TextBoxRig9A.Visible = False
                         TextBoxRig10A.Visible = False
+                        TextBoxRig6A.Enabled = True
                         If Rig_CheckBox3.Checked = True Then
                             TextBoxRig6A.BackColor = Color.LightSkyBlue
                         Else
@@ -260,6 +265,7 @@ Partial Public Class Form1
                         TextBoxRig8A.Visible = False
                         TextBoxRig9A.Visible = False
                         TextBoxRig10A.Visible = False
+                        TextBoxRig7A.Enabled = True
                         If Rig_CheckBox3.Checked = True Then
                             TextBoxRig7A.BackColor = Color.LightSkyBlue
                         Else
@@ -276,6 +282,7 @@ Partial Public Class Form1
                         TextBoxRig1A.Visible = False
                         TextBoxRig9A.Visible = False
                         TextBoxRig10A.Visible = False
+                        TextBoxRig8A.Enabled = True
                         If Rig_CheckBox3.Checked = True Then
                             TextBoxRig8A.BackColor = Color.LightSkyBlue
                         Else
@@ -292,6 +299,7 @@ Partial Public Class Form1
                         TextBoxRig8A.Visible = False
                         TextBoxRig1A.Visible = False
                         TextBoxRig10A.Visible = False
+                        TextBoxRig9A.Enabled = True
                         If Rig_CheckBox3.Checked = True Then
                             TextBoxRig9A.BackColor = Color.LightSkyBlue
                         Else
@@ -308,6 +316,7 @@ Partial Public Class Form1
                         TextBoxRig8A.Visible = False
                         TextBoxRig9A.Visible = False
                         TextBoxRig1A.Visible = False
+                        TextBoxRig10A.Enabled = True
                         If Rig_CheckBox3.Checked = True Then
                             TextBoxRig10A.BackColor = Color.LightSkyBlue
                         Else
@@ -347,8 +356,8 @@ Partial Public Class Form1
                         TextBoxRig10A.Visible = False
                         TextBoxRig2A.BackColor = Color.White
                         ' Tabs 1 to 9 also disable the box and move it to (5, 152), while tab 0
-                        ' keeps its Enabled state and position. No branch of this handler sets
-                        ' Enabled back to True or puts the box back in its old place.
+                        ' keeps its Enabled state and position. The on branch sets Enabled back
+                        ' to True, but no branch puts the box back in its old place.
                         TextBoxRig2A.Enabled = False
                         TextBoxRig2A.Location = New Point(5, 152)
                     Case Is = 2
