@@ -75,6 +75,7 @@ Partial Public Class Form1
                     ' axes.
                     e.Graphics.DrawString(TextBox116.Text, f, myBrush, x + B, y + B)
                 End Using
+                myTransparentBrush.Dispose()
             End If
 
             ' The size is measured with the name and size only, on a 580x580 scratch bitmap. The
@@ -91,6 +92,13 @@ Partial Public Class Form1
             Dim PictureBoxSize1 As SizeF = G1.MeasureString(TextBox116.Text, ff, ImageGraphicWidth1, Sf1)
             PictureBox28.Width = CInt(PictureBoxSize1.Width + 3)
             PictureBox28.Height = CInt(PictureBoxSize1.Height + 3)
+            G1.Dispose()
+            MyImagexx.Dispose()
+            Sf1.Dispose()
+            ff.Dispose()
+            FD.Dispose()
+            myBrush.Dispose()
+            BackBrush.Dispose()
 
             PictureBox28.BringToFront()
         Catch ex As Exception
@@ -157,6 +165,7 @@ Partial Public Class Form1
                     Next
                     e.Graphics.DrawString(Qth_TextBox10.Text, f, myBrush, x + B, y + B)
                 End Using
+                myTransparentBrush.Dispose()
             End If
 
             Dim ff As New Font(fontName, fontSize)
@@ -172,6 +181,13 @@ Partial Public Class Form1
             ' edge moves whenever PictureBox28 is resized.
             PictureBox29.Width = CInt(PictureBoxSize1.Width + 3)
             PictureBox29.Height = CInt(PictureBoxSize1.Height + 3)
+            G1.Dispose()
+            MyImagexx.Dispose()
+            Sf1.Dispose()
+            ff.Dispose()
+            FD.Dispose()
+            myBrush.Dispose()
+            BackBrush.Dispose()
             PictureBox29.BringToFront()
         Catch ex As Exception
         End Try
@@ -365,6 +381,10 @@ Partial Public Class Form1
                     g.DrawString(TextBox57.Text, f, myBrush, X, Y)
 
             End Select
+            g.Dispose()
+            f.Dispose()
+            myBrush.Dispose()
+            BackBrush.Dispose()
         Catch ex As Exception
         End Try
 
