@@ -72,7 +72,7 @@ Partial Public Class Form1
 
     Private Sub Qth_CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Qth_CheckBox1.CheckedChanged
         Try
-            If Qth_CheckBox1.Checked = "" Then
+            If Qth_CheckBox1.Checked.ToString() = "" Then
                 Qth_CheckBox1.Checked = False
             End If
             If Qth_CheckBox1.Checked = True Then
@@ -142,7 +142,7 @@ Partial Public Class Form1
     Private Sub Qth_CheckBox3_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Qth_CheckBox3.MouseClick
         Try
 
-            If Qth_CheckBox3.Checked = "" Then
+            If Qth_CheckBox3.Checked.ToString() = "" Then
                 Qth_CheckBox3.Checked = False
             End If
 
@@ -320,8 +320,12 @@ Partial Public Class Form1
                     e.Graphics.DrawString(TextBox122.Text, fnt, colorFont, px + ALL_NumericUpDown4.Value, py + ALL_NumericUpDown4.Value)
 
                 End Using
+                colorFontShadow.Dispose()
 
             End If
+            fontQth.Dispose()
+            colorFont.Dispose()
+            colorFontBack.Dispose()
 
 
 
@@ -341,6 +345,10 @@ Partial Public Class Form1
 
             Dim size As SizeF
             size = gr.MeasureString(TextBox122.Text, f, Wid, frmt)
+            gr.Dispose()
+            bm.Dispose()
+            frmt.Dispose()
+            f.Dispose()
             ' The +3 adds margin, and CInt rounds. A measured width of 97.4 gives CInt(100.4)=100.
             ' Text wider than 580 px wraps, so the height grows instead. Resizing here schedules
             ' another paint, which settles once the size stops changing.
@@ -411,8 +419,12 @@ Partial Public Class Form1
                     e.Graphics.DrawString(TextBox123.Text, fnt, colorFont, px + ns, py + ns)
 
                 End Using
+                colorFontShadow.Dispose()
 
             End If
+            fontQsl.Dispose()
+            colorFont.Dispose()
+            colorFontBack.Dispose()
 
             'measure Qsl
             Dim f As Font
@@ -426,6 +438,10 @@ Partial Public Class Form1
 
             Dim size As SizeF
             size = gr.MeasureString(TextBox123.Text, f, Wid, frmt)
+            gr.Dispose()
+            bm.Dispose()
+            frmt.Dispose()
+            f.Dispose()
 
 
 
@@ -460,7 +476,7 @@ Partial Public Class Form1
     Private Sub Qsl_CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Qsl_CheckBox1.CheckedChanged
         Try
 
-            If Qsl_CheckBox1.Checked = "" Then
+            If Qsl_CheckBox1.Checked.ToString() = "" Then
                 Qsl_CheckBox1.Checked = True
 
             End If
