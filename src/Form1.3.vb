@@ -5,7 +5,7 @@ Partial Public Class Form1   'Part_1
 
     ''' <summary>
     ''' Start-up runs as a chain of separate Try blocks, so a failure in one shows its numbered
-    ''' message and the later blocks still run. The Catch of the second block and the ini, Timer and
+    ''' message and the later blocks still run. The ini, Timer and
     ''' watcher steps are not inside any Try that covers them.
     ''' </summary>
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -168,10 +168,10 @@ Partial Public Class Form1   'Part_1
             Dim exists_QSL As Boolean = Directory.Exists(MyPath_exe + "\QSL")
             If exists_QSL = False Then
                 My.Computer.FileSystem.CreateDirectory(MyPath_exe + "\QSL")
-                ' MoveDirectory moves the bundled QSL folder rather than copying it. After the
-                ' first run it is gone from QSLpBMP, and the overwrite flag merges into the folder
+                ' CopyDirectory copies the bundled QSL folder, so it stays in QSLpBMP for later
+                ' starts, and the overwrite flag merges into the folder
                 ' just created.
-                My.Computer.FileSystem.MoveDirectory(MyPath_BMP + "\QSL", MyPath_exe + "\QSL", True)
+                My.Computer.FileSystem.CopyDirectory(MyPath_BMP + "\QSL", MyPath_exe + "\QSL", True)
             End If
 
 
@@ -226,7 +226,7 @@ Partial Public Class Form1   'Part_1
 
         Catch ex As Exception
             ' The Catch repeats the whole sequence; the existence checks skip steps that already
-            ' succeeded. An exception thrown in here is not caught inside Form1_Load.
+            ' succeeded. An exception thrown in here is caught, and the rest of Form1_Load still runs.
             System.Windows.Forms.MessageBox.Show("1_Try_2       SetUP Error ! !  If you see this message,please close this software once " & vbCrLf _
                                              & " Next, restart in administrator     " & vbCrLf _
                                              & vbCrLf _
@@ -234,10 +234,11 @@ Partial Public Class Form1   'Part_1
                                              & "１度SOFTを終了して「 管理者の権限 」で起動してみて下さい。" & vbCrLf _
                                              & "Error:" & ex.Message)
 
+            Try
             Dim exists_QSL As Boolean = Directory.Exists(MyPath_exe + "\QSL")
             If exists_QSL = False Then
                 My.Computer.FileSystem.CreateDirectory(MyPath_exe + "\QSL")
-                My.Computer.FileSystem.MoveDirectory(MyPath_BMP + "\QSL", MyPath_exe + "\QSL", True)
+                My.Computer.FileSystem.CopyDirectory(MyPath_BMP + "\QSL", MyPath_exe + "\QSL", True)
             End If
 
             Dim exists_QSLpSave As Boolean = Directory.Exists(MyPath_exe + "\QSLpSave")
@@ -287,23 +288,25 @@ Partial Public Class Form1   'Part_1
                 My.Computer.FileSystem.CopyFile(MyPath_BMP + "\1010pD42.bmp", MyPath_exe + "\1010pD42.bmp", True)
             End If
 
+            Catch ex2 As Exception
+            End Try
         End Try
 
 
 
         Try
-            Dim SetTombo As String = MyPath_exe + "\1010pM.bmp"
-            ' LoadAsync returns before the image is read, so the PictureBoxes may still be empty
-            ' when the code below runs.
-            PictureBox1.LoadAsync(SetTombo)
-            Dim SetTombo2 As String = MyPath_exe + "\1010pT.bmp"
-            PictureBox2.LoadAsync(SetTombo2)
-            Dim SetTombo3 As String = MyPath_exe + "\1010pH.bmp"
-            PictureBox3.LoadAsync(SetTombo3)
-            Dim SetTombo4 As String = MyPath_exe + "\1010pD40.bmp"
-            PictureBox40.LoadAsync(SetTombo4)
-            Dim SetTombo5 As String = MyPath_exe + "\1010pD42.bmp"
-            PictureBox42.LoadAsync(SetTombo5)
+            Dim SetTombo As String = Path.Combine(MyPath_exe, "1010pM.bmp")
+            ' Load reads each image before returning, so a missing or unreadable copy raises an
+            ' error here.
+            PictureBox1.Load(SetTombo)
+            Dim SetTombo2 As String = Path.Combine(MyPath_exe, "1010pT.bmp")
+            PictureBox2.Load(SetTombo2)
+            Dim SetTombo3 As String = Path.Combine(MyPath_exe, "1010pH.bmp")
+            PictureBox3.Load(SetTombo3)
+            Dim SetTombo4 As String = Path.Combine(MyPath_exe, "1010pD40.bmp")
+            PictureBox40.Load(SetTombo4)
+            Dim SetTombo5 As String = Path.Combine(MyPath_exe, "1010pD42.bmp")
+            PictureBox42.Load(SetTombo5)
 
         Catch ex As Exception
             ' The fallback loads the images straight from MyPath_BMP, for when the copies under
