@@ -41,11 +41,11 @@ Partial Public Class Form1
             ' or less when the Font is built. The empty Catch then leaves the panel without text
             ' at its previous size.
             Dim F1Size As Single = Convert.ToSingle(ALL_TextBox2.Text)
-            Dim F As New Font(F1Name, F1Size, FS)
+            Using F As New Font(F1Name, F1Size, FS)
             ' Color.FromName returns a fully transparent colour for a name it does not know, so
             ' that layer disappears instead of failing.
-            Dim BP_Black = New SolidBrush(Color.FromName(ALL_TextBox3.Text)) '黑色
-            Dim B_White = New SolidBrush(Color.FromName(ALL_TextBox8.Text)) '白色
+            Using BP_Black As New SolidBrush(Color.FromName(ALL_TextBox3.Text)) '黑色
+            Using B_White As New SolidBrush(Color.FromName(ALL_TextBox8.Text)) '白色
             '-----------------------------------------
             '-----------------------------------------
             If ALL_CheckBox2.Checked = False Then '信封
@@ -63,7 +63,7 @@ Partial Public Class Form1
                 'PictureBox34外轮廓  (空心)
                 Dim SX = 2
                 Dim SY = 2
-                Dim BP_Black_0 = New SolidBrush(Color.FromName(ALL_TextBox9.Text)) '空心颜色
+                Using BP_Black_0 As New SolidBrush(Color.FromName(ALL_TextBox9.Text)) '空心颜色
                 Dim SX1 As Integer = Convert.ToInt32(ALL_NumericUpDown3.Value) '数字菜单
                 Dim SY1 As Integer = Convert.ToInt32(ALL_NumericUpDown4.Value)
                 e.Graphics.TextRenderingHint = Drawing.Text.TextRenderingHint.AntiAlias '抗拒齿
@@ -81,13 +81,14 @@ Partial Public Class Form1
                     ' ALL_NumericUpDown4 only moves it diagonally: SY1 = 1 draws it at (3,3).
                     e.Graphics.DrawString(TextBox33.Text, F_0, BP_Black, SX + SY1, SY + SY1) '文字 黑色
                 End Using
+                End Using
             End If
             Using F2 As Font = New Font(F1Name, F1Size)
                 ' The bitmap only supplies a Graphics to measure with, and FW matches its width.
-                Dim bmp As Bitmap = New Bitmap(580, 580) '定义一个绘图区域
-                Dim sf As StringFormat = New StringFormat() ' stringformate类
+                Using bmp As Bitmap = New Bitmap(580, 580) '定义一个绘图区域
+                Using sf As StringFormat = New StringFormat() ' stringformate类
                 Dim FW As Integer = 580 ' 矩形框宽
-                Dim g As Graphics = Graphics.FromImage(bmp) ' 创建Graphics类
+                Using g As Graphics = Graphics.FromImage(bmp) ' 创建Graphics类
                 g.DrawString(TextBox33.Text, F2, Brushes.Black, 0, 0, sf)
                 ' The panel is sized from this measurement. It uses the regular style and wraps at
                 ' FW = 580 px, and only the fixed 3 px margin below has to cover bold, italic, the
@@ -100,6 +101,12 @@ Partial Public Class Form1
                 PictureBox34.Height = CInt(SZ.Height + 3) '自适应宽度
                 ' Puts PictureBox14 back above this panel on every repaint.
                 PictureBox14.BringToFront() '生成键 置上
+                End Using
+                End Using
+                End Using
+            End Using
+            End Using
+            End Using
             End Using
         Catch ex As Exception
         End Try
@@ -201,9 +208,9 @@ Partial Public Class Form1
             End If
             Dim F1Name As String = ALL_TextBox1.Text
             Dim F1Size As Single = Convert.ToSingle(ALL_TextBox2.Text)
-            Dim F As New Font(F1Name, F1Size, FS)
-            Dim BP_Black = New SolidBrush(Color.FromName(ALL_TextBox3.Text)) '黑色
-            Dim B_White = New SolidBrush(Color.FromName(ALL_TextBox8.Text)) '白色
+            Using F As New Font(F1Name, F1Size, FS)
+            Using BP_Black As New SolidBrush(Color.FromName(ALL_TextBox3.Text)) '黑色
+            Using B_White As New SolidBrush(Color.FromName(ALL_TextBox8.Text)) '白色
             '-----------------------------------------
             '-----------------------------------------
             If ALL_CheckBox2.Checked = False Then '信封
@@ -217,7 +224,7 @@ Partial Public Class Form1
                 'PictureBox34外轮廓  (空心)
                 Dim SX = 2
                 Dim SY = 2
-                Dim BP_Black_0 = New SolidBrush(Color.FromName(ALL_TextBox9.Text)) '空心颜色
+                Using BP_Black_0 As New SolidBrush(Color.FromName(ALL_TextBox9.Text)) '空心颜色
                 Dim SX1 As Integer = Convert.ToInt32(ALL_NumericUpDown3.Value) '数字菜单
                 Dim SY1 As Integer = Convert.ToInt32(ALL_NumericUpDown4.Value)
                 e.Graphics.TextRenderingHint = Drawing.Text.TextRenderingHint.AntiAlias '抗拒齿
@@ -229,18 +236,25 @@ Partial Public Class Form1
                     Next
                     e.Graphics.DrawString(TextBox26.Text, F_0, BP_Black, SX + SY1, SY + SY1) '文字 黑色
                 End Using
+                End Using
             End If
             Using F2 As Font = New Font(F1Name, F1Size)
-                Dim bmp As Bitmap = New Bitmap(580, 580) '定义一个绘图区域
-                Dim sf As StringFormat = New StringFormat() ' stringformate类
+                Using bmp As Bitmap = New Bitmap(580, 580) '定义一个绘图区域
+                Using sf As StringFormat = New StringFormat() ' stringformate类
                 Dim FW As Integer = 580 ' 矩形框宽
-                Dim g As Graphics = Graphics.FromImage(bmp) ' 创建Graphics类
+                Using g As Graphics = Graphics.FromImage(bmp) ' 创建Graphics类
                 g.DrawString(TextBox26.Text, F2, Brushes.Black, 0, 0, sf)
                 Dim SZ As SizeF = g.MeasureString(TextBox26.Text, F2, FW, sf)
                 PictureBox35.Width = CInt(SZ.Width + 3) '自适应宽度
                 PictureBox35.Height = CInt(SZ.Height + 3) '自适应宽度
                 ' Raises this panel above overlapping siblings on every repaint.
                 PictureBox35.BringToFront()
+                End Using
+                End Using
+                End Using
+            End Using
+            End Using
+            End Using
             End Using
         Catch ex As Exception
         End Try
@@ -278,9 +292,9 @@ Partial Public Class Form1
             End If
             Dim F1Name As String = ALL_TextBox1.Text
             Dim F1Size As Single = Convert.ToSingle(ALL_TextBox2.Text)
-            Dim F As New Font(F1Name, F1Size, FS)
-            Dim BP_Black = New SolidBrush(Color.FromName(ALL_TextBox3.Text)) '黑色
-            Dim B_White = New SolidBrush(Color.FromName(ALL_TextBox8.Text)) '白色
+            Using F As New Font(F1Name, F1Size, FS)
+            Using BP_Black As New SolidBrush(Color.FromName(ALL_TextBox3.Text)) '黑色
+            Using B_White As New SolidBrush(Color.FromName(ALL_TextBox8.Text)) '白色
             '-----------------------------------------
             '-----------------------------------------
             If ALL_CheckBox2.Checked = False Then '信封
@@ -294,7 +308,7 @@ Partial Public Class Form1
                 'PictureBox34外轮廓  (空心)
                 Dim SX = 2
                 Dim SY = 2
-                Dim BP_Black_0 = New SolidBrush(Color.FromName(ALL_TextBox9.Text)) '空心颜色
+                Using BP_Black_0 As New SolidBrush(Color.FromName(ALL_TextBox9.Text)) '空心颜色
                 Dim SX1 As Integer = Convert.ToInt32(ALL_NumericUpDown3.Value) '数字菜单
                 Dim SY1 As Integer = Convert.ToInt32(ALL_NumericUpDown4.Value)
                 e.Graphics.TextRenderingHint = Drawing.Text.TextRenderingHint.AntiAlias '抗拒齿
@@ -306,17 +320,24 @@ Partial Public Class Form1
                     Next
                     e.Graphics.DrawString(TextBox124.Text, F_0, BP_Black, SX + SY1, SY + SY1) '文字 黑色
                 End Using
+                End Using
             End If
             Using F2 As Font = New Font(F1Name, F1Size)
-                Dim bmp As Bitmap = New Bitmap(580, 580) '定义一个绘图区域
-                Dim sf As StringFormat = New StringFormat() ' stringformate类
+                Using bmp As Bitmap = New Bitmap(580, 580) '定义一个绘图区域
+                Using sf As StringFormat = New StringFormat() ' stringformate类
                 Dim FW As Integer = 580 ' 矩形框宽
-                Dim g As Graphics = Graphics.FromImage(bmp) ' 创建Graphics类
+                Using g As Graphics = Graphics.FromImage(bmp) ' 创建Graphics类
                 g.DrawString(TextBox124.Text, F2, Brushes.Black, 0, 0, sf)
                 Dim SZ As SizeF = g.MeasureString(TextBox124.Text, F2, FW, sf)
                 PictureBox36.Width = CInt(SZ.Width + 3) '自适应宽度
                 PictureBox36.Height = CInt(SZ.Height + 3) '自适应宽度
                 PictureBox36.BringToFront()
+                End Using
+                End Using
+                End Using
+            End Using
+            End Using
+            End Using
             End Using
         Catch ex As Exception
         End Try
@@ -348,9 +369,9 @@ Partial Public Class Form1
             End If
             Dim F1Name As String = ALL_TextBox1.Text
             Dim F1Size As Single = Convert.ToSingle(ALL_TextBox2.Text)
-            Dim F As New Font(F1Name, F1Size, FS)
-            Dim BP_Black = New SolidBrush(Color.FromName(ALL_TextBox3.Text)) '黑色
-            Dim B_White = New SolidBrush(Color.FromName(ALL_TextBox8.Text)) '白色
+            Using F As New Font(F1Name, F1Size, FS)
+            Using BP_Black As New SolidBrush(Color.FromName(ALL_TextBox3.Text)) '黑色
+            Using B_White As New SolidBrush(Color.FromName(ALL_TextBox8.Text)) '白色
             '-----------------------------------------
             '-----------------------------------------
             If ALL_CheckBox2.Checked = False Then '信封
@@ -364,7 +385,7 @@ Partial Public Class Form1
                 'PictureBox34外轮廓  (空心)
                 Dim SX = 2
                 Dim SY = 2
-                Dim BP_Black_0 = New SolidBrush(Color.FromName(ALL_TextBox9.Text)) '空心颜色
+                Using BP_Black_0 As New SolidBrush(Color.FromName(ALL_TextBox9.Text)) '空心颜色
                 Dim SX1 As Integer = Convert.ToInt32(ALL_NumericUpDown3.Value) '数字菜单
                 Dim SY1 As Integer = Convert.ToInt32(ALL_NumericUpDown4.Value)
                 e.Graphics.TextRenderingHint = Drawing.Text.TextRenderingHint.AntiAlias '抗拒齿
@@ -376,17 +397,24 @@ Partial Public Class Form1
                     Next
                     e.Graphics.DrawString(TextBox27.Text, F_0, BP_Black, SX + SY1, SY + SY1) '文字 黑色
                 End Using
+                End Using
             End If
             Using F2 As Font = New Font(F1Name, F1Size)
-                Dim bmp As Bitmap = New Bitmap(580, 580) '定义一个绘图区域
-                Dim sf As StringFormat = New StringFormat() ' stringformate类
+                Using bmp As Bitmap = New Bitmap(580, 580) '定义一个绘图区域
+                Using sf As StringFormat = New StringFormat() ' stringformate类
                 Dim FW As Integer = 580 ' 矩形框宽
-                Dim g As Graphics = Graphics.FromImage(bmp) ' 创建Graphics类
+                Using g As Graphics = Graphics.FromImage(bmp) ' 创建Graphics类
                 g.DrawString(TextBox27.Text, F2, Brushes.Black, 0, 0, sf)
                 Dim SZ As SizeF = g.MeasureString(TextBox27.Text, F2, FW, sf)
                 PictureBox37.Width = CInt(SZ.Width + 3) '自适应宽度
                 PictureBox37.Height = CInt(SZ.Height + 3) '自适应宽度
                 PictureBox37.BringToFront()
+                End Using
+                End Using
+                End Using
+            End Using
+            End Using
+            End Using
             End Using
         Catch ex As Exception
         End Try
@@ -472,9 +500,9 @@ Partial Public Class Form1
             End If
             Dim F1Name As String = F1_TextBox1.Text
             Dim F1Size As Single = Convert.ToSingle(F1_TextBox2.Text)
-            Dim F As New Font(F1Name, F1Size, FS)
-            Dim BP_Black = New SolidBrush(Color.FromName(F1_TextBox3.Text)) '黑色
-            Dim B_White = New SolidBrush(Color.FromName(F1_TextBox8.Text)) '白色
+            Using F As New Font(F1Name, F1Size, FS)
+            Using BP_Black As New SolidBrush(Color.FromName(F1_TextBox3.Text)) '黑色
+            Using B_White As New SolidBrush(Color.FromName(F1_TextBox8.Text)) '白色
             '-----------------------------------------
             '-----------------------------------------
             If F1_CheckBox2.Checked = False Then '信封
@@ -488,7 +516,7 @@ Partial Public Class Form1
                 'PictureBox34外轮廓  (空心)
                 Dim SX = 2
                 Dim SY = 2
-                Dim BP_Black_0 = New SolidBrush(Color.FromName(F1_TextBox9.Text)) '空心颜色
+                Using BP_Black_0 As New SolidBrush(Color.FromName(F1_TextBox9.Text)) '空心颜色
                 Dim SX1 As Integer = Convert.ToInt32(F1_NumericUpDown3.Value) '数字菜单
                 Dim SY1 As Integer = Convert.ToInt32(F1_NumericUpDown4.Value)
                 e.Graphics.TextRenderingHint = Drawing.Text.TextRenderingHint.AntiAlias '抗拒齿
@@ -500,17 +528,24 @@ Partial Public Class Form1
                     Next
                     e.Graphics.DrawString(Free_TextBox1.Text, F_0, BP_Black, SX + SY1, SY + SY1) '文字 黑色
                 End Using
+                End Using
             End If
             Using F2 As Font = New Font(F1Name, F1Size)
-                Dim bmp As Bitmap = New Bitmap(580, 580) '定义一个绘图区域
-                Dim sf As StringFormat = New StringFormat() ' stringformate类
+                Using bmp As Bitmap = New Bitmap(580, 580) '定义一个绘图区域
+                Using sf As StringFormat = New StringFormat() ' stringformate类
                 Dim FW As Integer = 580 ' 矩形框宽
-                Dim g As Graphics = Graphics.FromImage(bmp) ' 创建Graphics类
+                Using g As Graphics = Graphics.FromImage(bmp) ' 创建Graphics类
                 g.DrawString(Free_TextBox1.Text, F2, Brushes.Black, 0, 0, sf)
                 Dim SZ As SizeF = g.MeasureString(Free_TextBox1.Text, F2, FW, sf)
                 PictureBox38.Width = CInt(SZ.Width + 3) '自适应宽度
                 PictureBox38.Height = CInt(SZ.Height + 3) '自适应宽度
                 PictureBox38.BringToFront()
+                End Using
+                End Using
+                End Using
+            End Using
+            End Using
+            End Using
             End Using
         Catch ex As Exception
         End Try
