@@ -86,6 +86,10 @@ Partial Public Class Form1
             ' overlap.
             gr1.DrawString(Free_TextBox1.Text, Fa, bTextbackColor, 0, 0)
             gr1.DrawString(Free_TextBox1.Text, Fa, bTextfrontColor, strADx, strADy)
+            gr1.Dispose()
+            Fa.Dispose()
+            bTextfrontColor.Dispose()
+            bTextbackColor.Dispose()
         Catch ex As Exception
 
         End Try
@@ -121,7 +125,7 @@ Partial Public Class Form1
                 If F1_TextBox8.Text = "ff008040" Then F1_TextBox8.Text = "Teal"
                 If F1_TextBox8.Text = "ff004040" Then F1_TextBox8.Text = "Black"
                 If F1_TextBox8.Text = "ff80ffff" Then F1_TextBox8.Text = "Skyblue"
-                If F1_TextBox8.Text = "ff004080" Then F1_TextBox8.Text = "DarkGreen"
+                If F1_TextBox8.Text = "ff004080" Then F1_TextBox8.Text = "Navy"
                 If F1_TextBox8.Text = "ff408080" Then F1_TextBox8.Text = "DarkOliveGreen"
                 If F1_TextBox8.Text = "ff0080ff" Then F1_TextBox8.Text = "Blue"
                 If F1_TextBox8.Text = "ff0080c0" Then F1_TextBox8.Text = "DeepSkyBlue"
@@ -170,7 +174,7 @@ Partial Public Class Form1
                 If F1_TextBox9.Text = "ff008040" Then F1_TextBox9.Text = "Teal"
                 If F1_TextBox9.Text = "ff004040" Then F1_TextBox9.Text = "Black"
                 If F1_TextBox9.Text = "ff80ffff" Then F1_TextBox9.Text = "Skyblue"
-                If F1_TextBox9.Text = "ff004080" Then F1_TextBox9.Text = "DarkGreen"
+                If F1_TextBox9.Text = "ff004080" Then F1_TextBox9.Text = "Navy"
                 If F1_TextBox9.Text = "ff408080" Then F1_TextBox9.Text = "DarkOliveGreen"
                 If F1_TextBox9.Text = "ff0080ff" Then F1_TextBox9.Text = "Blue"
                 If F1_TextBox9.Text = "ff0080c0" Then F1_TextBox9.Text = "DeepSkyBlue"
@@ -347,7 +351,11 @@ Partial Public Class Form1
                     ' both x and y, so it shifts the text diagonally.
                     e.Graphics.DrawString(Free_TextBox2.Text, BackgroundText, bTextfrontColor, strADx + strAty, strADy + strAty)
                 End Using
+                bBackgroundColor.Dispose()
             End If
+            myFont.Dispose()
+            bTextfrontColor.Dispose()
+            bTextbackColor.Dispose()
 
             ' The box is sized from a measurement that uses only the font name and size, plus a 3
             ' px margin. Bold, italic or a wide outline can take more room than this.
@@ -362,6 +370,10 @@ Partial Public Class Form1
             ' Text wraps at w = 580. A measured size of 200.4 x 18.7 gives a box of CInt(203.4) =
             ' 203 by CInt(21.7) = 22.
             Dim MyStringSize As SizeF = g.MeasureString(Free_TextBox2.Text, f, w, fmt)
+            g.Dispose()
+            bmp.Dispose()
+            f.Dispose()
+            fmt.Dispose()
 
             ' Setting the size inside Paint can raise another paint when the size changes. Once
             ' the measured size matches, it settles.
