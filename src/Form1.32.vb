@@ -120,6 +120,7 @@ Partial Public Class Form1
             ' With offsets 2 and 2, the caption sits 2 px right and 2 px down from the copy drawn
             ' at 0,0, so that copy shows as an edge.
             gr.DrawString(Free_TextBox2.Text, myFont, myBrush, Str_FontX, Str_FontY)  'place the text on the picturebox
+            gr.Dispose()
         Catch ex As Exception
         End Try
     End Sub
@@ -397,6 +398,8 @@ Partial Public Class Form1
             ' The slot letter is drawn at 1,-1 so it sits tight in the top-left corner of the
             ' small box.
             e.Graphics.DrawString(TextBox215.Text, myFont, myBrush, 1, -1)
+            myFont.Dispose()
+            myBrush.Dispose()
             ' Keeps the marker above the other controls, so it can still be grabbed after it is
             ' dragged over them.
             PictureBox47.BringToFront()
