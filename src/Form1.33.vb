@@ -196,6 +196,7 @@ Partial Public Class Form1
 
             'メッセージを表示する
             TextBox19.Text = CDS.lpData
+            m.Result = New IntPtr(1)
 
         Else
             'Messageの処理を元に戻す
@@ -209,7 +210,7 @@ Partial Public Class Form1
         ''' <summary>
         ''' Keep this field order, because PtrToStructure maps the fields by position.
         ''' </summary>
-        Public dwData As Integer
+        Public dwData As IntPtr
         Public cbData As Integer
         Public lpData As String
     End Structure
