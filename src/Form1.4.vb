@@ -281,9 +281,9 @@ Partial Public Class Form1
                         ' TeikeiText or FreeText key. Only the part before its first "=" is kept.
                         ' Blank lines also land here and add an empty line to the block.
                         Case Else
-                            TextBox49.Text = Amoji
                             setY = setA(0)
                             Amoji = Amoji & setY & vbCrLf
+                            TextBox49.Text = Amoji
 
                     End Select
 
