@@ -718,7 +718,7 @@ Partial Public Class Form1
         My.Application.DoEvents()
         Try
 
-            Dim myMessage = New Net.Mail.MailMessage(TextBox22.Text, TextBox18.Text, TextBox214.Text, TenpuTXT)
+            Using myMessage As New Net.Mail.MailMessage(TextBox22.Text, TextBox18.Text, TextBox214.Text, TenpuTXT)
 
             Dim file_qslp As String = MyPath_exe & "\QSLpSave\" & E_QSLp_Name
             Dim pdfdata As New System.Net.Mail.Attachment(file_qslp)
@@ -738,7 +738,7 @@ Partial Public Class Form1
             '配信通知用のメール？'
             myMessage.DeliveryNotificationOptions = Net.Mail.DeliveryNotificationOptions.OnFailure Or Net.Mail.DeliveryNotificationOptions.Delay
 
-            Dim smtp As Net.Mail.SmtpClient = New Net.Mail.SmtpClient
+            Using smtp As New Net.Mail.SmtpClient
             smtp.Host = TextBox21.Text
             smtp.Port = ComboBox2.Text
 
@@ -753,9 +753,11 @@ Partial Public Class Form1
             Catch exx As Exception
                 MessageBox.Show("SMTP Mail Error ! !  " & "SMTP_MAIL()")
             End Try
+            End Using
 
             '添付ファイルを破棄する()
             myMessage.Dispose()
+            End Using
             System.Threading.Thread.Sleep(500)
             If CheckBox48.Checked = True Then
                 TO_MAIL()

@@ -9,7 +9,7 @@ Partial Public Class Form1
     Private Sub TO_MAIL()
         My.Application.DoEvents()
         Try
-            Dim message = New System.Net.Mail.MailMessage
+            Using message As New System.Net.Mail.MailMessage
             message.From = New System.Net.Mail.MailAddress(TextBox22.Text)
             message.To.Add(New System.Net.Mail.MailAddress(TextBox22.Text, "My Check"))
 
@@ -38,7 +38,7 @@ Partial Public Class Form1
             ' Asks the server to report only failure or delay, not successful delivery.
             message.DeliveryNotificationOptions = (System.Net.Mail.DeliveryNotificationOptions.OnFailure Or System.Net.Mail.DeliveryNotificationOptions.Delay)
 
-            Dim client = New System.Net.Mail.SmtpClient
+            Using client As New System.Net.Mail.SmtpClient
             client.Host = TextBox21.Text
             ' Non-numeric port text throws here and is reported by the outer handler.
             client.Port = CInt(ComboBox2.Text)
@@ -53,9 +53,11 @@ Partial Public Class Form1
             Catch ex As Exception
                 MessageBox.Show("1/2_QSLp MyMail       Error ! ! TO_MAIL() ")
             End Try
+            End Using
 
             Threading.Thread.Sleep(500)
             message.Dispose()
+            End Using
 
         Catch ex As Exception
             MessageBox.Show("Error:TO_MAIL()" & ex.Message)
