@@ -35,7 +35,6 @@ Partial Public Class Form1
                 ' so every draw below lands on it and not on the old image.
                 PictureBox1.Image = New Bitmap(PictureBox1.Image, 583, 397)
                 g = Graphics.FromImage(PictureBox1.Image)
-                g = Graphics.FromImage(PictureBox1.Image)
             End If
             ' Same scaling with the sides swapped, giving 397 x 583. If both boxes are checked
             ' this runs second and rescales the already scaled 583 x 397 bitmap, so the card ends
@@ -43,14 +42,12 @@ Partial Public Class Form1
             If CheckBox14.Checked = True Then
                 PictureBox1.Image = New Bitmap(PictureBox1.Image, 397, 583)
                 g = Graphics.FromImage(PictureBox1.Image)
-                g = Graphics.FromImage(PictureBox1.Image)
             End If
         Catch ex As Exception
             ' Any failure while resizing falls back to the 583 x 397 size. An exception raised
             ' inside this Catch is not handled here. It leaves the method and skips every element
             ' below.
             PictureBox1.Image = New Bitmap(PictureBox1.Image, 583, 397)
-            g = Graphics.FromImage(PictureBox1.Image)
             g = Graphics.FromImage(PictureBox1.Image)
 
         End Try
@@ -113,10 +110,11 @@ Partial Public Class Form1
         ' branch therefore moves the corner in by half the pen width, rounded down, and shrinks
         ' the size by the whole width, so the stroke stays inside the bitmap. Example for width 4:
         ' corner at Pic1X + 2, Pic1Y + 2, size 584 - 4 = 580 by 398 - 4 = 394.
+        Try
         If CheckBox18.Checked Then  '' CheckBox18 Picture1  Rectangle
-            ' The pen width comes from TextBox163 and the colour name from TextBox210. Unlike the
-            ' picture and text elements, this block has no Try. Text that CType cannot turn into
-            ' an Integer ends the whole method here, and nothing after it is drawn.
+            ' The pen width comes from TextBox163 and the colour name from TextBox210. Like the
+            ' picture and text elements, this block sits in a Try. Text that CType cannot turn
+            ' into an Integer skips only this frame, with a message.
             Dim c As New Pen(New SolidBrush(Color.FromName(TextBox210.Text)), CType(TextBox163.Text, Integer))
             If CheckBox13.Checked = True Then
                 ' Only the widths listed in these branches draw a frame. Any other width draws
@@ -126,8 +124,8 @@ Partial Public Class Form1
                         c,
                         Pic1X,
                         Pic1Y,
-                        583,
-                        397)
+                        582,
+                        396)
                 End If
                 If c.Width = 2 Then
                     g.DrawRectangle(
@@ -251,15 +249,15 @@ Partial Public Class Form1
             ' and CheckBox14 are checked, both frames are drawn, one over the other.
             If CheckBox14.Checked = True Then
 
-                ' Example for width 1: corner at Pic1X, Pic1Y and size 397 by 583, which is the
-                ' full bitmap with no inset.
+                ' Example for width 1: corner at Pic1X, Pic1Y and size 396 by 582, so the stroke
+                ' covers the bitmap's outermost rows and columns with no inset.
                 If c.Width = 1 Then
                     g.DrawRectangle(
                         c,
                         Pic1X,
                         Pic1Y,
-                        397,
-                        583)
+                        396,
+                        582)
                 End If
                 If c.Width = 2 Then
                     g.DrawRectangle(
@@ -377,10 +375,15 @@ Partial Public Class Form1
             End If
             c.Dispose()
         End If
+        Catch ex As Exception
+            MessageBox.Show("Picture1 Rectangle        Error !!    " & vbCrLf &
+                            "Error:" & ex.Message)
+        End Try
 
         ' Frame around PictureBox2. Pic2X and Pic2Y are reset to the control corner, without the
         ' +2 used when the picture was drawn. Here the frame grows with the pen width rather than
         ' shrinking as the card frame does.
+        Try
         If CheckBox19.Checked = True Then  ''2015
 
             Pic2X = PictureBox2.Location.X
@@ -390,8 +393,8 @@ Partial Public Class Form1
             ' Rule for pen width w from 1 to 5: x moves left by (w - 1) \ 2, y stays put, and
             ' width and height each grow by w - 1. Example w = 5: x - 2, size NumericUpDown7 + 4
             ' by NumericUpDown8 + 4. Any width outside 1 to 5 draws no frame. Each comparison
-            ' parses TextBox164 again, and this block has no Try either, so text CType cannot
-            ' convert ends the method here.
+            ' parses TextBox164 again; text that CType cannot convert skips only this frame,
+            ' with a message.
             If CType(TextBox164.Text, Integer) = 1 Then
                 g.DrawRectangle(
                     c,
@@ -435,9 +438,14 @@ Partial Public Class Form1
 
             c.Dispose()
         End If
+        Catch ex As Exception
+            MessageBox.Show("Picture2 Rectangle        Error !!    " & vbCrLf &
+                            "Error:" & ex.Message)
+        End Try
 
         ' Same frame rule as PictureBox2, applied to PictureBox3. TextBox165 gives the width,
         ' TextBox212 the colour, and NumericUpDown9 and NumericUpDown10 the size.
+        Try
         If CheckBox20.Checked = True Then
             Pic3X = PictureBox3.Location.X
             Pic3Y = PictureBox3.Location.Y
@@ -486,6 +494,10 @@ Partial Public Class Form1
             c.Dispose()
 
         End If
+        Catch ex As Exception
+            MessageBox.Show("Picture3 Rectangle        Error !!    " & vbCrLf &
+                            "Error:" & ex.Message)
+        End Try
 
 
         Try
@@ -604,8 +616,12 @@ Partial Public Class Form1
                         ' outline and any other value shifts it diagonally.
                         g.DrawString(TextBox1.Text, F2, b1, Pic4X + LineY, Pic4Y + LineY)
                     End Using
+                    b3.Dispose()
 
                 End If
+                F1.Dispose()
+                b1.Dispose()
+                b2.Dispose()
             Else
             End If
 
@@ -699,8 +715,12 @@ Partial Public Class Form1
                         End If
 
                     End Using
+                    b3.Dispose()
 
                 End If
+                F1.Dispose()
+                b1.Dispose()
+                b2.Dispose()
             Else
             End If
 
@@ -765,8 +785,8 @@ Partial Public Class Form1
                     Dim YYY As Integer = 2
                     Dim b3 As SolidBrush = New SolidBrush(Color.FromName(Ur_TextBox9.Text))
 
-                    Dim LineX As Integer = Convert.ToInt32(Conf_NumericUpDown3.Value)
-                    Dim LineY As Integer = Convert.ToInt32(Conf_NumericUpDown4.Value)
+                    Dim LineX As Integer = Convert.ToInt32(Ur_NumericUpDown3.Value)
+                    Dim LineY As Integer = Convert.ToInt32(Ur_NumericUpDown4.Value)
 
                     Using F2 As New System.Drawing.Font(str1, fsize1, fostyle1)
                         For xx = -LineX To LineX
@@ -789,8 +809,12 @@ Partial Public Class Form1
 
 
                     End Using
+                    b3.Dispose()
 
                 End If
+                F1.Dispose()
+                b1.Dispose()
+                b2.Dispose()
             Else
 
             End If
@@ -865,8 +889,12 @@ Partial Public Class Form1
                     Next
                     g.DrawString(TextBox100.Text, F2, b1, Pic10X + LineY, Pic10Y + LineY)
                 End Using
+                b3.Dispose()
 
             End If
+            F1.Dispose()
+            b1.Dispose()
+            b2.Dispose()
         Catch ex As Exception
 
             MessageBox.Show("PictureBox10   ToRadio_1     Error !!     " & vbCrLf &
@@ -933,8 +961,12 @@ Partial Public Class Form1
                     Next
                     g.DrawString(TextBox5.Text, F2, b1, Pic11X + LineY, Pic11Y + LineY)
                 End Using
+                b3.Dispose()
 
             End If
+            F1.Dispose()
+            b1.Dispose()
+            b2.Dispose()
         Catch ex As Exception
 
             MessageBox.Show("PictureBox11      ToRadio_2        Error !!     " & vbCrLf &
@@ -999,8 +1031,12 @@ Partial Public Class Form1
                     Next
                     g.DrawString(TextBox102.Text, F2, b1, Pic12X + LineY, Pic12Y + LineY)
                 End Using
+                b3.Dispose()
 
             End If
+            F1.Dispose()
+            b1.Dispose()
+            b2.Dispose()
 
         Catch ex As Exception
 
@@ -1067,9 +1103,13 @@ Partial Public Class Form1
                     Next
                     g.DrawString(TextBox6.Text, F2, b1, Pic13X + LineY, Pic13Y + LineY)
                 End Using
+                b3.Dispose()
 
 
             End If
+            F1.Dispose()
+            b1.Dispose()
+            b2.Dispose()
         Catch ex As Exception
 
             MessageBox.Show("PictureBox13        Dtate_2       Error !!    " & vbCrLf &
@@ -1134,8 +1174,12 @@ Partial Public Class Form1
                     Next
                     g.DrawString(TextBox104.Text, F2, b1, Pic14X + LineY, Pic14Y + LineY)
                 End Using
+                b3.Dispose()
 
             End If
+            F1.Dispose()
+            b1.Dispose()
+            b2.Dispose()
         Catch ex As Exception
 
             MessageBox.Show("PictureBox14         Error !!    " & vbCrLf &
@@ -1198,8 +1242,12 @@ Partial Public Class Form1
                     Next
                     g.DrawString(TextBox7.Text, F2, b1, Pic15X + LineY, Pic15Y + LineY)
                 End Using
+                b3.Dispose()
 
             End If
+            F1.Dispose()
+            b1.Dispose()
+            b2.Dispose()
         Catch ex As Exception
 
             MessageBox.Show("PictureBox15        Time_1       Error !!      " & vbCrLf &
@@ -1265,8 +1313,12 @@ Partial Public Class Form1
                     Next
                     g.DrawString(TextBox106.Text, F2, b1, Pic16X + LineY, Pic16Y + LineY)
                 End Using
+                b3.Dispose()
 
             End If
+            F1.Dispose()
+            b1.Dispose()
+            b2.Dispose()
         Catch ex As Exception
 
             MessageBox.Show("PictureBox16       UrRST_1         Error !!     " & vbCrLf &
@@ -1329,7 +1381,11 @@ Partial Public Class Form1
                     Next
                     g.DrawString(TextBox8.Text, F2, b1, Pic17X + LineY, Pic17Y + LineY)
                 End Using
+                b3.Dispose()
             End If
+            F1.Dispose()
+            b1.Dispose()
+            b2.Dispose()
         Catch ex As Exception
 
             MessageBox.Show("PictureBox17         UrRST_2          Error !!     " & vbCrLf &
@@ -1390,7 +1446,11 @@ Partial Public Class Form1
                     Next
                     g.DrawString(TextBox110.Text, F2, b1, Pic20X + LineY, Pic20Y + LineY)
                 End Using
+                b3.Dispose()
             End If
+            F1.Dispose()
+            b1.Dispose()
+            b2.Dispose()
         Catch ex As Exception
 
             MessageBox.Show("PictureBox20        BAND_1        Error !!     " & vbCrLf &
@@ -1452,7 +1512,11 @@ Partial Public Class Form1
                     Next
                     g.DrawString(TextBox10.Text, F2, b1, Pic21X + LineY, Pic21Y + LineY)
                 End Using
+                b3.Dispose()
             End If
+            F1.Dispose()
+            b1.Dispose()
+            b2.Dispose()
         Catch ex As Exception
 
             MessageBox.Show("PictureBox21        BAND_2        Error !!     " & vbCrLf &
@@ -1516,8 +1580,12 @@ Partial Public Class Form1
                     Next
                     g.DrawString(TextBox112.Text, F2, b1, Pic22X + LineY, Pic22Y + LineY)
                 End Using
+                b3.Dispose()
 
             End If
+            F1.Dispose()
+            b1.Dispose()
+            b2.Dispose()
         Catch ex As Exception
 
             MessageBox.Show("PictureBox22       MODE_1       Error !!     " & vbCrLf &
@@ -1582,8 +1650,12 @@ Partial Public Class Form1
                     Next
                     g.DrawString(TextBox11.Text, F2, b1, Pic23X + LineY, Pic23Y + LineY)
                 End Using
+                b3.Dispose()
 
             End If
+            F1.Dispose()
+            b1.Dispose()
+            b2.Dispose()
         Catch ex As Exception
 
             MessageBox.Show("PictureBox23        MODE_2       Error !!    " & vbCrLf &
@@ -1650,8 +1722,12 @@ Partial Public Class Form1
                         Next
                         g.DrawString(TextBox118.Text, F2, b1, Pic24X + LineY, Pic24Y + LineY)
                     End Using
+                    b3.Dispose()
 
                 End If
+                F1.Dispose()
+                b1.Dispose()
+                b2.Dispose()
             End If
 
         Catch ex As Exception
@@ -1718,8 +1794,12 @@ Partial Public Class Form1
                         Next
                         g.DrawString(TextBox15.Text, F2, b1, Pic25X + LineY, Pic25Y + LineY)
                     End Using
+                    b3.Dispose()
 
                 End If
+                F1.Dispose()
+                b1.Dispose()
+                b2.Dispose()
             End If
 
         Catch ex As Exception
@@ -1788,8 +1868,12 @@ Partial Public Class Form1
                         Next
                         g.DrawString(TextBox114.Text, F2, b1, Pic26X + LineY, Pic26Y + LineY)
                     End Using
+                    b3.Dispose()
 
                 End If
+                F1.Dispose()
+                b1.Dispose()
+                b2.Dispose()
             End If
 
 
@@ -1996,8 +2080,12 @@ Partial Public Class Form1
                         End If
 
                     End Using
+                    b3.Dispose()
 
                 End If
+                F1.Dispose()
+                b1.Dispose()
+                b2.Dispose()
             End If
 
         Catch ex As Exception
@@ -2065,8 +2153,12 @@ Partial Public Class Form1
                         Next
                         g.DrawString(TextBox116.Text, F2, b1, Pic28X + LineY, Pic28Y + LineY)
                     End Using
+                    b3.Dispose()
 
                 End If
+                F1.Dispose()
+                b1.Dispose()
+                b2.Dispose()
             End If
 
         Catch ex As Exception
@@ -2187,8 +2279,12 @@ Partial Public Class Form1
                             g.DrawString(TextBox57.Text, F2, b1, Pic29X + LineY, Pic29Y + LineY)
                         End If
                     End Using
+                    b3.Dispose()
 
                 End If
+                F1.Dispose()
+                b1.Dispose()
+                b2.Dispose()
             End If
 
         Catch ex As Exception
@@ -2257,7 +2353,11 @@ Partial Public Class Form1
                         g.DrawString(TextBox122.Text, F2, b1, Pic30X + LineY, Pic30Y + LineY)
 
                     End Using
+                    b3.Dispose()
                 End If
+                F1.Dispose()
+                b1.Dispose()
+                b2.Dispose()
             End If
         Catch ex As Exception
 
@@ -2326,8 +2426,12 @@ Partial Public Class Form1
                         g.DrawString(TextBox123.Text, F2, b1, Pic31X + LineY, Pic31Y + LineY)
 
                     End Using
+                    b3.Dispose()
 
                 End If
+                F1.Dispose()
+                b1.Dispose()
+                b2.Dispose()
             End If
         Catch ex As Exception
 
@@ -2394,8 +2498,12 @@ Partial Public Class Form1
                         g.DrawString(MyT_TextBox2.Text, F2, b1, Pic32X + LineY, Pic32Y + LineY)
 
                     End Using
+                    b3.Dispose()
 
                 End If
+                F1.Dispose()
+                b1.Dispose()
+                b2.Dispose()
             End If
         Catch ex As Exception
 
@@ -2462,8 +2570,12 @@ Partial Public Class Form1
                         g.DrawString(TextBox33.Text, F2, b1, Pic34X + LineY, Pic34Y + LineY)
 
                     End Using
+                    b3.Dispose()
 
                 End If
+                F1.Dispose()
+                b1.Dispose()
+                b2.Dispose()
             End If
         Catch ex As Exception
 
@@ -2528,8 +2640,12 @@ Partial Public Class Form1
                         g.DrawString(TextBox26.Text, F2, b1, Pic35X + LineY, Pic35Y + LineY)
 
                     End Using
+                    b3.Dispose()
 
                 End If
+                F1.Dispose()
+                b1.Dispose()
+                b2.Dispose()
             End If
         Catch ex As Exception
 
@@ -2596,8 +2712,12 @@ Partial Public Class Form1
                         g.DrawString(TextBox124.Text, F2, b1, Pic36X + LineY, Pic36Y + LineY)
 
                     End Using
+                    b3.Dispose()
 
                 End If
+                F1.Dispose()
+                b1.Dispose()
+                b2.Dispose()
             End If
         Catch ex As Exception
 
@@ -2662,8 +2782,12 @@ Partial Public Class Form1
                         g.DrawString(TextBox27.Text, F2, b1, Pic37X + LineY, Pic37Y + LineY)
 
                     End Using
+                    b3.Dispose()
 
                 End If
+                F1.Dispose()
+                b1.Dispose()
+                b2.Dispose()
             End If
         Catch ex As Exception
 
@@ -2729,8 +2853,12 @@ Partial Public Class Form1
                         Next
                         g.DrawString(Free_TextBox1.Text, F2, b1, Pic38X + LineY, Pic38Y + LineY)
                     End Using
+                    b3.Dispose()
 
                 End If
+                F1.Dispose()
+                b1.Dispose()
+                b2.Dispose()
             End If
 
 
@@ -2799,8 +2927,12 @@ Partial Public Class Form1
                         Next
                         g.DrawString(Free_TextBox2.Text, F2, b1, Pic39X + LineY, Pic39Y + LineY)
                     End Using
+                    b3.Dispose()
 
                 End If
+                F1.Dispose()
+                b1.Dispose()
+                b2.Dispose()
             End If
         Catch ex As Exception
 
@@ -2901,8 +3033,8 @@ Partial Public Class Form1
 
                     ' TextBox160 and TextBox161 are turned into Integer by implicit conversion, so
                     ' non-numeric text throws. The Catch at the end of this block then also skips
-                    ' Label45, the disposal of g and the refresh, because they sit in the same
-                    ' Try.
+                    ' Label45 and the refresh, because they sit in the same Try, and releases g
+                    ' itself.
                     Dim TX70 As Integer = TextBox160.Text
                     Dim TY70 As Integer = TextBox161.Text
                     ' TY7 goes in the x slot and TX7 in the y slot of every call below. So
@@ -3066,6 +3198,7 @@ Partial Public Class Form1
             ' so it covers anything placed there.
             Dim F3 As New Font("Microsoft Sans Serif", 8.25)
             g.DrawString(Label45.Text, F3, Brushes.Black, 0, 0)
+            F3.Dispose()
 
             ' g is released here, after the last draw. The next call only gets a new Graphics
             ' through the size branches at the top.
@@ -3075,9 +3208,10 @@ Partial Public Class Form1
             Me.Refresh()   ''2017-02-28
         Catch ex As Exception
             ' Reached for any failure in the grid, the label, the dispose or the refresh. Every
-            ' statement after the failing one in this Try is skipped, including releasing g.
+            ' statement after the failing one in this Try is skipped, so g is released here.
             MessageBox.Show("PictureBox1 Copy          Error ! !     " & vbCrLf &
                             "Error:" & ex.Message)
+            g.Dispose()
         End Try
 
     End Sub
