@@ -528,7 +528,7 @@ Partial Public Class Form1
                 End Using
             End If
             '-------------------------------------------------------------
-            Dim myFont3 As Font = New Font(fName, fSize)
+            Dim myFont3 As Font = New Font(fName, fSize, fStyle)
             ' This scratch bitmap is used only for measuring. Text longer than 580 px wraps, which
             ' makes the box taller instead of wider.
             Dim bmp As New Bitmap(580, 580)

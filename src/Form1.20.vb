@@ -73,7 +73,7 @@ Partial Public Class Form1
             ColorBrush.Dispose()
             ColorOutLine.Dispose()
 
-            Dim font As New Font(fntName, fntSize)
+            Dim font As New Font(fntName, fntSize, fntstyle)
             Dim controlBounds As New Bitmap(580, 580)
             Dim strFormat As New StringFormat()
             Dim maxWidth As Integer = 580
@@ -81,8 +81,7 @@ Partial Public Class Form1
 
             gr.DrawString(TextBox5.Text, font, Brushes.Black, 0, 0, strFormat)
             ' Measurement wraps at maxWidth, so text longer than 580 pixels makes the box taller,
-            ' not wider. The measuring font has no bold, italic or underline style and no "To"
-            ' prefix.
+            ' not wider. The measuring font has the caption's style but no "To" prefix.
             Dim sz As SizeF = gr.MeasureString(TextBox5.Text, font, maxWidth, strFormat)
             gr.Dispose()
             controlBounds.Dispose()

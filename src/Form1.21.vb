@@ -154,7 +154,7 @@ Partial Public Class Form1
             End If
 
             'サイズを変更するために、何もペイントされていないPictureBoxを用意する
-            Dim myDummyFont As New Font(MyFontName, MyFontSize)
+            Dim myDummyFont As New Font(MyFontName, MyFontSize, FontStyles)
             Dim dbmp As New Bitmap(580, 580)
             Dim sf As New StringFormat()
             Dim dummyW As Integer = 580

@@ -449,7 +449,7 @@ Partial Public Class Form1
 
 
             '- - -
-            Dim _font As Font = New Font(aaa, ddd)
+            Dim _font As Font = New Font(aaa, ddd, _fs)
 
 
             Dim bmptemp1 As New Bitmap(580, 580)
@@ -562,7 +562,7 @@ Partial Public Class Form1
 
 
             '---
-            Dim _font As Font = New Font(aaa, ddd)
+            Dim _font As Font = New Font(aaa, ddd, _fs)
 
             Dim bmptemp1 As New Bitmap(580, 580)
             Dim sf4 As New StringFormat()

@@ -94,9 +94,9 @@ Partial Public Class Form1
             fonto.Dispose()
             foreb.Dispose()
             backb.Dispose()
-            ' The box is sized from a regular-style measurement. Bold, italic, underline, the
-            ' outline width and the (x,y) or lx offsets do not count towards the size.
-            font4 = New Font(fontname, fontsize)
+            ' The box is sized from a measurement in the text's style. The outline width and the
+            ' (x,y) or lx offsets do not count towards the size.
+            font4 = New Font(fontname, fontsize, font)
             mem = New Bitmap(580, 580)
             mem_sf = New StringFormat()
             i = 580
@@ -226,7 +226,7 @@ Partial Public Class Form1
             fonto.Dispose()
             foreb.Dispose()
             backb.Dispose()
-            font4 = New Font(fontname, fontsize)
+            font4 = New Font(fontname, fontsize, font)
             mem = New Bitmap(580, 580)
             mem_sf = New StringFormat()
             i = 580
@@ -316,7 +316,7 @@ Partial Public Class Form1
             fonto.Dispose()
             foreb.Dispose()
             backb.Dispose()
-            font4 = New Font(fontname, fontsize)
+            font4 = New Font(fontname, fontsize, font)
             mem = New Bitmap(580, 580)
             mem_sf = New StringFormat()
             i = 580
@@ -428,7 +428,7 @@ Partial Public Class Form1
             fonto.Dispose()
             foreb.Dispose()
             backb.Dispose()
-            font4 = New Font(fontname, fontsize)
+            font4 = New Font(fontname, fontsize, font)
             mem = New Bitmap(580, 580)
             mem_sf = New StringFormat()
             i = 580
@@ -518,7 +518,7 @@ Partial Public Class Form1
             fonto.Dispose()
             foreb.Dispose()
             backb.Dispose()
-            font4 = New Font(fontname, fontsize)
+            font4 = New Font(fontname, fontsize, font)
             mem = New Bitmap(580, 580)
             mem_sf = New StringFormat()
             i = 580

@@ -166,7 +166,7 @@ Partial Public Class Form1
                 End Using
                 bb.Dispose()
             End If
-            Dim z As New Font(F, i)
+            Dim z As New Font(F, i, Style)
             Dim bitMap As New Bitmap(580, 580)
             Dim stringFormat As New StringFormat()
             Dim maxWidth As Integer = 580
@@ -296,7 +296,7 @@ Partial Public Class Form1
                 bb.Dispose()
 
             End If
-            Dim z As New Font(F, i)
+            Dim z As New Font(F, i, Style)
             Dim bitMap As New Bitmap(580, 580)
             Dim stringFormat As New StringFormat()
             Dim maxWidth As Integer = 580
@@ -375,7 +375,7 @@ Partial Public Class Form1
                 End Using
                 bb.Dispose()
             End If
-            Dim z As New Font(F, i)
+            Dim z As New Font(F, i, Style)
             Dim bitMap As New Bitmap(580, 580)
             Dim stringFormat As New StringFormat()
             Dim maxWidth As Integer = 580

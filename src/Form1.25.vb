@@ -397,9 +397,9 @@ Partial Public Class Form1
             Brush1.Dispose()
             Brush2.Dispose()
 
-            ' The size is measured with the plain style at the same size, with a 580-pixel wrap
+            ' The size is measured with the same style and size, with a 580-pixel wrap
             ' width. Outline spread and offsets are not added, only the 3-pixel margin.
-            aFont = New Font(MyFont1, MySize1)
+            aFont = New Font(MyFont1, MySize1, myFontStyle)
             b = New Bitmap(580, 580)
             sFormat = New StringFormat
             Dim MaxWidth As Integer = 580

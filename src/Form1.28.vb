@@ -78,10 +78,10 @@ Partial Public Class Form1
                 myTransparentBrush.Dispose()
             End If
 
-            ' The size is measured with the name and size only, on a 580x580 scratch bitmap. The
+            ' The size is measured with the name, size and style, on a 580x580 scratch bitmap. The
             ' 580 width lets MeasureString wrap longer text. The box gets 3 pixels of slack on
             ' each axis.
-            Dim ff As New Font(fontName, fontSize)
+            Dim ff As New Font(fontName, fontSize, FontStyle)
             Dim MyImagexx As Bitmap
             MyImagexx = New Bitmap(580, 580)
             Dim Sf1 As New StringFormat
@@ -168,7 +168,7 @@ Partial Public Class Form1
                 myTransparentBrush.Dispose()
             End If
 
-            Dim ff As New Font(fontName, fontSize)
+            Dim ff As New Font(fontName, fontSize, FontStyle)
             Dim MyImagexx As Bitmap
             MyImagexx = New Bitmap(580, 580)
             Dim Sf1 As New StringFormat

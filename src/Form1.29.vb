@@ -331,9 +331,8 @@ Partial Public Class Form1
 
             'measure QTH
             Dim f As Font
-            ' This font is built without font_style, so the measured size reflects the regular
-            ' face.
-            f = New Font(nameText, sizeText)
+            ' This font is built with font_style, so the measured size reflects the styled face.
+            f = New Font(nameText, sizeText, font_style)
 
             ' Measuring happens on an off-screen 580x580 bitmap, independent of the box's current
             ' size, so the box can grow or shrink to fit the text.
@@ -428,7 +427,7 @@ Partial Public Class Form1
 
             'measure Qsl
             Dim f As Font
-            f = New Font(nameText, sizeText)
+            f = New Font(nameText, sizeText, font_style)
 
             Dim bm As New Bitmap(580, 580)
             Dim frmt As New StringFormat

@@ -83,15 +83,15 @@ Partial Public Class Form1
                 End Using
                 End Using
             End If
-            Using F2 As Font = New Font(F1Name, F1Size)
+            Using F2 As Font = New Font(F1Name, F1Size, FS)
                 ' The bitmap only supplies a Graphics to measure with, and FW matches its width.
                 Using bmp As Bitmap = New Bitmap(580, 580) '定义一个绘图区域
                 Using sf As StringFormat = New StringFormat() ' stringformate类
                 Dim FW As Integer = 580 ' 矩形框宽
                 Using g As Graphics = Graphics.FromImage(bmp) ' 创建Graphics类
                 g.DrawString(TextBox33.Text, F2, Brushes.Black, 0, 0, sf)
-                ' The panel is sized from this measurement. It uses the regular style and wraps at
-                ' FW = 580 px, and only the fixed 3 px margin below has to cover bold, italic, the
+                ' The panel is sized from this measurement. It uses the text's style and wraps at
+                ' FW = 580 px, and only the fixed 3 px margin below has to cover the
                 ' shadow offset or the outline spread. Example: a measured 120.4 x 18.6 gives a
                 ' 123 x 22 panel.
                 Dim SZ As SizeF = g.MeasureString(TextBox33.Text, F2, FW, sf)
@@ -238,7 +238,7 @@ Partial Public Class Form1
                 End Using
                 End Using
             End If
-            Using F2 As Font = New Font(F1Name, F1Size)
+            Using F2 As Font = New Font(F1Name, F1Size, FS)
                 Using bmp As Bitmap = New Bitmap(580, 580) '定义一个绘图区域
                 Using sf As StringFormat = New StringFormat() ' stringformate类
                 Dim FW As Integer = 580 ' 矩形框宽
@@ -322,7 +322,7 @@ Partial Public Class Form1
                 End Using
                 End Using
             End If
-            Using F2 As Font = New Font(F1Name, F1Size)
+            Using F2 As Font = New Font(F1Name, F1Size, FS)
                 Using bmp As Bitmap = New Bitmap(580, 580) '定义一个绘图区域
                 Using sf As StringFormat = New StringFormat() ' stringformate类
                 Dim FW As Integer = 580 ' 矩形框宽
@@ -399,7 +399,7 @@ Partial Public Class Form1
                 End Using
                 End Using
             End If
-            Using F2 As Font = New Font(F1Name, F1Size)
+            Using F2 As Font = New Font(F1Name, F1Size, FS)
                 Using bmp As Bitmap = New Bitmap(580, 580) '定义一个绘图区域
                 Using sf As StringFormat = New StringFormat() ' stringformate类
                 Dim FW As Integer = 580 ' 矩形框宽
@@ -530,7 +530,7 @@ Partial Public Class Form1
                 End Using
                 End Using
             End If
-            Using F2 As Font = New Font(F1Name, F1Size)
+            Using F2 As Font = New Font(F1Name, F1Size, FS)
                 Using bmp As Bitmap = New Bitmap(580, 580) '定义一个绘图区域
                 Using sf As StringFormat = New StringFormat() ' stringformate类
                 Dim FW As Integer = 580 ' 矩形框宽

@@ -357,9 +357,9 @@ Partial Public Class Form1
             bTextfrontColor.Dispose()
             bTextbackColor.Dispose()
 
-            ' The box is sized from a measurement that uses only the font name and size, plus a 3
-            ' px margin. Bold, italic or a wide outline can take more room than this.
-            Dim f As Font = New Font(FName, FSize) ' フォント
+            ' The box is sized from a measurement that uses the font name, size and style, plus a 3
+            ' px margin. A wide outline can take more room than this.
+            Dim f As Font = New Font(FName, FSize, MyfontStyle) ' フォント
             Dim bmp As New Bitmap(580, 580)    '仮画像
             Dim fmt As New StringFormat() '文字フォーマット
             '文字列描画幅
