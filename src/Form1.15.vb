@@ -333,7 +333,7 @@ Partial Public Class Form1
                 If TextBox210.Text = "ff008040" Then TextBox210.Text = "Teal"
                 If TextBox210.Text = "ff004040" Then TextBox210.Text = "Black" '----
                 If TextBox210.Text = "ff80ffff" Then TextBox210.Text = "Skyblue"
-                If TextBox210.Text = "ff004080" Then TextBox210.Text = "DarkGreen"
+                If TextBox210.Text = "ff004080" Then TextBox210.Text = "DarkBlue"
                 If TextBox210.Text = "ff408080" Then TextBox210.Text = "DarkOliveGreen"
                 If TextBox210.Text = "ff0080ff" Then TextBox210.Text = "Blue"
                 If TextBox210.Text = "ff0080c0" Then TextBox210.Text = "DeepSkyBlue"

@@ -136,7 +136,7 @@ Partial Public Class Form1
                 If My_TextBox8.Text = "ff008040" Then : My_TextBox8.Text = "Teal" : End If
                 If My_TextBox8.Text = "ff004040" Then : My_TextBox8.Text = "Black" : End If
                 If My_TextBox8.Text = "ff80ffff" Then : My_TextBox8.Text = "Skyblue" : End If
-                If My_TextBox8.Text = "ff004080" Then : My_TextBox8.Text = "DarkGreen" : End If
+                If My_TextBox8.Text = "ff004080" Then : My_TextBox8.Text = "DarkBlue" : End If
                 If My_TextBox8.Text = "ff408080" Then : My_TextBox8.Text = "DarkOliveGreen" : End If
                 If My_TextBox8.Text = "ff0080ff" Then : My_TextBox8.Text = "Blue" : End If
                 If My_TextBox8.Text = "ff0080c0" Then : My_TextBox8.Text = "DeepSkyBlue" : End If
@@ -183,7 +183,7 @@ Partial Public Class Form1
                 If My_TextBox9.Text = "ff008040" Then : My_TextBox9.Text = "Teal" : End If
                 If My_TextBox9.Text = "ff004040" Then : My_TextBox9.Text = "Black" : End If
                 If My_TextBox9.Text = "ff80ffff" Then : My_TextBox9.Text = "Skyblue" : End If
-                If My_TextBox9.Text = "ff004080" Then : My_TextBox9.Text = "DarkGreen" : End If
+                If My_TextBox9.Text = "ff004080" Then : My_TextBox9.Text = "DarkBlue" : End If
                 If My_TextBox9.Text = "ff408080" Then : My_TextBox9.Text = "DarkOliveGreen" : End If
                 If My_TextBox9.Text = "ff0080ff" Then : My_TextBox9.Text = "Blue" : End If
                 If My_TextBox9.Text = "ff0080c0" Then : My_TextBox9.Text = "DeepSkyBlue" : End If

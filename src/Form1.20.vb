@@ -248,7 +248,7 @@ Partial Public Class Form1
                 If Ur_TextBox8.Text = "ff004040" Then Ur_TextBox8.Text = "Black"
 
                 If Ur_TextBox8.Text = "ff80ffff" Then Ur_TextBox8.Text = "Skyblue"
-                If Ur_TextBox8.Text = "ff004080" Then Ur_TextBox8.Text = "DarkGreen"
+                If Ur_TextBox8.Text = "ff004080" Then Ur_TextBox8.Text = "DarkBlue"
                 If Ur_TextBox8.Text = "ff408080" Then Ur_TextBox8.Text = "DarkOliveGreen"
 
                 If Ur_TextBox8.Text = "ff0080ff" Then Ur_TextBox8.Text = "Blue"
@@ -300,7 +300,7 @@ Partial Public Class Form1
                 If Ur_TextBox9.Text = "ff004040" Then Ur_TextBox9.Text = "Black"
 
                 If Ur_TextBox9.Text = "ff80ffff" Then Ur_TextBox9.Text = "Skyblue"
-                If Ur_TextBox9.Text = "ff004080" Then Ur_TextBox9.Text = "DarkGreen"
+                If Ur_TextBox9.Text = "ff004080" Then Ur_TextBox9.Text = "DarkBlue"
                 If Ur_TextBox9.Text = "ff408080" Then Ur_TextBox9.Text = "DarkOliveGreen"
 
                 If Ur_TextBox9.Text = "ff0080ff" Then Ur_TextBox9.Text = "Blue"

@@ -33,7 +33,7 @@ Partial Public Class Form1
                 If ALL_TextBox9.Text = "ff008040" Then ALL_TextBox9.Text = "Teal"
                 If ALL_TextBox9.Text = "ff004040" Then ALL_TextBox9.Text = "Black"
                 If ALL_TextBox9.Text = "ff80ffff" Then ALL_TextBox9.Text = "Skyblue"
-                If ALL_TextBox9.Text = "ff004080" Then ALL_TextBox9.Text = "Navy"
+                If ALL_TextBox9.Text = "ff004080" Then ALL_TextBox9.Text = "DarkBlue"
                 If ALL_TextBox9.Text = "ff408080" Then ALL_TextBox9.Text = "DarkOliveGreen"
                 If ALL_TextBox9.Text = "ff0080ff" Then ALL_TextBox9.Text = "Blue"
                 If ALL_TextBox9.Text = "ff0080c0" Then ALL_TextBox9.Text = "DeepSkyBlue"

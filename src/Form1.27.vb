@@ -74,7 +74,7 @@ Partial Public Class Form1
                     Rig_TextBox9.Text = "Skyblue"
                 End If
                 If Rig_TextBox9.Text = "ff004080" Then
-                    Rig_TextBox9.Text = "DarkGreen"
+                    Rig_TextBox9.Text = "DarkBlue"
                 End If
                 If Rig_TextBox9.Text = "ff408080" Then
                     Rig_TextBox9.Text = "DarkOliveGreen"

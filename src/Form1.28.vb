@@ -421,7 +421,7 @@ Partial Public Class Form1
                 If Qth_TextBox8.Text = "ff004040" Then Qth_TextBox8.Text = "Black"
 
                 If Qth_TextBox8.Text = "ff80ffff" Then Qth_TextBox8.Text = "Skyblue"
-                If Qth_TextBox8.Text = "ff004080" Then Qth_TextBox8.Text = "DarkGreen"
+                If Qth_TextBox8.Text = "ff004080" Then Qth_TextBox8.Text = "DarkBlue"
                 If Qth_TextBox8.Text = "ff408080" Then Qth_TextBox8.Text = "DarkOliveGreen"
                 If Qth_TextBox8.Text = "ff0080ff" Then Qth_TextBox8.Text = "Blue"
                 If Qth_TextBox8.Text = "ff0080c0" Then Qth_TextBox8.Text = "DeepSkyBlue"

@@ -45,7 +45,7 @@ Partial Public Class Form1
                 If Qth_TextBox9.Text = "ff008040" Then Qth_TextBox9.Text = "Teal"
                 If Qth_TextBox9.Text = "ff004040" Then Qth_TextBox9.Text = "Black"
                 If Qth_TextBox9.Text = "ff80ffff" Then Qth_TextBox9.Text = "Skyblue"
-                If Qth_TextBox9.Text = "ff004080" Then Qth_TextBox9.Text = "DarkGreen"
+                If Qth_TextBox9.Text = "ff004080" Then Qth_TextBox9.Text = "DarkBlue"
                 If Qth_TextBox9.Text = "ff408080" Then Qth_TextBox9.Text = "DarkOliveGreen"
                 If Qth_TextBox9.Text = "ff0080ff" Then Qth_TextBox9.Text = "Blue"
                 If Qth_TextBox9.Text = "ff0080c0" Then Qth_TextBox9.Text = "DeepSkyBlue"

@@ -230,7 +230,7 @@ Partial Public Class Form1
             Case "ff00ff80" : Return "MediumSpringGreen"
             Case "ff008040" : Return "Teal"
             Case "ff80ffff" : Return "Skyblue"
-            Case "ff004080" : Return "DarkGreen"
+            Case "ff004080" : Return "DarkBlue"
             Case "ff408080" : Return "DarkOliveGreen"
             Case "ff0080ff" : Return "Blue"
             Case "ff0080c0" : Return "DeepSkyBlue"
