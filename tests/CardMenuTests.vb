@@ -44,6 +44,37 @@ Public Class CardMenuTests
     End Sub
 
     <Fact>
+    Public Sub CardFrame_OfWidthOneLiesOnTheCardEdges_AndABadWidthSkipsOnlyTheFrame()
+        Dim f = Ui.Main()
+        Dim boxes As New List(Of String)
+        Ui.Do(Sub()
+                  f.CheckBox13.Checked = True
+                  f.CheckBox14.Checked = False
+                  f.CheckBox18.Checked = True
+                  f.TextBox163.Text = "1"
+                  f.TextBox210.Text = "Red"
+                  f.PictureBox1.Image = New Bitmap(583, 397)
+                  Ui.Invoke(f, "QSLp_Print_SET")
+                  Dim card = DirectCast(f.PictureBox1.Image, Bitmap)
+                  Assert.Equal(Color.Red.ToArgb(), card.GetPixel(582, 200).ToArgb())
+                  Assert.Equal(Color.Red.ToArgb(), card.GetPixel(300, 396).ToArgb())
+              End Sub)
+        Dim printed = Ui.Run(Function()
+                                 f.TextBox163.Text = "x"
+                                 f.PictureBox1.Image = New Bitmap(583, 397)
+                                 Ui.Invoke(f, "QSLp_Print_SET")
+                                 Return DirectCast(f.PictureBox1.Image, Bitmap)
+                             End Function, boxes)
+        Assert.StartsWith("Picture1 Rectangle", Assert.Single(boxes))
+        ' The last step still ran: Label45's text stands in the top left corner.
+        Assert.Contains(Linq.Enumerable.Range(0, 400), Function(i) printed.GetPixel(i Mod 40, i \ 40).A > 0)
+        Ui.Do(Sub()
+                  f.TextBox163.Text = "1"
+                  f.CheckBox18.Checked = False
+              End Sub)
+    End Sub
+
+    <Fact>
     Public Sub PicLoadButtonAndFileLoadItem_PutThePickedPictureOnTheCardAndKeepItsFolder()
         Dim f = Ui.Main()
         Dim dir = Ui.NewAppFolder()

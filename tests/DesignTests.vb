@@ -29,6 +29,7 @@ Public Class DesignTests
         Assert.Contains("0928-1010p.ini", Assert.Single(boxes))
         Assert.True(IO.File.Exists(IO.Path.Combine(folder, "0928-1010p.ini")))
         Assert.True(IO.File.Exists(IO.Path.Combine(folder, "QSL", "White.bmp")))
+        Assert.True(IO.File.Exists(IO.Path.Combine(folder, "QSLpBMP", "QSL", "White.bmp")))
         Assert.True(IO.Directory.Exists(IO.Path.Combine(folder, "QSLpSave")))
         Assert.True(IO.Directory.Exists(IO.Path.Combine(folder, "Email_AD")))
         Ui.Do(Sub()

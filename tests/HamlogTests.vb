@@ -61,6 +61,19 @@ Public Class HamlogTests
                   GetType(Form1).GetMethod("WndProc", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f, {m})
                   Marshal.FreeHGlobal(p)
                   Assert.Equal("JA1YYY" & vbCrLf & "26/12/14", f.TextBox19.Text)
+                  ' What Windows hands a process of this bitness: dwData is pointer-sized, then cbData, then lpData.
+                  Assert.Equal(IntPtr.Size * 3, Marshal.SizeOf(GetType(Form1.COPYDATASTRUCT)))
+                  Dim text = Marshal.StringToHGlobalAnsi("JA1XXX")
+                  p = Marshal.AllocHGlobal(IntPtr.Size * 3)
+                  Marshal.WriteIntPtr(p, 0, New IntPtr(118))
+                  Marshal.WriteInt32(p, IntPtr.Size, 7)
+                  Marshal.WriteIntPtr(p, IntPtr.Size * 2, text)
+                  Dim args = {CObj(Message.Create(f.Handle, &H4A, IntPtr.Zero, p))}
+                  GetType(Form1).GetMethod("WndProc", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f, args)
+                  Marshal.FreeHGlobal(p)
+                  Marshal.FreeHGlobal(text)
+                  Assert.Equal("JA1XXX", f.TextBox19.Text)
+                  Assert.Equal(New IntPtr(1), DirectCast(args(0), Message).Result)
                   f.CheckBox46.Checked = False
               End Sub)
     End Sub

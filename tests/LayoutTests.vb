@@ -78,4 +78,38 @@ Public Class LayoutTests
               End Sub)
     End Sub
 
+    <Fact>
+    Public Sub OnOffBoxes_SwitchBothWays_AndTheHelpModeBoxesKeepTheOneTicked()
+        Dim f = Ui.Main()
+        Ui.Do(Sub()
+                  f.Qth_CheckBox1.Checked = False
+                  f.Qth_CheckBox1.Checked = True
+                  Assert.Equal("_ON", f.Label95.Text)
+                  f.Qsl_CheckBox1.Checked = True
+                  f.Qsl_CheckBox1.Checked = False
+                  Assert.False(f.Qsl_CheckBox1.Checked)
+                  Assert.False(f.NumericUpDown11.Enabled)
+                  f.Qsl_CheckBox1.Checked = True
+                  f.Qth_CheckBox3.Checked = True
+                  Ui.MouseClick(f.Qth_CheckBox3)
+                  Assert.True(f.CheckBox11.Checked)
+                  f.Qth_CheckBox3.Checked = False
+                  Ui.MouseClick(f.Qth_CheckBox3)
+                  Assert.False(f.CheckBox11.Checked)
+                  f.TabControl4.SelectedIndex = 1
+                  f.Rig_CheckBox1.Checked = False
+                  f.Rig_CheckBox1.Checked = True
+                  Assert.True(f.TextBoxRig2A.Enabled)
+                  f.CheckBox63.Checked = True
+                  f.CheckBox64.Checked = True
+                  Assert.True(f.CheckBox64.Checked)
+                  Assert.True(f.ToolTip1.Active)
+                  f.CheckBox65.Checked = True
+                  Assert.True(f.CheckBox65.Checked)
+                  Assert.False(f.CheckBox64.Checked)
+                  Assert.True(f.ToolTip2.Active)
+                  Assert.False(f.ToolTip1.Active)
+              End Sub)
+    End Sub
+
 End Class

@@ -35,6 +35,11 @@ Public Class MailTests
                   Assert.True(f.Button51.Enabled)
                   If f.Button54.Text = "_QSLp.bmp" Then Ui.MouseClick(f.Button54)
                   Assert.Equal("_QSLp.jpg", f.Button54.Text)
+                  ' The priority boxes act as one group: ticking High clears Normal and stays ticked.
+                  f.CheckBox61.Checked = True
+                  f.CheckBox60.Checked = True
+                  Assert.True(f.CheckBox60.Checked)
+                  Assert.False(f.CheckBox61.Checked)
                   Ui.MouseClick(f.Button50)
               End Sub)
         Dim name = Ui.Run(Function() Ui.Field(Of String)(f, "E_QSLp_Name"))
@@ -44,6 +49,7 @@ Public Class MailTests
         Dim mail = smtp.Received()
         Assert.Contains("RCPT TO:<ja1yyy@example.com>", mail)
         Assert.Contains("Subject: QSLp from JA1ZZZ", mail)
+        Assert.Contains("X-Priority: 1", mail)
         Assert.Equal(saved, smtp.Attachment(name))
     End Sub
 
