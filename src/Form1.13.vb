@@ -376,24 +376,24 @@ Partial Public Class Form1
             End If
             request.Method = WebRequestMethods.Ftp.UploadFile
             Using upStream = request.GetRequestStream()
-            Using fileStream = New FileStream(upfilePath, FileMode.Open, FileAccess.Read)
+                Using fileStream = New FileStream(upfilePath, FileMode.Open, FileAccess.Read)
 
-            Dim mbyt(1023) As Byte
-            Dim size As Integer
+                    Dim mbyt(1023) As Byte
+                    Dim size As Integer
 
-            Do
-                size = fileStream.Read(mbyt, 0, mbyt.Length)
-                ' Read returns 0 only at end of file. A shorter read is written with its real
-                ' size.
-                If size = 0 Then Exit Do
-                upStream.Write(mbyt, 0, size)
-            Loop
+                    Do
+                        size = fileStream.Read(mbyt, 0, mbyt.Length)
+                        ' Read returns 0 only at end of file. A shorter read is written with its real
+                        ' size.
+                        If size = 0 Then Exit Do
+                        upStream.Write(mbyt, 0, size)
+                    Loop
 
-            fileStream.Close()
-            ' Both streams must be closed before GetResponse. FtpWebRequest reads the server's
-            ' completion reply only after the request stream is closed.
-            upStream.Close()
-            End Using
+                    fileStream.Close()
+                    ' Both streams must be closed before GetResponse. FtpWebRequest reads the server's
+                    ' completion reply only after the request stream is closed.
+                    upStream.Close()
+                End Using
             End Using
 
             ' The response is fetched and disposed only to wait for the transfer reply. An FTP

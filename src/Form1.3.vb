@@ -235,58 +235,58 @@ Partial Public Class Form1   'Part_1
                                              & "Error:" & ex.Message)
 
             Try
-            Dim exists_QSL As Boolean = Directory.Exists(MyPath_exe + "\QSL")
-            If exists_QSL = False Then
-                My.Computer.FileSystem.CreateDirectory(MyPath_exe + "\QSL")
-                My.Computer.FileSystem.CopyDirectory(MyPath_BMP + "\QSL", MyPath_exe + "\QSL", True)
-            End If
+                Dim exists_QSL As Boolean = Directory.Exists(MyPath_exe + "\QSL")
+                If exists_QSL = False Then
+                    My.Computer.FileSystem.CreateDirectory(MyPath_exe + "\QSL")
+                    My.Computer.FileSystem.CopyDirectory(MyPath_BMP + "\QSL", MyPath_exe + "\QSL", True)
+                End If
 
-            Dim exists_QSLpSave As Boolean = Directory.Exists(MyPath_exe + "\QSLpSave")
-            If exists_QSLpSave = False Then
-                My.Computer.FileSystem.CreateDirectory(MyPath_exe + "\QSLpSave")
-            End If
+                Dim exists_QSLpSave As Boolean = Directory.Exists(MyPath_exe + "\QSLpSave")
+                If exists_QSLpSave = False Then
+                    My.Computer.FileSystem.CreateDirectory(MyPath_exe + "\QSLpSave")
+                End If
 
-            Dim exists_EmailAD As Boolean = Directory.Exists(MyPath_exe + "\Email_AD")
-            If exists_EmailAD = False Then
-                My.Computer.FileSystem.CreateDirectory(MyPath_exe + "\Email_AD")
-            End If
-
-
-            Dim exists_qslp As Boolean = File.Exists(MyPath_exe + "\1010p.QSLp")
-            If exists_qslp = False Then
-                My.Computer.FileSystem.CopyFile(MyPath_BMP + "\1010p.QSLp", MyPath_exe + "\1010p.QSLp", True)
-            End If
-
-            'copyディレクトリへ　HELP用
-            Dim exists_qslpM As Boolean = File.Exists(MyPath_exe + "\1010pM.bmp")
-            If exists_qslpM = False Then
-                My.Computer.FileSystem.CopyFile(MyPath_BMP + "\1010pM.bmp", MyPath_exe + "\1010pM.bmp", True)
-            End If
-
-            'copyディレクトリへ　HELP用
-            Dim exists_qslpT As Boolean = File.Exists(MyPath_exe + "\1010pT.bmp")
-            If exists_qslpT = False Then
-                My.Computer.FileSystem.CopyFile(MyPath_BMP + "\1010pT.bmp", MyPath_exe + "\1010pT.bmp", True)
-            End If
+                Dim exists_EmailAD As Boolean = Directory.Exists(MyPath_exe + "\Email_AD")
+                If exists_EmailAD = False Then
+                    My.Computer.FileSystem.CreateDirectory(MyPath_exe + "\Email_AD")
+                End If
 
 
-            'copyディレクトリへ　HELP用
-            Dim exists_qslpH As Boolean = File.Exists(MyPath_exe + "\1010pH.bmp")
-            If exists_qslpH = False Then
-                My.Computer.FileSystem.CopyFile(MyPath_BMP + "\1010pH.bmp", MyPath_exe + "\1010pH.bmp", True)
-            End If
+                Dim exists_qslp As Boolean = File.Exists(MyPath_exe + "\1010p.QSLp")
+                If exists_qslp = False Then
+                    My.Computer.FileSystem.CopyFile(MyPath_BMP + "\1010p.QSLp", MyPath_exe + "\1010p.QSLp", True)
+                End If
 
-            'copyディレクトリへ　HELP用
-            Dim exists_qslpD40 As Boolean = File.Exists(MyPath_exe + "\1010pD40.bmp")
-            If exists_qslpD40 = False Then
-                My.Computer.FileSystem.CopyFile(MyPath_BMP + "\1010pD40.bmp", MyPath_exe + "\1010pD40.bmp", True)
-            End If
+                'copyディレクトリへ　HELP用
+                Dim exists_qslpM As Boolean = File.Exists(MyPath_exe + "\1010pM.bmp")
+                If exists_qslpM = False Then
+                    My.Computer.FileSystem.CopyFile(MyPath_BMP + "\1010pM.bmp", MyPath_exe + "\1010pM.bmp", True)
+                End If
 
-            'copyディレクトリへ　HELP用
-            Dim exists_qslpD42 As Boolean = File.Exists(MyPath_exe + "\1010pD42.bmp")
-            If exists_qslpD42 = False Then
-                My.Computer.FileSystem.CopyFile(MyPath_BMP + "\1010pD42.bmp", MyPath_exe + "\1010pD42.bmp", True)
-            End If
+                'copyディレクトリへ　HELP用
+                Dim exists_qslpT As Boolean = File.Exists(MyPath_exe + "\1010pT.bmp")
+                If exists_qslpT = False Then
+                    My.Computer.FileSystem.CopyFile(MyPath_BMP + "\1010pT.bmp", MyPath_exe + "\1010pT.bmp", True)
+                End If
+
+
+                'copyディレクトリへ　HELP用
+                Dim exists_qslpH As Boolean = File.Exists(MyPath_exe + "\1010pH.bmp")
+                If exists_qslpH = False Then
+                    My.Computer.FileSystem.CopyFile(MyPath_BMP + "\1010pH.bmp", MyPath_exe + "\1010pH.bmp", True)
+                End If
+
+                'copyディレクトリへ　HELP用
+                Dim exists_qslpD40 As Boolean = File.Exists(MyPath_exe + "\1010pD40.bmp")
+                If exists_qslpD40 = False Then
+                    My.Computer.FileSystem.CopyFile(MyPath_BMP + "\1010pD40.bmp", MyPath_exe + "\1010pD40.bmp", True)
+                End If
+
+                'copyディレクトリへ　HELP用
+                Dim exists_qslpD42 As Boolean = File.Exists(MyPath_exe + "\1010pD42.bmp")
+                If exists_qslpD42 = False Then
+                    My.Computer.FileSystem.CopyFile(MyPath_BMP + "\1010pD42.bmp", MyPath_exe + "\1010pD42.bmp", True)
+                End If
 
             Catch ex2 As Exception
             End Try

@@ -42,71 +42,71 @@ Partial Public Class Form1
             ' at its previous size.
             Dim F1Size As Single = Convert.ToSingle(ALL_TextBox2.Text)
             Using F As New Font(F1Name, F1Size, FS)
-            ' Color.FromName returns a fully transparent colour for a name it does not know, so
-            ' that layer disappears instead of failing.
-            Using BP_Black As New SolidBrush(Color.FromName(ALL_TextBox3.Text)) '黑色
-            Using B_White As New SolidBrush(Color.FromName(ALL_TextBox8.Text)) '白色
-            '-----------------------------------------
-            '-----------------------------------------
-            If ALL_CheckBox2.Checked = False Then '信封
-                'PictureBox34外轮廓  (非空心)
-                Dim SX As Integer = Convert.ToInt32(ALL_NumericUpDown1.Value) '数字菜单
-                Dim SY As Integer = Convert.ToInt32(ALL_NumericUpDown2.Value)
-                e.Graphics.TextRenderingHint = Drawing.Text.TextRenderingHint.AntiAlias '抗拒齿
-                ' This layer is drawn first, so it sits underneath. The ALL_TextBox3 colour goes
-                ' on top, offset by (SX, SY): with SX = 2 and SY = 3 the lower layer shows as a
-                ' fringe to the left and above. Negative values push the top layer past the left
-                ' or top edge, where it is clipped.
-                e.Graphics.DrawString(TextBox33.Text, F, B_White, 0, 0) '文字 白色
-                e.Graphics.DrawString(TextBox33.Text, F, BP_Black, SX, SY) '文字 黑色
-            Else
-                'PictureBox34外轮廓  (空心)
-                Dim SX = 2
-                Dim SY = 2
-                Using BP_Black_0 As New SolidBrush(Color.FromName(ALL_TextBox9.Text)) '空心颜色
-                Dim SX1 As Integer = Convert.ToInt32(ALL_NumericUpDown3.Value) '数字菜单
-                Dim SY1 As Integer = Convert.ToInt32(ALL_NumericUpDown4.Value)
-                e.Graphics.TextRenderingHint = Drawing.Text.TextRenderingHint.AntiAlias '抗拒齿
-                Using F_0 As New Font(F1Name, F1Size, FS) '空心
-                    ' Draws (2*SX1+1)^2 copies in the outline colour around the base point (2,2),
-                    ' so the cost grows with the square: SX1 = 2 gives 25 draws and spreads the
-                    ' outline 2 px each way. SX1 = 0 gives one copy under the text, and a negative
-                    ' value runs no iterations, so no outline appears.
-                    For i As Integer = -SX1 To SX1
-                        For j As Integer = -SX1 To SX1
-                            e.Graphics.DrawString(TextBox33.Text, F_0, BP_Black_0, SX + i, SY + j)
-                        Next
-                    Next
-                    ' The text goes on top of the outline and is shifted by SY1 on both axes, so
-                    ' ALL_NumericUpDown4 only moves it diagonally: SY1 = 1 draws it at (3,3).
-                    e.Graphics.DrawString(TextBox33.Text, F_0, BP_Black, SX + SY1, SY + SY1) '文字 黑色
+                ' Color.FromName returns a fully transparent colour for a name it does not know, so
+                ' that layer disappears instead of failing.
+                Using BP_Black As New SolidBrush(Color.FromName(ALL_TextBox3.Text)) '黑色
+                    Using B_White As New SolidBrush(Color.FromName(ALL_TextBox8.Text)) '白色
+                        '-----------------------------------------
+                        '-----------------------------------------
+                        If ALL_CheckBox2.Checked = False Then '信封
+                            'PictureBox34外轮廓  (非空心)
+                            Dim SX As Integer = Convert.ToInt32(ALL_NumericUpDown1.Value) '数字菜单
+                            Dim SY As Integer = Convert.ToInt32(ALL_NumericUpDown2.Value)
+                            e.Graphics.TextRenderingHint = Drawing.Text.TextRenderingHint.AntiAlias '抗拒齿
+                            ' This layer is drawn first, so it sits underneath. The ALL_TextBox3 colour goes
+                            ' on top, offset by (SX, SY): with SX = 2 and SY = 3 the lower layer shows as a
+                            ' fringe to the left and above. Negative values push the top layer past the left
+                            ' or top edge, where it is clipped.
+                            e.Graphics.DrawString(TextBox33.Text, F, B_White, 0, 0) '文字 白色
+                            e.Graphics.DrawString(TextBox33.Text, F, BP_Black, SX, SY) '文字 黑色
+                        Else
+                            'PictureBox34外轮廓  (空心)
+                            Dim SX = 2
+                            Dim SY = 2
+                            Using BP_Black_0 As New SolidBrush(Color.FromName(ALL_TextBox9.Text)) '空心颜色
+                                Dim SX1 As Integer = Convert.ToInt32(ALL_NumericUpDown3.Value) '数字菜单
+                                Dim SY1 As Integer = Convert.ToInt32(ALL_NumericUpDown4.Value)
+                                e.Graphics.TextRenderingHint = Drawing.Text.TextRenderingHint.AntiAlias '抗拒齿
+                                Using F_0 As New Font(F1Name, F1Size, FS) '空心
+                                    ' Draws (2*SX1+1)^2 copies in the outline colour around the base point (2,2),
+                                    ' so the cost grows with the square: SX1 = 2 gives 25 draws and spreads the
+                                    ' outline 2 px each way. SX1 = 0 gives one copy under the text, and a negative
+                                    ' value runs no iterations, so no outline appears.
+                                    For i As Integer = -SX1 To SX1
+                                        For j As Integer = -SX1 To SX1
+                                            e.Graphics.DrawString(TextBox33.Text, F_0, BP_Black_0, SX + i, SY + j)
+                                        Next
+                                    Next
+                                    ' The text goes on top of the outline and is shifted by SY1 on both axes, so
+                                    ' ALL_NumericUpDown4 only moves it diagonally: SY1 = 1 draws it at (3,3).
+                                    e.Graphics.DrawString(TextBox33.Text, F_0, BP_Black, SX + SY1, SY + SY1) '文字 黑色
+                                End Using
+                            End Using
+                        End If
+                        Using F2 As Font = New Font(F1Name, F1Size, FS)
+                            ' The bitmap only supplies a Graphics to measure with, and FW matches its width.
+                            Using bmp As Bitmap = New Bitmap(580, 580) '定义一个绘图区域
+                                Using sf As StringFormat = New StringFormat() ' stringformate类
+                                    Dim FW As Integer = 580 ' 矩形框宽
+                                    Using g As Graphics = Graphics.FromImage(bmp) ' 创建Graphics类
+                                        g.DrawString(TextBox33.Text, F2, Brushes.Black, 0, 0, sf)
+                                        ' The panel is sized from this measurement. It uses the text's style and wraps at
+                                        ' FW = 580 px, and only the fixed 3 px margin below has to cover the
+                                        ' shadow offset or the outline spread. Example: a measured 120.4 x 18.6 gives a
+                                        ' 123 x 22 panel.
+                                        Dim SZ As SizeF = g.MeasureString(TextBox33.Text, F2, FW, sf)
+                                        ' The new size applies after this paint has run, so the text drawn above was
+                                        ' clipped to the previous bounds.
+                                        PictureBox34.Width = CInt(SZ.Width + 3) '自适应宽度
+                                        PictureBox34.Height = CInt(SZ.Height + 3) '自适应宽度
+                                        ' Puts PictureBox14 back above this panel on every repaint.
+                                        PictureBox14.BringToFront() '生成键 置上
+                                    End Using
+                                End Using
+                            End Using
+                        End Using
+                    End Using
                 End Using
-                End Using
-            End If
-            Using F2 As Font = New Font(F1Name, F1Size, FS)
-                ' The bitmap only supplies a Graphics to measure with, and FW matches its width.
-                Using bmp As Bitmap = New Bitmap(580, 580) '定义一个绘图区域
-                Using sf As StringFormat = New StringFormat() ' stringformate类
-                Dim FW As Integer = 580 ' 矩形框宽
-                Using g As Graphics = Graphics.FromImage(bmp) ' 创建Graphics类
-                g.DrawString(TextBox33.Text, F2, Brushes.Black, 0, 0, sf)
-                ' The panel is sized from this measurement. It uses the text's style and wraps at
-                ' FW = 580 px, and only the fixed 3 px margin below has to cover the
-                ' shadow offset or the outline spread. Example: a measured 120.4 x 18.6 gives a
-                ' 123 x 22 panel.
-                Dim SZ As SizeF = g.MeasureString(TextBox33.Text, F2, FW, sf)
-                ' The new size applies after this paint has run, so the text drawn above was
-                ' clipped to the previous bounds.
-                PictureBox34.Width = CInt(SZ.Width + 3) '自适应宽度
-                PictureBox34.Height = CInt(SZ.Height + 3) '自适应宽度
-                ' Puts PictureBox14 back above this panel on every repaint.
-                PictureBox14.BringToFront() '生成键 置上
-                End Using
-                End Using
-                End Using
-            End Using
-            End Using
-            End Using
             End Using
         Catch ex As Exception
         End Try
@@ -209,52 +209,52 @@ Partial Public Class Form1
             Dim F1Name As String = ALL_TextBox1.Text
             Dim F1Size As Single = Convert.ToSingle(ALL_TextBox2.Text)
             Using F As New Font(F1Name, F1Size, FS)
-            Using BP_Black As New SolidBrush(Color.FromName(ALL_TextBox3.Text)) '黑色
-            Using B_White As New SolidBrush(Color.FromName(ALL_TextBox8.Text)) '白色
-            '-----------------------------------------
-            '-----------------------------------------
-            If ALL_CheckBox2.Checked = False Then '信封
-                'PictureBox34外轮廓  (非空心)
-                Dim SX As Integer = Convert.ToInt32(ALL_NumericUpDown1.Value) '数字菜单
-                Dim SY As Integer = Convert.ToInt32(ALL_NumericUpDown2.Value)
-                e.Graphics.TextRenderingHint = Drawing.Text.TextRenderingHint.AntiAlias '抗拒齿
-                e.Graphics.DrawString(TextBox26.Text, F, B_White, 0, 0) '文字 白色
-                e.Graphics.DrawString(TextBox26.Text, F, BP_Black, SX, SY) '文字 黑色
-            Else
-                'PictureBox34外轮廓  (空心)
-                Dim SX = 2
-                Dim SY = 2
-                Using BP_Black_0 As New SolidBrush(Color.FromName(ALL_TextBox9.Text)) '空心颜色
-                Dim SX1 As Integer = Convert.ToInt32(ALL_NumericUpDown3.Value) '数字菜单
-                Dim SY1 As Integer = Convert.ToInt32(ALL_NumericUpDown4.Value)
-                e.Graphics.TextRenderingHint = Drawing.Text.TextRenderingHint.AntiAlias '抗拒齿
-                Using F_0 As New Font(F1Name, F1Size, FS) '空心
-                    For i As Integer = -SX1 To SX1
-                        For j As Integer = -SX1 To SX1
-                            e.Graphics.DrawString(TextBox26.Text, F_0, BP_Black_0, SX + i, SY + j)
-                        Next
-                    Next
-                    e.Graphics.DrawString(TextBox26.Text, F_0, BP_Black, SX + SY1, SY + SY1) '文字 黑色
+                Using BP_Black As New SolidBrush(Color.FromName(ALL_TextBox3.Text)) '黑色
+                    Using B_White As New SolidBrush(Color.FromName(ALL_TextBox8.Text)) '白色
+                        '-----------------------------------------
+                        '-----------------------------------------
+                        If ALL_CheckBox2.Checked = False Then '信封
+                            'PictureBox34外轮廓  (非空心)
+                            Dim SX As Integer = Convert.ToInt32(ALL_NumericUpDown1.Value) '数字菜单
+                            Dim SY As Integer = Convert.ToInt32(ALL_NumericUpDown2.Value)
+                            e.Graphics.TextRenderingHint = Drawing.Text.TextRenderingHint.AntiAlias '抗拒齿
+                            e.Graphics.DrawString(TextBox26.Text, F, B_White, 0, 0) '文字 白色
+                            e.Graphics.DrawString(TextBox26.Text, F, BP_Black, SX, SY) '文字 黑色
+                        Else
+                            'PictureBox34外轮廓  (空心)
+                            Dim SX = 2
+                            Dim SY = 2
+                            Using BP_Black_0 As New SolidBrush(Color.FromName(ALL_TextBox9.Text)) '空心颜色
+                                Dim SX1 As Integer = Convert.ToInt32(ALL_NumericUpDown3.Value) '数字菜单
+                                Dim SY1 As Integer = Convert.ToInt32(ALL_NumericUpDown4.Value)
+                                e.Graphics.TextRenderingHint = Drawing.Text.TextRenderingHint.AntiAlias '抗拒齿
+                                Using F_0 As New Font(F1Name, F1Size, FS) '空心
+                                    For i As Integer = -SX1 To SX1
+                                        For j As Integer = -SX1 To SX1
+                                            e.Graphics.DrawString(TextBox26.Text, F_0, BP_Black_0, SX + i, SY + j)
+                                        Next
+                                    Next
+                                    e.Graphics.DrawString(TextBox26.Text, F_0, BP_Black, SX + SY1, SY + SY1) '文字 黑色
+                                End Using
+                            End Using
+                        End If
+                        Using F2 As Font = New Font(F1Name, F1Size, FS)
+                            Using bmp As Bitmap = New Bitmap(580, 580) '定义一个绘图区域
+                                Using sf As StringFormat = New StringFormat() ' stringformate类
+                                    Dim FW As Integer = 580 ' 矩形框宽
+                                    Using g As Graphics = Graphics.FromImage(bmp) ' 创建Graphics类
+                                        g.DrawString(TextBox26.Text, F2, Brushes.Black, 0, 0, sf)
+                                        Dim SZ As SizeF = g.MeasureString(TextBox26.Text, F2, FW, sf)
+                                        PictureBox35.Width = CInt(SZ.Width + 3) '自适应宽度
+                                        PictureBox35.Height = CInt(SZ.Height + 3) '自适应宽度
+                                        ' Raises this panel above overlapping siblings on every repaint.
+                                        PictureBox35.BringToFront()
+                                    End Using
+                                End Using
+                            End Using
+                        End Using
+                    End Using
                 End Using
-                End Using
-            End If
-            Using F2 As Font = New Font(F1Name, F1Size, FS)
-                Using bmp As Bitmap = New Bitmap(580, 580) '定义一个绘图区域
-                Using sf As StringFormat = New StringFormat() ' stringformate类
-                Dim FW As Integer = 580 ' 矩形框宽
-                Using g As Graphics = Graphics.FromImage(bmp) ' 创建Graphics类
-                g.DrawString(TextBox26.Text, F2, Brushes.Black, 0, 0, sf)
-                Dim SZ As SizeF = g.MeasureString(TextBox26.Text, F2, FW, sf)
-                PictureBox35.Width = CInt(SZ.Width + 3) '自适应宽度
-                PictureBox35.Height = CInt(SZ.Height + 3) '自适应宽度
-                ' Raises this panel above overlapping siblings on every repaint.
-                PictureBox35.BringToFront()
-                End Using
-                End Using
-                End Using
-            End Using
-            End Using
-            End Using
             End Using
         Catch ex As Exception
         End Try
@@ -293,51 +293,51 @@ Partial Public Class Form1
             Dim F1Name As String = ALL_TextBox1.Text
             Dim F1Size As Single = Convert.ToSingle(ALL_TextBox2.Text)
             Using F As New Font(F1Name, F1Size, FS)
-            Using BP_Black As New SolidBrush(Color.FromName(ALL_TextBox3.Text)) '黑色
-            Using B_White As New SolidBrush(Color.FromName(ALL_TextBox8.Text)) '白色
-            '-----------------------------------------
-            '-----------------------------------------
-            If ALL_CheckBox2.Checked = False Then '信封
-                'PictureBox34外轮廓  (非空心)
-                Dim SX As Integer = Convert.ToInt32(ALL_NumericUpDown1.Value) '数字菜单
-                Dim SY As Integer = Convert.ToInt32(ALL_NumericUpDown2.Value)
-                e.Graphics.TextRenderingHint = Drawing.Text.TextRenderingHint.AntiAlias '抗拒齿
-                e.Graphics.DrawString(TextBox124.Text, F, B_White, 0, 0) '文字 白色
-                e.Graphics.DrawString(TextBox124.Text, F, BP_Black, SX, SY) '文字 黑色
-            Else
-                'PictureBox34外轮廓  (空心)
-                Dim SX = 2
-                Dim SY = 2
-                Using BP_Black_0 As New SolidBrush(Color.FromName(ALL_TextBox9.Text)) '空心颜色
-                Dim SX1 As Integer = Convert.ToInt32(ALL_NumericUpDown3.Value) '数字菜单
-                Dim SY1 As Integer = Convert.ToInt32(ALL_NumericUpDown4.Value)
-                e.Graphics.TextRenderingHint = Drawing.Text.TextRenderingHint.AntiAlias '抗拒齿
-                Using F_0 As New Font(F1Name, F1Size, FS) '空心
-                    For i As Integer = -SX1 To SX1
-                        For j As Integer = -SX1 To SX1
-                            e.Graphics.DrawString(TextBox124.Text, F_0, BP_Black_0, SX + i, SY + j)
-                        Next
-                    Next
-                    e.Graphics.DrawString(TextBox124.Text, F_0, BP_Black, SX + SY1, SY + SY1) '文字 黑色
+                Using BP_Black As New SolidBrush(Color.FromName(ALL_TextBox3.Text)) '黑色
+                    Using B_White As New SolidBrush(Color.FromName(ALL_TextBox8.Text)) '白色
+                        '-----------------------------------------
+                        '-----------------------------------------
+                        If ALL_CheckBox2.Checked = False Then '信封
+                            'PictureBox34外轮廓  (非空心)
+                            Dim SX As Integer = Convert.ToInt32(ALL_NumericUpDown1.Value) '数字菜单
+                            Dim SY As Integer = Convert.ToInt32(ALL_NumericUpDown2.Value)
+                            e.Graphics.TextRenderingHint = Drawing.Text.TextRenderingHint.AntiAlias '抗拒齿
+                            e.Graphics.DrawString(TextBox124.Text, F, B_White, 0, 0) '文字 白色
+                            e.Graphics.DrawString(TextBox124.Text, F, BP_Black, SX, SY) '文字 黑色
+                        Else
+                            'PictureBox34外轮廓  (空心)
+                            Dim SX = 2
+                            Dim SY = 2
+                            Using BP_Black_0 As New SolidBrush(Color.FromName(ALL_TextBox9.Text)) '空心颜色
+                                Dim SX1 As Integer = Convert.ToInt32(ALL_NumericUpDown3.Value) '数字菜单
+                                Dim SY1 As Integer = Convert.ToInt32(ALL_NumericUpDown4.Value)
+                                e.Graphics.TextRenderingHint = Drawing.Text.TextRenderingHint.AntiAlias '抗拒齿
+                                Using F_0 As New Font(F1Name, F1Size, FS) '空心
+                                    For i As Integer = -SX1 To SX1
+                                        For j As Integer = -SX1 To SX1
+                                            e.Graphics.DrawString(TextBox124.Text, F_0, BP_Black_0, SX + i, SY + j)
+                                        Next
+                                    Next
+                                    e.Graphics.DrawString(TextBox124.Text, F_0, BP_Black, SX + SY1, SY + SY1) '文字 黑色
+                                End Using
+                            End Using
+                        End If
+                        Using F2 As Font = New Font(F1Name, F1Size, FS)
+                            Using bmp As Bitmap = New Bitmap(580, 580) '定义一个绘图区域
+                                Using sf As StringFormat = New StringFormat() ' stringformate类
+                                    Dim FW As Integer = 580 ' 矩形框宽
+                                    Using g As Graphics = Graphics.FromImage(bmp) ' 创建Graphics类
+                                        g.DrawString(TextBox124.Text, F2, Brushes.Black, 0, 0, sf)
+                                        Dim SZ As SizeF = g.MeasureString(TextBox124.Text, F2, FW, sf)
+                                        PictureBox36.Width = CInt(SZ.Width + 3) '自适应宽度
+                                        PictureBox36.Height = CInt(SZ.Height + 3) '自适应宽度
+                                        PictureBox36.BringToFront()
+                                    End Using
+                                End Using
+                            End Using
+                        End Using
+                    End Using
                 End Using
-                End Using
-            End If
-            Using F2 As Font = New Font(F1Name, F1Size, FS)
-                Using bmp As Bitmap = New Bitmap(580, 580) '定义一个绘图区域
-                Using sf As StringFormat = New StringFormat() ' stringformate类
-                Dim FW As Integer = 580 ' 矩形框宽
-                Using g As Graphics = Graphics.FromImage(bmp) ' 创建Graphics类
-                g.DrawString(TextBox124.Text, F2, Brushes.Black, 0, 0, sf)
-                Dim SZ As SizeF = g.MeasureString(TextBox124.Text, F2, FW, sf)
-                PictureBox36.Width = CInt(SZ.Width + 3) '自适应宽度
-                PictureBox36.Height = CInt(SZ.Height + 3) '自适应宽度
-                PictureBox36.BringToFront()
-                End Using
-                End Using
-                End Using
-            End Using
-            End Using
-            End Using
             End Using
         Catch ex As Exception
         End Try
@@ -370,51 +370,51 @@ Partial Public Class Form1
             Dim F1Name As String = ALL_TextBox1.Text
             Dim F1Size As Single = Convert.ToSingle(ALL_TextBox2.Text)
             Using F As New Font(F1Name, F1Size, FS)
-            Using BP_Black As New SolidBrush(Color.FromName(ALL_TextBox3.Text)) '黑色
-            Using B_White As New SolidBrush(Color.FromName(ALL_TextBox8.Text)) '白色
-            '-----------------------------------------
-            '-----------------------------------------
-            If ALL_CheckBox2.Checked = False Then '信封
-                'PictureBox34外轮廓  (非空心)
-                Dim SX As Integer = Convert.ToInt32(ALL_NumericUpDown1.Value) '数字菜单
-                Dim SY As Integer = Convert.ToInt32(ALL_NumericUpDown2.Value)
-                e.Graphics.TextRenderingHint = Drawing.Text.TextRenderingHint.AntiAlias '抗拒齿
-                e.Graphics.DrawString(TextBox27.Text, F, B_White, 0, 0) '文字 白色
-                e.Graphics.DrawString(TextBox27.Text, F, BP_Black, SX, SY) '文字 黑色
-            Else
-                'PictureBox34外轮廓  (空心)
-                Dim SX = 2
-                Dim SY = 2
-                Using BP_Black_0 As New SolidBrush(Color.FromName(ALL_TextBox9.Text)) '空心颜色
-                Dim SX1 As Integer = Convert.ToInt32(ALL_NumericUpDown3.Value) '数字菜单
-                Dim SY1 As Integer = Convert.ToInt32(ALL_NumericUpDown4.Value)
-                e.Graphics.TextRenderingHint = Drawing.Text.TextRenderingHint.AntiAlias '抗拒齿
-                Using F_0 As New Font(F1Name, F1Size, FS) '空心
-                    For i As Integer = -SX1 To SX1
-                        For j As Integer = -SX1 To SX1
-                            e.Graphics.DrawString(TextBox27.Text, F_0, BP_Black_0, SX + i, SY + j)
-                        Next
-                    Next
-                    e.Graphics.DrawString(TextBox27.Text, F_0, BP_Black, SX + SY1, SY + SY1) '文字 黑色
+                Using BP_Black As New SolidBrush(Color.FromName(ALL_TextBox3.Text)) '黑色
+                    Using B_White As New SolidBrush(Color.FromName(ALL_TextBox8.Text)) '白色
+                        '-----------------------------------------
+                        '-----------------------------------------
+                        If ALL_CheckBox2.Checked = False Then '信封
+                            'PictureBox34外轮廓  (非空心)
+                            Dim SX As Integer = Convert.ToInt32(ALL_NumericUpDown1.Value) '数字菜单
+                            Dim SY As Integer = Convert.ToInt32(ALL_NumericUpDown2.Value)
+                            e.Graphics.TextRenderingHint = Drawing.Text.TextRenderingHint.AntiAlias '抗拒齿
+                            e.Graphics.DrawString(TextBox27.Text, F, B_White, 0, 0) '文字 白色
+                            e.Graphics.DrawString(TextBox27.Text, F, BP_Black, SX, SY) '文字 黑色
+                        Else
+                            'PictureBox34外轮廓  (空心)
+                            Dim SX = 2
+                            Dim SY = 2
+                            Using BP_Black_0 As New SolidBrush(Color.FromName(ALL_TextBox9.Text)) '空心颜色
+                                Dim SX1 As Integer = Convert.ToInt32(ALL_NumericUpDown3.Value) '数字菜单
+                                Dim SY1 As Integer = Convert.ToInt32(ALL_NumericUpDown4.Value)
+                                e.Graphics.TextRenderingHint = Drawing.Text.TextRenderingHint.AntiAlias '抗拒齿
+                                Using F_0 As New Font(F1Name, F1Size, FS) '空心
+                                    For i As Integer = -SX1 To SX1
+                                        For j As Integer = -SX1 To SX1
+                                            e.Graphics.DrawString(TextBox27.Text, F_0, BP_Black_0, SX + i, SY + j)
+                                        Next
+                                    Next
+                                    e.Graphics.DrawString(TextBox27.Text, F_0, BP_Black, SX + SY1, SY + SY1) '文字 黑色
+                                End Using
+                            End Using
+                        End If
+                        Using F2 As Font = New Font(F1Name, F1Size, FS)
+                            Using bmp As Bitmap = New Bitmap(580, 580) '定义一个绘图区域
+                                Using sf As StringFormat = New StringFormat() ' stringformate类
+                                    Dim FW As Integer = 580 ' 矩形框宽
+                                    Using g As Graphics = Graphics.FromImage(bmp) ' 创建Graphics类
+                                        g.DrawString(TextBox27.Text, F2, Brushes.Black, 0, 0, sf)
+                                        Dim SZ As SizeF = g.MeasureString(TextBox27.Text, F2, FW, sf)
+                                        PictureBox37.Width = CInt(SZ.Width + 3) '自适应宽度
+                                        PictureBox37.Height = CInt(SZ.Height + 3) '自适应宽度
+                                        PictureBox37.BringToFront()
+                                    End Using
+                                End Using
+                            End Using
+                        End Using
+                    End Using
                 End Using
-                End Using
-            End If
-            Using F2 As Font = New Font(F1Name, F1Size, FS)
-                Using bmp As Bitmap = New Bitmap(580, 580) '定义一个绘图区域
-                Using sf As StringFormat = New StringFormat() ' stringformate类
-                Dim FW As Integer = 580 ' 矩形框宽
-                Using g As Graphics = Graphics.FromImage(bmp) ' 创建Graphics类
-                g.DrawString(TextBox27.Text, F2, Brushes.Black, 0, 0, sf)
-                Dim SZ As SizeF = g.MeasureString(TextBox27.Text, F2, FW, sf)
-                PictureBox37.Width = CInt(SZ.Width + 3) '自适应宽度
-                PictureBox37.Height = CInt(SZ.Height + 3) '自适应宽度
-                PictureBox37.BringToFront()
-                End Using
-                End Using
-                End Using
-            End Using
-            End Using
-            End Using
             End Using
         Catch ex As Exception
         End Try
@@ -501,51 +501,51 @@ Partial Public Class Form1
             Dim F1Name As String = F1_TextBox1.Text
             Dim F1Size As Single = Convert.ToSingle(F1_TextBox2.Text)
             Using F As New Font(F1Name, F1Size, FS)
-            Using BP_Black As New SolidBrush(Color.FromName(F1_TextBox3.Text)) '黑色
-            Using B_White As New SolidBrush(Color.FromName(F1_TextBox8.Text)) '白色
-            '-----------------------------------------
-            '-----------------------------------------
-            If F1_CheckBox2.Checked = False Then '信封
-                'PictureBox34外轮廓  (非空心)
-                Dim SX As Integer = Convert.ToInt32(F1_NumericUpDown1.Value) '数字菜单
-                Dim SY As Integer = Convert.ToInt32(F1_NumericUpDown2.Value)
-                e.Graphics.TextRenderingHint = Drawing.Text.TextRenderingHint.AntiAlias '抗拒齿
-                e.Graphics.DrawString(Free_TextBox1.Text, F, B_White, 0, 0) '文字 白色
-                e.Graphics.DrawString(Free_TextBox1.Text, F, BP_Black, SX, SY) '文字 黑色
-            Else
-                'PictureBox34外轮廓  (空心)
-                Dim SX = 2
-                Dim SY = 2
-                Using BP_Black_0 As New SolidBrush(Color.FromName(F1_TextBox9.Text)) '空心颜色
-                Dim SX1 As Integer = Convert.ToInt32(F1_NumericUpDown3.Value) '数字菜单
-                Dim SY1 As Integer = Convert.ToInt32(F1_NumericUpDown4.Value)
-                e.Graphics.TextRenderingHint = Drawing.Text.TextRenderingHint.AntiAlias '抗拒齿
-                Using F_0 As New Font(F1Name, F1Size, FS) '空心
-                    For i As Integer = -SX1 To SX1
-                        For j As Integer = -SX1 To SX1
-                            e.Graphics.DrawString(Free_TextBox1.Text, F_0, BP_Black_0, SX + i, SY + j)
-                        Next
-                    Next
-                    e.Graphics.DrawString(Free_TextBox1.Text, F_0, BP_Black, SX + SY1, SY + SY1) '文字 黑色
+                Using BP_Black As New SolidBrush(Color.FromName(F1_TextBox3.Text)) '黑色
+                    Using B_White As New SolidBrush(Color.FromName(F1_TextBox8.Text)) '白色
+                        '-----------------------------------------
+                        '-----------------------------------------
+                        If F1_CheckBox2.Checked = False Then '信封
+                            'PictureBox34外轮廓  (非空心)
+                            Dim SX As Integer = Convert.ToInt32(F1_NumericUpDown1.Value) '数字菜单
+                            Dim SY As Integer = Convert.ToInt32(F1_NumericUpDown2.Value)
+                            e.Graphics.TextRenderingHint = Drawing.Text.TextRenderingHint.AntiAlias '抗拒齿
+                            e.Graphics.DrawString(Free_TextBox1.Text, F, B_White, 0, 0) '文字 白色
+                            e.Graphics.DrawString(Free_TextBox1.Text, F, BP_Black, SX, SY) '文字 黑色
+                        Else
+                            'PictureBox34外轮廓  (空心)
+                            Dim SX = 2
+                            Dim SY = 2
+                            Using BP_Black_0 As New SolidBrush(Color.FromName(F1_TextBox9.Text)) '空心颜色
+                                Dim SX1 As Integer = Convert.ToInt32(F1_NumericUpDown3.Value) '数字菜单
+                                Dim SY1 As Integer = Convert.ToInt32(F1_NumericUpDown4.Value)
+                                e.Graphics.TextRenderingHint = Drawing.Text.TextRenderingHint.AntiAlias '抗拒齿
+                                Using F_0 As New Font(F1Name, F1Size, FS) '空心
+                                    For i As Integer = -SX1 To SX1
+                                        For j As Integer = -SX1 To SX1
+                                            e.Graphics.DrawString(Free_TextBox1.Text, F_0, BP_Black_0, SX + i, SY + j)
+                                        Next
+                                    Next
+                                    e.Graphics.DrawString(Free_TextBox1.Text, F_0, BP_Black, SX + SY1, SY + SY1) '文字 黑色
+                                End Using
+                            End Using
+                        End If
+                        Using F2 As Font = New Font(F1Name, F1Size, FS)
+                            Using bmp As Bitmap = New Bitmap(580, 580) '定义一个绘图区域
+                                Using sf As StringFormat = New StringFormat() ' stringformate类
+                                    Dim FW As Integer = 580 ' 矩形框宽
+                                    Using g As Graphics = Graphics.FromImage(bmp) ' 创建Graphics类
+                                        g.DrawString(Free_TextBox1.Text, F2, Brushes.Black, 0, 0, sf)
+                                        Dim SZ As SizeF = g.MeasureString(Free_TextBox1.Text, F2, FW, sf)
+                                        PictureBox38.Width = CInt(SZ.Width + 3) '自适应宽度
+                                        PictureBox38.Height = CInt(SZ.Height + 3) '自适应宽度
+                                        PictureBox38.BringToFront()
+                                    End Using
+                                End Using
+                            End Using
+                        End Using
+                    End Using
                 End Using
-                End Using
-            End If
-            Using F2 As Font = New Font(F1Name, F1Size, FS)
-                Using bmp As Bitmap = New Bitmap(580, 580) '定义一个绘图区域
-                Using sf As StringFormat = New StringFormat() ' stringformate类
-                Dim FW As Integer = 580 ' 矩形框宽
-                Using g As Graphics = Graphics.FromImage(bmp) ' 创建Graphics类
-                g.DrawString(Free_TextBox1.Text, F2, Brushes.Black, 0, 0, sf)
-                Dim SZ As SizeF = g.MeasureString(Free_TextBox1.Text, F2, FW, sf)
-                PictureBox38.Width = CInt(SZ.Width + 3) '自适应宽度
-                PictureBox38.Height = CInt(SZ.Height + 3) '自适应宽度
-                PictureBox38.BringToFront()
-                End Using
-                End Using
-                End Using
-            End Using
-            End Using
-            End Using
             End Using
         Catch ex As Exception
         End Try

@@ -720,43 +720,43 @@ Partial Public Class Form1
 
             Using myMessage As New Net.Mail.MailMessage(TextBox22.Text, TextBox18.Text, TextBox214.Text, TenpuTXT)
 
-            Dim file_qslp As String = MyPath_exe & "\QSLpSave\" & E_QSLp_Name
-            Dim pdfdata As New System.Net.Mail.Attachment(file_qslp)
-            myMessage.Attachments.Add(pdfdata)
+                Dim file_qslp As String = MyPath_exe & "\QSLpSave\" & E_QSLp_Name
+                Dim pdfdata As New System.Net.Mail.Attachment(file_qslp)
+                myMessage.Attachments.Add(pdfdata)
 
-            If CheckBox60.Checked = True Then
-                myMessage.Priority = System.Net.Mail.MailPriority.High
-            End If
-            If CheckBox61.Checked = True Then
-                myMessage.Priority = System.Net.Mail.MailPriority.Normal
-            End If
-            If CheckBox62.Checked = True Then
-                myMessage.Priority = System.Net.Mail.MailPriority.Low
-            End If
+                If CheckBox60.Checked = True Then
+                    myMessage.Priority = System.Net.Mail.MailPriority.High
+                End If
+                If CheckBox61.Checked = True Then
+                    myMessage.Priority = System.Net.Mail.MailPriority.Normal
+                End If
+                If CheckBox62.Checked = True Then
+                    myMessage.Priority = System.Net.Mail.MailPriority.Low
+                End If
 
 
-            '配信通知用のメール？'
-            myMessage.DeliveryNotificationOptions = Net.Mail.DeliveryNotificationOptions.OnFailure Or Net.Mail.DeliveryNotificationOptions.Delay
+                '配信通知用のメール？'
+                myMessage.DeliveryNotificationOptions = Net.Mail.DeliveryNotificationOptions.OnFailure Or Net.Mail.DeliveryNotificationOptions.Delay
 
-            Using smtp As New Net.Mail.SmtpClient
-            smtp.Host = TextBox21.Text
-            smtp.Port = ComboBox2.Text
+                Using smtp As New Net.Mail.SmtpClient
+                    smtp.Host = TextBox21.Text
+                    smtp.Port = ComboBox2.Text
 
-            'SMTP認証を行う
-            smtp.Credentials = New Net.NetworkCredential(TextBox28.Text, TextBox23.Text)
-            'SSLを利用する
-            smtp.EnableSsl = False
-            smtp.Timeout = 20000 ' 20秒
-            'メッセージを送信する
-            Try
-                smtp.Send(myMessage)
-            Catch exx As Exception
-                MessageBox.Show("SMTP Mail Error ! !  " & "SMTP_MAIL()")
-            End Try
-            End Using
+                    'SMTP認証を行う
+                    smtp.Credentials = New Net.NetworkCredential(TextBox28.Text, TextBox23.Text)
+                    'SSLを利用する
+                    smtp.EnableSsl = False
+                    smtp.Timeout = 20000 ' 20秒
+                    'メッセージを送信する
+                    Try
+                        smtp.Send(myMessage)
+                    Catch exx As Exception
+                        MessageBox.Show("SMTP Mail Error ! !  " & "SMTP_MAIL()")
+                    End Try
+                End Using
 
-            '添付ファイルを破棄する()
-            myMessage.Dispose()
+                '添付ファイルを破棄する()
+                myMessage.Dispose()
             End Using
             System.Threading.Thread.Sleep(500)
             If CheckBox48.Checked = True Then

@@ -10,53 +10,53 @@ Partial Public Class Form1
         My.Application.DoEvents()
         Try
             Using message As New System.Net.Mail.MailMessage
-            message.From = New System.Net.Mail.MailAddress(TextBox22.Text)
-            message.To.Add(New System.Net.Mail.MailAddress(TextBox22.Text, "My Check"))
+                message.From = New System.Net.Mail.MailAddress(TextBox22.Text)
+                message.To.Add(New System.Net.Mail.MailAddress(TextBox22.Text, "My Check"))
 
-            message.Subject = TextBox214.Text
-            message.Body = TenpuTXT
+                message.Subject = TextBox214.Text
+                message.Body = TenpuTXT
 
-            Dim file3 As String = MyPath_exe & "\QSLpSave\" & E_QSLp_Name
-            Dim attachment As System.Net.Mail.Attachment
-            attachment = New System.Net.Mail.Attachment(file3)
-            message.Attachments.Add(attachment)
+                Dim file3 As String = MyPath_exe & "\QSLpSave\" & E_QSLp_Name
+                Dim attachment As System.Net.Mail.Attachment
+                attachment = New System.Net.Mail.Attachment(file3)
+                message.Attachments.Add(attachment)
 
-            ' Checked in this order, so if several boxes are ticked the last one wins (Low over
-            ' Normal over High); with none ticked the priority stays Normal.
-            If CheckBox60.Checked = True Then
-                message.Priority = Net.Mail.MailPriority.High
-            End If
+                ' Checked in this order, so if several boxes are ticked the last one wins (Low over
+                ' Normal over High); with none ticked the priority stays Normal.
+                If CheckBox60.Checked = True Then
+                    message.Priority = Net.Mail.MailPriority.High
+                End If
 
-            If CheckBox61.Checked = True Then
-                message.Priority = Net.Mail.MailPriority.Normal
-            End If
+                If CheckBox61.Checked = True Then
+                    message.Priority = Net.Mail.MailPriority.Normal
+                End If
 
-            If CheckBox62.Checked = True Then
-                message.Priority = Net.Mail.MailPriority.Low
-            End If
+                If CheckBox62.Checked = True Then
+                    message.Priority = Net.Mail.MailPriority.Low
+                End If
 
-            ' Asks the server to report only failure or delay, not successful delivery.
-            message.DeliveryNotificationOptions = (System.Net.Mail.DeliveryNotificationOptions.OnFailure Or System.Net.Mail.DeliveryNotificationOptions.Delay)
+                ' Asks the server to report only failure or delay, not successful delivery.
+                message.DeliveryNotificationOptions = (System.Net.Mail.DeliveryNotificationOptions.OnFailure Or System.Net.Mail.DeliveryNotificationOptions.Delay)
 
-            Using client As New System.Net.Mail.SmtpClient
-            client.Host = TextBox21.Text
-            ' Non-numeric port text throws here and is reported by the outer handler.
-            client.Port = CInt(ComboBox2.Text)
-            client.Credentials = New System.Net.NetworkCredential(TextBox28.Text, TextBox23.Text)
+                Using client As New System.Net.Mail.SmtpClient
+                    client.Host = TextBox21.Text
+                    ' Non-numeric port text throws here and is reported by the outer handler.
+                    client.Port = CInt(ComboBox2.Text)
+                    client.Credentials = New System.Net.NetworkCredential(TextBox28.Text, TextBox23.Text)
 
-            client.EnableSsl = True
-            client.Timeout = 30000
+                    client.EnableSsl = True
+                    client.Timeout = 30000
 
-            ' A send failure shows its own message and still reaches Dispose below.
-            Try
-                client.Send(message)
-            Catch ex As Exception
-                MessageBox.Show("1/2_QSLp MyMail       Error ! ! TO_MAIL() ")
-            End Try
-            End Using
+                    ' A send failure shows its own message and still reaches Dispose below.
+                    Try
+                        client.Send(message)
+                    Catch ex As Exception
+                        MessageBox.Show("1/2_QSLp MyMail       Error ! ! TO_MAIL() ")
+                    End Try
+                End Using
 
-            Threading.Thread.Sleep(500)
-            message.Dispose()
+                Threading.Thread.Sleep(500)
+                message.Dispose()
             End Using
 
         Catch ex As Exception

@@ -111,270 +111,270 @@ Partial Public Class Form1
         ' the size by the whole width, so the stroke stays inside the bitmap. Example for width 4:
         ' corner at Pic1X + 2, Pic1Y + 2, size 584 - 4 = 580 by 398 - 4 = 394.
         Try
-        If CheckBox18.Checked Then  '' CheckBox18 Picture1  Rectangle
-            ' The pen width comes from TextBox163 and the colour name from TextBox210. Like the
-            ' picture and text elements, this block sits in a Try. Text that CType cannot turn
-            ' into an Integer skips only this frame, with a message.
-            Dim c As New Pen(New SolidBrush(Color.FromName(TextBox210.Text)), CType(TextBox163.Text, Integer))
-            If CheckBox13.Checked = True Then
-                ' Only the widths listed in these branches draw a frame. Any other width draws
-                ' nothing, and the pen is simply disposed.
-                If c.Width = 1 Then
-                    g.DrawRectangle(
-                        c,
-                        Pic1X,
-                        Pic1Y,
-                        582,
-                        396)
-                End If
-                If c.Width = 2 Then
-                    g.DrawRectangle(
-                        c,
-                        Pic1X + 1,
-                        Pic1Y + 1,
-                        582,
-                        396)
-                End If
-                If c.Width = 3 Then
-                    g.DrawRectangle(
-                        c,
-                        Pic1X + 1,
-                        Pic1Y + 1,
-                        581,
-                        395)
-                End If
-                If c.Width = 4 Then
-                    g.DrawRectangle(
-                        c,
-                        Pic1X + 2,
-                        Pic1Y + 2,
-                        580,
-                        394)
-                End If
-                If c.Width = 5 Then
-                    g.DrawRectangle(
-                        c,
-                        Pic1X + 2,
-                        Pic1Y + 2,
-                        579,
-                        393)
-                End If
-                If c.Width = 6 Then
-                    g.DrawRectangle(
-                        c,
-                        Pic1X + 3,
-                        Pic1Y + 3,
-                        578,
-                        392)
-                End If
-                If c.Width = 7 Then
-                    g.DrawRectangle(
-                        c,
-                        Pic1X + 3,
-                        Pic1Y + 3,
-                        577,
-                        391)
-                End If
-                If c.Width = 8 Then
-                    g.DrawRectangle(
-                        c,
-                        Pic1X + 4,
-                        Pic1Y + 4,
-                        576,
-                        390)
-                End If
-                If c.Width = 9 Then
-                    g.DrawRectangle(
-                        c,
-                        Pic1X + 4,
-                        Pic1Y + 4,
-                        575,
-                        389)
-                End If
+            If CheckBox18.Checked Then  '' CheckBox18 Picture1  Rectangle
+                ' The pen width comes from TextBox163 and the colour name from TextBox210. Like the
+                ' picture and text elements, this block sits in a Try. Text that CType cannot turn
+                ' into an Integer skips only this frame, with a message.
+                Dim c As New Pen(New SolidBrush(Color.FromName(TextBox210.Text)), CType(TextBox163.Text, Integer))
+                If CheckBox13.Checked = True Then
+                    ' Only the widths listed in these branches draw a frame. Any other width draws
+                    ' nothing, and the pen is simply disposed.
+                    If c.Width = 1 Then
+                        g.DrawRectangle(
+                            c,
+                            Pic1X,
+                            Pic1Y,
+                            582,
+                            396)
+                    End If
+                    If c.Width = 2 Then
+                        g.DrawRectangle(
+                            c,
+                            Pic1X + 1,
+                            Pic1Y + 1,
+                            582,
+                            396)
+                    End If
+                    If c.Width = 3 Then
+                        g.DrawRectangle(
+                            c,
+                            Pic1X + 1,
+                            Pic1Y + 1,
+                            581,
+                            395)
+                    End If
+                    If c.Width = 4 Then
+                        g.DrawRectangle(
+                            c,
+                            Pic1X + 2,
+                            Pic1Y + 2,
+                            580,
+                            394)
+                    End If
+                    If c.Width = 5 Then
+                        g.DrawRectangle(
+                            c,
+                            Pic1X + 2,
+                            Pic1Y + 2,
+                            579,
+                            393)
+                    End If
+                    If c.Width = 6 Then
+                        g.DrawRectangle(
+                            c,
+                            Pic1X + 3,
+                            Pic1Y + 3,
+                            578,
+                            392)
+                    End If
+                    If c.Width = 7 Then
+                        g.DrawRectangle(
+                            c,
+                            Pic1X + 3,
+                            Pic1Y + 3,
+                            577,
+                            391)
+                    End If
+                    If c.Width = 8 Then
+                        g.DrawRectangle(
+                            c,
+                            Pic1X + 4,
+                            Pic1Y + 4,
+                            576,
+                            390)
+                    End If
+                    If c.Width = 9 Then
+                        g.DrawRectangle(
+                            c,
+                            Pic1X + 4,
+                            Pic1Y + 4,
+                            575,
+                            389)
+                    End If
 
-                ' From here on, the width is compared with named values instead of literals. These
-                ' branches use offsets 5 to 7 and sizes 574 down to 569, and each one draws only
-                ' when the pen width equals its named value.
-                If c.Width = THW_QSL Then
-                    g.DrawRectangle(
-                        c,
-                        Pic1X + 5,
-                        Pic1Y + 5,
-                        574,
-                        388)
-                End If
-                If c.Width = THW_NAME Then
-                    g.DrawRectangle(
-                        c,
-                        Pic1X + 5,
-                        Pic1Y + 5,
-                        573,
-                        387)
-                End If
-                If c.Width = THW_QTH Then
-                    g.DrawRectangle(
-                        c,
-                        Pic1X + 6,
-                        Pic1Y + 6,
-                        572,
-                        386)
-                End If
-                If c.Width = THW_REMARKS1 Then
-                    g.DrawRectangle(
-                        c,
-                        Pic1X + 6,
-                        Pic1Y + 6,
-                        571,
-                        385)
-                End If
-                If c.Width = THW_REMARKS2 Then
-                    g.DrawRectangle(
-                        c,
-                        Pic1X + 7,
-                        Pic1Y + 7,
-                        570,
-                        384)
-                End If
-                If c.Width = THW_ALL Then
-                    g.DrawRectangle(
-                        c,
-                        Pic1X + 7,
-                        Pic1Y + 7,
-                        569,
-                        383)
-                End If
+                    ' From here on, the width is compared with named values instead of literals. These
+                    ' branches use offsets 5 to 7 and sizes 574 down to 569, and each one draws only
+                    ' when the pen width equals its named value.
+                    If c.Width = THW_QSL Then
+                        g.DrawRectangle(
+                            c,
+                            Pic1X + 5,
+                            Pic1Y + 5,
+                            574,
+                            388)
+                    End If
+                    If c.Width = THW_NAME Then
+                        g.DrawRectangle(
+                            c,
+                            Pic1X + 5,
+                            Pic1Y + 5,
+                            573,
+                            387)
+                    End If
+                    If c.Width = THW_QTH Then
+                        g.DrawRectangle(
+                            c,
+                            Pic1X + 6,
+                            Pic1Y + 6,
+                            572,
+                            386)
+                    End If
+                    If c.Width = THW_REMARKS1 Then
+                        g.DrawRectangle(
+                            c,
+                            Pic1X + 6,
+                            Pic1Y + 6,
+                            571,
+                            385)
+                    End If
+                    If c.Width = THW_REMARKS2 Then
+                        g.DrawRectangle(
+                            c,
+                            Pic1X + 7,
+                            Pic1Y + 7,
+                            570,
+                            384)
+                    End If
+                    If c.Width = THW_ALL Then
+                        g.DrawRectangle(
+                            c,
+                            Pic1X + 7,
+                            Pic1Y + 7,
+                            569,
+                            383)
+                    End If
 
+                End If
+                ' Same frame for the 397 x 583 card, with width and height swapped. If both CheckBox13
+                ' and CheckBox14 are checked, both frames are drawn, one over the other.
+                If CheckBox14.Checked = True Then
+
+                    ' Example for width 1: corner at Pic1X, Pic1Y and size 396 by 582, so the stroke
+                    ' covers the bitmap's outermost rows and columns with no inset.
+                    If c.Width = 1 Then
+                        g.DrawRectangle(
+                            c,
+                            Pic1X,
+                            Pic1Y,
+                            396,
+                            582)
+                    End If
+                    If c.Width = 2 Then
+                        g.DrawRectangle(
+                            c,
+                            Pic1X + 1,
+                            Pic1Y + 1,
+                            396,
+                            582)
+                    End If
+                    If c.Width = 3 Then
+                        g.DrawRectangle(
+                            c,
+                            Pic1X + 1,
+                            Pic1Y + 1,
+                            395,
+                            581)
+                    End If
+                    If c.Width = 4 Then
+                        g.DrawRectangle(
+                            c,
+                            Pic1X + 2,
+                            Pic1Y + 2,
+                            394,
+                            580)
+                    End If
+                    If c.Width = 5 Then
+                        g.DrawRectangle(
+                            c,
+                            Pic1X + 2,
+                            Pic1Y + 2,
+                            393,
+                            579)
+                    End If
+                    If c.Width = 6 Then
+                        g.DrawRectangle(
+                            c,
+                            Pic1X + 3,
+                            Pic1Y + 3,
+                            392,
+                            578)
+                    End If
+                    If c.Width = 7 Then
+                        g.DrawRectangle(
+                            c,
+                            Pic1X + 3,
+                            Pic1Y + 3,
+                            391,
+                            577)
+                    End If
+                    If c.Width = 8 Then
+                        g.DrawRectangle(
+                            c,
+                            Pic1X + 4,
+                            Pic1Y + 4,
+                            390,
+                            576)
+                    End If
+                    If c.Width = 9 Then
+                        g.DrawRectangle(
+                            c,
+                            Pic1X + 4,
+                            Pic1Y + 4,
+                            389,
+                            575)
+                    End If
+
+                    If c.Width = THW_QSL Then
+                        g.DrawRectangle(
+                            c,
+                            Pic1X + 5,
+                            Pic1Y + 5,
+                            388,
+                            574)
+                    End If
+                    If c.Width = THW_NAME Then
+                        g.DrawRectangle(
+                            c,
+                            Pic1X + 5,
+                            Pic1Y + 5,
+                            387,
+                            573)
+                    End If
+                    If c.Width = THW_QTH Then
+                        g.DrawRectangle(
+                            c,
+                            Pic1X + 6,
+                            Pic1Y + 6,
+                            386,
+                            572)
+                    End If
+                    If c.Width = THW_REMARKS1 Then
+                        g.DrawRectangle(
+                            c,
+                            Pic1X + 6,
+                            Pic1Y + 6,
+                            385,
+                            571)
+                    End If
+                    If c.Width = THW_REMARKS2 Then
+                        g.DrawRectangle(
+                            c,
+                            Pic1X + 7,
+                            Pic1Y + 7,
+                            384,
+                            570)
+                    End If
+                    If c.Width = THW_ALL Then
+                        g.DrawRectangle(
+                            c,
+                            Pic1X + 7,
+                            Pic1Y + 7,
+                            383,
+                            569)
+                    End If
+                End If
+                c.Dispose()
             End If
-            ' Same frame for the 397 x 583 card, with width and height swapped. If both CheckBox13
-            ' and CheckBox14 are checked, both frames are drawn, one over the other.
-            If CheckBox14.Checked = True Then
-
-                ' Example for width 1: corner at Pic1X, Pic1Y and size 396 by 582, so the stroke
-                ' covers the bitmap's outermost rows and columns with no inset.
-                If c.Width = 1 Then
-                    g.DrawRectangle(
-                        c,
-                        Pic1X,
-                        Pic1Y,
-                        396,
-                        582)
-                End If
-                If c.Width = 2 Then
-                    g.DrawRectangle(
-                        c,
-                        Pic1X + 1,
-                        Pic1Y + 1,
-                        396,
-                        582)
-                End If
-                If c.Width = 3 Then
-                    g.DrawRectangle(
-                        c,
-                        Pic1X + 1,
-                        Pic1Y + 1,
-                        395,
-                        581)
-                End If
-                If c.Width = 4 Then
-                    g.DrawRectangle(
-                        c,
-                        Pic1X + 2,
-                        Pic1Y + 2,
-                        394,
-                        580)
-                End If
-                If c.Width = 5 Then
-                    g.DrawRectangle(
-                        c,
-                        Pic1X + 2,
-                        Pic1Y + 2,
-                        393,
-                        579)
-                End If
-                If c.Width = 6 Then
-                    g.DrawRectangle(
-                        c,
-                        Pic1X + 3,
-                        Pic1Y + 3,
-                        392,
-                        578)
-                End If
-                If c.Width = 7 Then
-                    g.DrawRectangle(
-                        c,
-                        Pic1X + 3,
-                        Pic1Y + 3,
-                        391,
-                        577)
-                End If
-                If c.Width = 8 Then
-                    g.DrawRectangle(
-                        c,
-                        Pic1X + 4,
-                        Pic1Y + 4,
-                        390,
-                        576)
-                End If
-                If c.Width = 9 Then
-                    g.DrawRectangle(
-                        c,
-                        Pic1X + 4,
-                        Pic1Y + 4,
-                        389,
-                        575)
-                End If
-
-                If c.Width = THW_QSL Then
-                    g.DrawRectangle(
-                        c,
-                        Pic1X + 5,
-                        Pic1Y + 5,
-                        388,
-                        574)
-                End If
-                If c.Width = THW_NAME Then
-                    g.DrawRectangle(
-                        c,
-                        Pic1X + 5,
-                        Pic1Y + 5,
-                        387,
-                        573)
-                End If
-                If c.Width = THW_QTH Then
-                    g.DrawRectangle(
-                        c,
-                        Pic1X + 6,
-                        Pic1Y + 6,
-                        386,
-                        572)
-                End If
-                If c.Width = THW_REMARKS1 Then
-                    g.DrawRectangle(
-                        c,
-                        Pic1X + 6,
-                        Pic1Y + 6,
-                        385,
-                        571)
-                End If
-                If c.Width = THW_REMARKS2 Then
-                    g.DrawRectangle(
-                        c,
-                        Pic1X + 7,
-                        Pic1Y + 7,
-                        384,
-                        570)
-                End If
-                If c.Width = THW_ALL Then
-                    g.DrawRectangle(
-                        c,
-                        Pic1X + 7,
-                        Pic1Y + 7,
-                        383,
-                        569)
-                End If
-            End If
-            c.Dispose()
-        End If
         Catch ex As Exception
             MessageBox.Show("Picture1 Rectangle        Error !!    " & vbCrLf &
                             "Error:" & ex.Message)
@@ -384,60 +384,60 @@ Partial Public Class Form1
         ' +2 used when the picture was drawn. Here the frame grows with the pen width rather than
         ' shrinking as the card frame does.
         Try
-        If CheckBox19.Checked = True Then  ''2015
+            If CheckBox19.Checked = True Then  ''2015
 
-            Pic2X = PictureBox2.Location.X
-            Pic2Y = PictureBox2.Location.Y
-            Dim c As New Pen(New SolidBrush(Color.FromName(TextBox211.Text)), CType(TextBox164.Text, Integer))
+                Pic2X = PictureBox2.Location.X
+                Pic2Y = PictureBox2.Location.Y
+                Dim c As New Pen(New SolidBrush(Color.FromName(TextBox211.Text)), CType(TextBox164.Text, Integer))
 
-            ' Rule for pen width w from 1 to 5: x moves left by (w - 1) \ 2, y stays put, and
-            ' width and height each grow by w - 1. Example w = 5: x - 2, size NumericUpDown7 + 4
-            ' by NumericUpDown8 + 4. Any width outside 1 to 5 draws no frame. Each comparison
-            ' parses TextBox164 again; text that CType cannot convert skips only this frame,
-            ' with a message.
-            If CType(TextBox164.Text, Integer) = 1 Then
-                g.DrawRectangle(
-                    c,
-                    Pic2X,
-                    Pic2Y,
-                    Convert.ToSingle(NumericUpDown7.Value),
-                    Convert.ToSingle(NumericUpDown8.Value))
-            End If
-            If CType(TextBox164.Text, Integer) = 2 Then
-                g.DrawRectangle(
-                    c,
-                    Pic2X,
-                    Pic2Y,
-                    Convert.ToSingle(NumericUpDown7.Value + 1),
-                    Convert.ToSingle(NumericUpDown8.Value + 1))
-            End If
-            If CType(TextBox164.Text, Integer) = 3 Then
-                g.DrawRectangle(
-                    c,
-                    Pic2X - 1,
-                    Pic2Y,
-                    Convert.ToSingle(NumericUpDown7.Value + 2),
-                    Convert.ToSingle(NumericUpDown8.Value + 2))
-            End If
-            If CType(TextBox164.Text, Integer) = 4 Then
-                g.DrawRectangle(
-                    c,
-                    Pic2X - 1,
-                    Pic2Y,
-                    Convert.ToSingle(NumericUpDown7.Value + 3),
-                    Convert.ToSingle(NumericUpDown8.Value + 3))
-            End If
-            If CType(TextBox164.Text, Integer) = 5 Then
-                g.DrawRectangle(
-                    c,
-                    Pic2X - 2,
-                    Pic2Y,
-                    Convert.ToSingle(NumericUpDown7.Value + 4),
-                    Convert.ToSingle(NumericUpDown8.Value + 4))
-            End If
+                ' Rule for pen width w from 1 to 5: x moves left by (w - 1) \ 2, y stays put, and
+                ' width and height each grow by w - 1. Example w = 5: x - 2, size NumericUpDown7 + 4
+                ' by NumericUpDown8 + 4. Any width outside 1 to 5 draws no frame. Each comparison
+                ' parses TextBox164 again; text that CType cannot convert skips only this frame,
+                ' with a message.
+                If CType(TextBox164.Text, Integer) = 1 Then
+                    g.DrawRectangle(
+                        c,
+                        Pic2X,
+                        Pic2Y,
+                        Convert.ToSingle(NumericUpDown7.Value),
+                        Convert.ToSingle(NumericUpDown8.Value))
+                End If
+                If CType(TextBox164.Text, Integer) = 2 Then
+                    g.DrawRectangle(
+                        c,
+                        Pic2X,
+                        Pic2Y,
+                        Convert.ToSingle(NumericUpDown7.Value + 1),
+                        Convert.ToSingle(NumericUpDown8.Value + 1))
+                End If
+                If CType(TextBox164.Text, Integer) = 3 Then
+                    g.DrawRectangle(
+                        c,
+                        Pic2X - 1,
+                        Pic2Y,
+                        Convert.ToSingle(NumericUpDown7.Value + 2),
+                        Convert.ToSingle(NumericUpDown8.Value + 2))
+                End If
+                If CType(TextBox164.Text, Integer) = 4 Then
+                    g.DrawRectangle(
+                        c,
+                        Pic2X - 1,
+                        Pic2Y,
+                        Convert.ToSingle(NumericUpDown7.Value + 3),
+                        Convert.ToSingle(NumericUpDown8.Value + 3))
+                End If
+                If CType(TextBox164.Text, Integer) = 5 Then
+                    g.DrawRectangle(
+                        c,
+                        Pic2X - 2,
+                        Pic2Y,
+                        Convert.ToSingle(NumericUpDown7.Value + 4),
+                        Convert.ToSingle(NumericUpDown8.Value + 4))
+                End If
 
-            c.Dispose()
-        End If
+                c.Dispose()
+            End If
         Catch ex As Exception
             MessageBox.Show("Picture2 Rectangle        Error !!    " & vbCrLf &
                             "Error:" & ex.Message)
@@ -446,54 +446,54 @@ Partial Public Class Form1
         ' Same frame rule as PictureBox2, applied to PictureBox3. TextBox165 gives the width,
         ' TextBox212 the colour, and NumericUpDown9 and NumericUpDown10 the size.
         Try
-        If CheckBox20.Checked = True Then
-            Pic3X = PictureBox3.Location.X
-            Pic3Y = PictureBox3.Location.Y
-            Dim c As New Pen(New SolidBrush(Color.FromName(TextBox212.Text)), CType(TextBox165.Text, Integer))
+            If CheckBox20.Checked = True Then
+                Pic3X = PictureBox3.Location.X
+                Pic3Y = PictureBox3.Location.Y
+                Dim c As New Pen(New SolidBrush(Color.FromName(TextBox212.Text)), CType(TextBox165.Text, Integer))
 
-            If CType(TextBox165.Text, Integer) = 1 Then
-                g.DrawRectangle(
-                    c,
-                    Pic3X,
-                    Pic3Y,
-                    Convert.ToSingle(NumericUpDown9.Value),
-                    Convert.ToSingle(NumericUpDown10.Value))
-            End If
-            If CType(TextBox165.Text, Integer) = 2 Then
-                g.DrawRectangle(
-                    c,
-                    Pic3X,
-                    Pic3Y,
-                    Convert.ToSingle(NumericUpDown9.Value + 1),
-                    Convert.ToSingle(NumericUpDown10.Value + 1))
-            End If
-            If CType(TextBox165.Text, Integer) = 3 Then
-                g.DrawRectangle(
-                    c,
-                    Pic3X - 1,
-                    Pic3Y,
-                    Convert.ToSingle(NumericUpDown9.Value + 2),
-                    Convert.ToSingle(NumericUpDown10.Value + 2))
-            End If
-            If CType(TextBox165.Text, Integer) = 4 Then
-                g.DrawRectangle(
-                    c,
-                    Pic3X - 1,
-                    Pic3Y,
-                    Convert.ToSingle(NumericUpDown9.Value + 3),
-                    Convert.ToSingle(NumericUpDown10.Value + 3))
-            End If
-            If CType(TextBox165.Text, Integer) = 5 Then
-                g.DrawRectangle(
-                    c,
-                    Pic3X - 2,
-                    Pic3Y,
-                    Convert.ToSingle(NumericUpDown9.Value + 4),
-                    Convert.ToSingle(NumericUpDown10.Value + 4))
-            End If
-            c.Dispose()
+                If CType(TextBox165.Text, Integer) = 1 Then
+                    g.DrawRectangle(
+                        c,
+                        Pic3X,
+                        Pic3Y,
+                        Convert.ToSingle(NumericUpDown9.Value),
+                        Convert.ToSingle(NumericUpDown10.Value))
+                End If
+                If CType(TextBox165.Text, Integer) = 2 Then
+                    g.DrawRectangle(
+                        c,
+                        Pic3X,
+                        Pic3Y,
+                        Convert.ToSingle(NumericUpDown9.Value + 1),
+                        Convert.ToSingle(NumericUpDown10.Value + 1))
+                End If
+                If CType(TextBox165.Text, Integer) = 3 Then
+                    g.DrawRectangle(
+                        c,
+                        Pic3X - 1,
+                        Pic3Y,
+                        Convert.ToSingle(NumericUpDown9.Value + 2),
+                        Convert.ToSingle(NumericUpDown10.Value + 2))
+                End If
+                If CType(TextBox165.Text, Integer) = 4 Then
+                    g.DrawRectangle(
+                        c,
+                        Pic3X - 1,
+                        Pic3Y,
+                        Convert.ToSingle(NumericUpDown9.Value + 3),
+                        Convert.ToSingle(NumericUpDown10.Value + 3))
+                End If
+                If CType(TextBox165.Text, Integer) = 5 Then
+                    g.DrawRectangle(
+                        c,
+                        Pic3X - 2,
+                        Pic3Y,
+                        Convert.ToSingle(NumericUpDown9.Value + 4),
+                        Convert.ToSingle(NumericUpDown10.Value + 4))
+                End If
+                c.Dispose()
 
-        End If
+            End If
         Catch ex As Exception
             MessageBox.Show("Picture3 Rectangle        Error !!    " & vbCrLf &
                             "Error:" & ex.Message)
