@@ -5,7 +5,7 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' Gives each picture of the card and its drag marker the right-click menu of its items
-    ''' (Form1.2.vb). The card's own menu is ContextMenuStrip1. Called once, when the form is made.
+    ''' (Form1.Fields.vb). The card's own menu is ContextMenuStrip1. Called once, when the form is made.
     ''' </summary>
     Private Sub QSLp_ContextMenu_SET()
         ContextMenuStrip1.Items.AddRange({Pic1a, QSLp_Check, Copy1A, CopyHY, Pic1_LainX, LoadPic1A, PestPic1A, LoadColor1A})
