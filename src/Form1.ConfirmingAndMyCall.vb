@@ -325,7 +325,8 @@ Partial Public Class Form1
                 yb.Dispose()
             End If
 
-            ' The box is sized from a measurement with the styled font, without the "de " prefix. The extra 80 pixels below make room for the prefix.
+            ' The box is sized from a measurement with the styled font, without the "de " prefix.
+            ' The extra 80 pixels below make room for the prefix.
             Dim ff3 As New System.Drawing.Font(fontname, fontsize, FS)
             ' The bitmap exists only to give a Graphics for measuring. MaxWidth makes text wider
             ' than 580 wrap, so the box grows in height instead of width.

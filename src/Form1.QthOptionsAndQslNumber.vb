@@ -72,9 +72,6 @@ Partial Public Class Form1
 
     Private Sub Qth_CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Qth_CheckBox1.CheckedChanged
         Try
-            If Qth_CheckBox1.Checked.ToString() = "" Then
-                Qth_CheckBox1.Checked = False
-            End If
             If Qth_CheckBox1.Checked = True Then
 
                 PictureBox28.Visible = True
@@ -141,10 +138,6 @@ Partial Public Class Form1
 
     Private Sub Qth_CheckBox3_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Qth_CheckBox3.MouseClick
         Try
-
-            If Qth_CheckBox3.Checked.ToString() = "" Then
-                Qth_CheckBox3.Checked = False
-            End If
 
             If Qth_CheckBox3.Checked = True Then
                 ' This handler runs on MouseClick, so setting Qth_CheckBox3.Checked from code does
@@ -475,10 +468,6 @@ Partial Public Class Form1
     Private Sub Qsl_CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Qsl_CheckBox1.CheckedChanged
         Try
 
-            If Qsl_CheckBox1.Checked.ToString() = "" Then
-                Qsl_CheckBox1.Checked = True
-
-            End If
             If Qsl_CheckBox1.Checked = True Then
                 Qsl_CheckBox1.ForeColor = Color.Red
                 ' NumericUpDown11 can be used only while the card previews are shown.

@@ -5,8 +5,8 @@ Partial Public Class Form1   'Part_1
 
     ''' <summary>
     ''' Start-up runs as a chain of separate Try blocks, so a failure in one shows its numbered
-    ''' message and the later blocks still run. The ini, Timer and
-    ''' watcher steps are not inside any Try that covers them.
+    ''' message and the later blocks still run. The ini, Timer and watcher steps are not inside
+    ''' any Try that covers them.
     ''' </summary>
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         '①QSLpフォルダ、QSLフォルダ、HelpBMPフォルダ構築
