@@ -745,7 +745,7 @@ Partial Public Class Form1
                     'SMTP認証を行う
                     smtp.Credentials = New Net.NetworkCredential(TextBox28.Text, TextBox23.Text)
                     'SSLを利用する
-                    smtp.EnableSsl = False
+                    smtp.EnableSsl = True
                     smtp.Timeout = 20000 ' 20秒
                     'メッセージを送信する
                     Try

@@ -1,18 +1,25 @@
 Imports System.Net
+Imports System.Net.Security
 Imports System.Net.Sockets
+Imports System.Security.Cryptography.X509Certificates
 Imports System.Threading
 
 ''' <summary>
-''' A small SMTP (no login) or POP3 (USER / PASS) server on this machine for the mail tests. It
-''' keeps every line it is sent; the POP3 one takes only the given password.
+''' A small SMTP (no login, STARTTLS with the test certificate localhost.pfx) or POP3 (USER /
+''' PASS) server on this machine for the mail tests. It keeps every line it is sent, after TLS too;
+''' the POP3 one takes only the given password.
 ''' </summary>
 Public Class MailServer
+
+    Private Shared ReadOnly Certificate As New X509Certificate2(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "localhost.pfx"), "")
 
     Public ReadOnly Port As Integer
     Private ReadOnly Lines As New List(Of String)
     Private ReadOnly Listener As New TcpListener(IPAddress.Loopback, 0)
 
     Public Sub New(pop3 As Boolean, Optional password As String = "")
+        ' The mail client trusts this server's own certificate and no other.
+        ServicePointManager.ServerCertificateValidationCallback = Function(s, c, chain, errors) c IsNot Nothing AndAlso c.GetCertHashString() = Certificate.GetCertHashString()
         Listener.Start()
         Port = CType(Listener.LocalEndpoint, IPEndPoint).Port
         Dim t As New Thread(Sub() Serve(pop3, password))
@@ -29,9 +36,9 @@ Public Class MailServer
 
     Private Sub Serve(pop3 As Boolean, password As String)
         Do
-            Using client = Listener.AcceptTcpClient(), stream = client.GetStream(), r As New IO.StreamReader(stream), w As New IO.StreamWriter(stream)
-                w.NewLine = vbCrLf
-                w.AutoFlush = True
+            Using client = Listener.AcceptTcpClient()
+                Dim r As New IO.StreamReader(client.GetStream())
+                Dim w As New IO.StreamWriter(client.GetStream()) With {.NewLine = vbCrLf, .AutoFlush = True}
                 w.WriteLine(If(pop3, "+OK ready", "220 ready"))
                 Dim inData = False
                 Do
@@ -58,7 +65,13 @@ Public Class MailServer
                         End Select
                     Else
                         Select Case command
-                            Case "EHLO" : w.WriteLine("250 localhost")
+                            Case "EHLO" : w.WriteLine("250-localhost" & vbCrLf & "250 STARTTLS")
+                            Case "STARTTLS"
+                                w.WriteLine("220 go on")
+                                Dim tls As New SslStream(client.GetStream())
+                                tls.AuthenticateAsServer(Certificate)
+                                r = New IO.StreamReader(tls)
+                                w = New IO.StreamWriter(tls) With {.NewLine = vbCrLf, .AutoFlush = True}
                             Case "DATA"
                                 inData = True
                                 w.WriteLine("354 go on")

@@ -47,6 +47,8 @@ Public Class MailTests
         Dim saved = IO.File.ReadAllBytes(IO.Path.Combine(Ui.Run(Function() Ui.Field(Of String)(f, "MyPath_exe")), "QSLpSave", name))
         Assert.Equal(&HFF, saved(0))
         Dim mail = smtp.Received()
+        ' The client turns TLS on first, so the login and the card never go over the line in clear.
+        Assert.Matches("^EHLO [^\n]*\nSTARTTLS\n", mail)
         Assert.Contains("RCPT TO:<ja1yyy@example.com>", mail)
         Assert.Contains("Subject: QSLp from JA1ZZZ", mail)
         Assert.Contains("X-Priority: 1", mail)
