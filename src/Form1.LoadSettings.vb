@@ -90,7 +90,13 @@ Partial Public Class Form1
                             TextBox28.Text = setA(1)
 
                         Case "Pass"
-                            TextBox23.Text = setA(1)
+                            ' Read from the whole line, as the encrypted text can end in "=". A
+                            ' password saved in clear by an older version is taken as it stands.
+                            Try
+                                TextBox23.Text = System.Text.Encoding.UTF8.GetString(Security.Cryptography.ProtectedData.Unprotect(Convert.FromBase64String(setY.Substring(5)), Nothing, Security.Cryptography.DataProtectionScope.CurrentUser))
+                            Catch ex As Exception
+                                TextBox23.Text = setA(1)
+                            End Try
                         Case "PassXX"
                             ' Needs True or False text; anything else stops loading the rest of
                             ' the file.

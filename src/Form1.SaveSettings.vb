@@ -79,7 +79,8 @@ Partial Public Class Form1
             SWa.WriteLine("EmailPort=" & ComboBox2.Text)
             SWa.WriteLine("POP3Port=" & ComboBox9.Text)
             SWa.WriteLine("EmailUser=" & TextBox28.Text)
-            SWa.WriteLine("Pass=" & TextBox23.Text)
+            ' The password is kept encrypted for this user of this machine (DPAPI), not in clear.
+            SWa.WriteLine("Pass=" & System.Convert.ToBase64String(Security.Cryptography.ProtectedData.Protect(System.Text.Encoding.UTF8.GetBytes(TextBox23.Text), Nothing, Security.Cryptography.DataProtectionScope.CurrentUser)))
             ' Concatenating a Boolean gives "True" or "False", so every checkbox line in this file
             ' holds one of those two words.
             SWa.WriteLine("PassXX=" & CheckBox5.Checked)

@@ -102,8 +102,11 @@ Public Class DesignTests
                   f.TextBox21.Text = "smtp.example.jp"
                   f.ComboBox2.Text = "587"
                   f.TextBox41.Text = "73 TNX" & vbCrLf & "de JA1ZZZ"
+                  f.TextBox23.Text = "secret"
                   SaveAsOnClose(f)
               End Sub)
+        Dim ini = IO.Path.Combine(folder, "0928-1010p.ini")
+        Assert.DoesNotContain("secret", IO.File.ReadAllText(ini))
         For i = 1 To 2
             Ui.Do(Sub()
                       Dim f = Ui.Start(New Form1(), folder)
@@ -111,9 +114,17 @@ Public Class DesignTests
                       Assert.Equal("587", f.ComboBox2.Text)
                       Assert.Equal(5, f.ComboBox2.Items.Count)
                       Assert.Equal("73 TNX" & vbCrLf & "de JA1ZZZ", f.TextBox41.Text)
+                      Assert.Equal("secret", f.TextBox23.Text)
                       SaveAsOnClose(f)
                   End Sub)
         Next
+        ' A password that an older version saved in clear still loads.
+        IO.File.WriteAllText(ini, Text.RegularExpressions.Regex.Replace(IO.File.ReadAllText(ini), "Pass=.*", "Pass=old"))
+        Ui.Do(Sub()
+                  Dim f = Ui.Start(New Form1(), folder)
+                  Assert.Equal("old", f.TextBox23.Text)
+                  f.Hide()
+              End Sub)
     End Sub
 
     <Fact>
