@@ -276,9 +276,9 @@ Partial Public Class Form1
         Try
             If ListBox1.SelectedItem Is Nothing Then Exit Sub
 
-            Dim fs As New System.IO.FileStream(FileSystemWatcher1.Path + "\" + ListBox1.SelectedItem, System.IO.FileMode.Open)
-            Form3.PictureBox1.Image = Image.FromStream(fs)
-            fs.Close()
+            Using fs As New System.IO.FileStream(FileSystemWatcher1.Path + "\" + ListBox1.SelectedItem, System.IO.FileMode.Open, System.IO.FileAccess.Read)
+                Form3.PictureBox1.Image = New Bitmap(Image.FromStream(fs))
+            End Using
 
             Form3.Show()
 
@@ -586,16 +586,16 @@ Partial Public Class Form1
                 End If
 
                 Pic2PicA = IO.Path.GetDirectoryName(OpenFileDialog1.FileName) '2015/12/28 "Path2
-                Dim fs As New System.IO.FileStream(OpenFileDialog1.FileName, System.IO.FileMode.Open)
+                Using fs As New System.IO.FileStream(OpenFileDialog1.FileName, System.IO.FileMode.Open, System.IO.FileAccess.Read)
 
-                PictureBox2.Image = Image.FromStream(fs)
+                    PictureBox2.Image = New Bitmap(Image.FromStream(fs))
 
-                ' File.Copy moves the bytes unchanged, so this file holds whatever format was
-                ' picked, whatever its extension says. True overwrites the copy from the last
-                ' load.
-                System.IO.File.Copy(OpenFileDialog1.FileName, MyPath_exe + "\1010pT.bmp", True)
+                    ' File.Copy moves the bytes unchanged, so this file holds whatever format was
+                    ' picked, whatever its extension says. True overwrites the copy from the last
+                    ' load.
+                    System.IO.File.Copy(OpenFileDialog1.FileName, MyPath_exe + "\1010pT.bmp", True)
 
-                fs.Close() 'ÌßÚ²Ýè-ÌßÚ³ª¯Ìß°»ª. Destructor
+                End Using 'ÌßÚ²Ýè-ÌßÚ³ª¯Ìß°»ª. Destructor
             End If
 
         Catch ex As Exception
@@ -679,13 +679,13 @@ Partial Public Class Form1
                 End If
 
                 Pic1Folder = Path.GetDirectoryName(OpenFileDialog1.FileName)
-                Dim fs As New System.IO.FileStream(OpenFileDialog1.FileName, System.IO.FileMode.Open)
+                Using fs As New System.IO.FileStream(OpenFileDialog1.FileName, System.IO.FileMode.Open, System.IO.FileAccess.Read)
 
-                PictureBox1.Image = Image.FromStream(fs)
+                    PictureBox1.Image = New Bitmap(Image.FromStream(fs))
 
-                System.IO.File.Copy(OpenFileDialog1.FileName, MyPath_exe + "\1010pM.bmp", True)
+                    System.IO.File.Copy(OpenFileDialog1.FileName, MyPath_exe + "\1010pM.bmp", True)
 
-                fs.Close()
+                End Using
             End If
 
         Catch ex As Exception

@@ -123,13 +123,13 @@ Partial Public Class Form1
                     PictureBox40.Image = Nothing
                 End If
                 Pic40PicA = IO.Path.GetDirectoryName(OpenFileDialog1.FileName)                '------------- Load PictureBox40
-                Dim newStream As New IO.FileStream(OpenFileDialog1.FileName, IO.FileMode.Open)          'SAVE 色紙
-                PictureBox40.Image = Image.FromStream(newStream)
-                ' Pic40T1_Scroll reloads this copy in the exe folder for transparency, and True
-                ' lets each new choice replace it. The .bmp name does not change the format, since
-                ' GDI+ reads the format from the file contents.
-                File.Copy(OpenFileDialog1.FileName, MyPath_exe & "\1010pD40.bmp", True)
-                newStream.Close()
+                Using newStream As New IO.FileStream(OpenFileDialog1.FileName, IO.FileMode.Open, IO.FileAccess.Read)          'SAVE 色紙
+                    PictureBox40.Image = New Bitmap(Image.FromStream(newStream))
+                    ' Pic40T1_Scroll reloads this copy in the exe folder for transparency, and True
+                    ' lets each new choice replace it. The .bmp name does not change the format, since
+                    ' GDI+ reads the format from the file contents.
+                    File.Copy(OpenFileDialog1.FileName, MyPath_exe & "\1010pD40.bmp", True)
+                End Using
             End If
         Catch ex As Exception
         End Try
@@ -152,10 +152,10 @@ Partial Public Class Form1
                     PictureBox40.Image = Nothing
                 End If
                 Pic40PicA = IO.Path.GetDirectoryName(OpenFileDialog1.FileName)                '------------- Load PictureBox40
-                Dim newStream As New IO.FileStream(OpenFileDialog1.FileName, IO.FileMode.Open)          'SAVE 色紙
-                PictureBox40.Image = Image.FromStream(newStream)
-                File.Copy(OpenFileDialog1.FileName, MyPath_exe & "\1010pD40.bmp", True)
-                newStream.Close()
+                Using newStream As New IO.FileStream(OpenFileDialog1.FileName, IO.FileMode.Open, IO.FileAccess.Read)          'SAVE 色紙
+                    PictureBox40.Image = New Bitmap(Image.FromStream(newStream))
+                    File.Copy(OpenFileDialog1.FileName, MyPath_exe & "\1010pD40.bmp", True)
+                End Using
             End If
         Catch ex As Exception
         End Try
@@ -349,10 +349,10 @@ Partial Public Class Form1
                     PictureBox42.Image = Nothing
                 End If
                 Pic42PicA = IO.Path.GetDirectoryName(OpenFileDialog1.FileName)                '------------- Load PictureBox42
-                Dim newStream As New IO.FileStream(OpenFileDialog1.FileName, IO.FileMode.Open)          'SAVE 色紙
-                PictureBox42.Image = Image.FromStream(newStream)
-                File.Copy(OpenFileDialog1.FileName, MyPath_exe & "\1010pD42.bmp", True)
-                newStream.Close()
+                Using newStream As New IO.FileStream(OpenFileDialog1.FileName, IO.FileMode.Open, IO.FileAccess.Read)          'SAVE 色紙
+                    PictureBox42.Image = New Bitmap(Image.FromStream(newStream))
+                    File.Copy(OpenFileDialog1.FileName, MyPath_exe & "\1010pD42.bmp", True)
+                End Using
             End If
         Catch ex As Exception
         End Try

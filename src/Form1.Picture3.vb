@@ -344,11 +344,11 @@ Partial Public Class Form1
 
                 Pic3PicA = IO.Path.GetDirectoryName(OpenFileDialog1.FileName)
 
-                Dim Myfile As New IO.FileStream(OpenFileDialog1.FileName, IO.FileMode.Open)
-                PictureBox3.Image = Image.FromStream(Myfile)
-                ' Overwrites any earlier copy under the same name beside MyPath_exe.
-                System.IO.File.Copy(OpenFileDialog1.FileName, MyPath_exe + "\1010pH.bmp", True)
-                Myfile.Close()
+                Using Myfile As New IO.FileStream(OpenFileDialog1.FileName, IO.FileMode.Open, IO.FileAccess.Read)
+                    PictureBox3.Image = New Bitmap(Image.FromStream(Myfile))
+                    ' Overwrites any earlier copy under the same name beside MyPath_exe.
+                    System.IO.File.Copy(OpenFileDialog1.FileName, MyPath_exe + "\1010pH.bmp", True)
+                End Using
             End If
         Catch ex As Exception
         End Try

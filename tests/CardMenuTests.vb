@@ -94,6 +94,12 @@ Public Class CardMenuTests
                   Assert.Equal(New Size(320, 210), f.PictureBox2.Image.Size)
                   Assert.Equal(dir, Ui.Field(Of String)(f, "Pic2PicA"))
               End Sub)
+        ' A file that is no picture loads nothing and is let go again.
+        Dim notAPicture = IO.Path.Combine(dir, "note.jpg")
+        IO.File.WriteAllText(notAPicture, "73")
+        Ui.AnswerFileDialog(notAPicture)
+        Ui.Do(Sub() Ui.Field(Of ToolStripMenuItem)(f, "Pic2_Load").PerformClick())
+        IO.File.Open(notAPicture, IO.FileMode.Open, IO.FileAccess.ReadWrite, IO.FileShare.None).Close()
     End Sub
 
     <Fact>
