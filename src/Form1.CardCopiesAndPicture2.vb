@@ -315,7 +315,7 @@ Partial Public Class Form1
                 ' "ffff8080". The lines below map these to known color names so that CheckBox18
                 ' can rebuild the color with Color.FromName. Each test reads the current text, so
                 ' once a name has replaced the hex string, later lines no longer match. Hex
-                ' strings not listed stay in the box unchanged.
+                ' strings not listed take the nearest named colour.
                 TextBox210.Text = ColorDialog1.Color.Name
                 If TextBox210.Text = "ffff8080" Then TextBox210.Text = "Orange"
                 If TextBox210.Text = "ff804040" Then TextBox210.Text = "SaddleBrown"
@@ -349,6 +349,7 @@ Partial Public Class Form1
                 If TextBox210.Text = "ffff0080" Then TextBox210.Text = "Red"
                 If TextBox210.Text = "ff8000ff" Then TextBox210.Text = "Purple"
                 If TextBox210.Text = "ff400080" Then TextBox210.Text = "Purple"
+                If Not Color.FromName(TextBox210.Text).IsKnownColor Then TextBox210.Text = QSLp_ColorName(ColorDialog1.Color)
 
                 PictureBox1.Invalidate()
             End If

@@ -214,7 +214,8 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' The name of a picked colour; the ColorDialog's custom colours, which have no name, get the
-    ''' name that Button62 gives them, since the frame is drawn with Color.FromName.
+    ''' name that Button62 gives them, or else the name of the nearest named colour, since the frame
+    ''' is drawn with Color.FromName.
     ''' </summary>
     Private Shared Function QSLp_ColorName(ByVal c As Color) As String
         Select Case c.Name
@@ -241,7 +242,17 @@ Partial Public Class Form1
             Case "ffff0080" : Return "Red"
             Case "ff8000ff", "ff400080" : Return "Purple"
         End Select
-        Return c.Name
+        Dim Nearest As String = c.Name
+        Dim Best As Integer = Integer.MaxValue
+        For Each k As KnownColor In [Enum].GetValues(GetType(KnownColor))
+            Dim n As Color = Color.FromKnownColor(k)
+            Dim d As Integer = (CInt(n.R) - c.R) * (CInt(n.R) - c.R) + (CInt(n.G) - c.G) * (CInt(n.G) - c.G) + (CInt(n.B) - c.B) * (CInt(n.B) - c.B)
+            If Not n.IsSystemColor AndAlso n.A = 255 AndAlso d < Best Then
+                Best = d
+                Nearest = n.Name
+            End If
+        Next
+        Return Nearest
     End Function
 
     ''' <summary>The RIG/ANT text's offsets: redraw it, as the QTH spinners do.</summary>

@@ -156,6 +156,7 @@ Partial Public Class Form1
                 If Conf_TextBox8.Text = "ffff0080" Then Conf_TextBox8.Text = "Red"
                 If Conf_TextBox8.Text = "ff8000ff" Then Conf_TextBox8.Text = "Purple"
                 If Conf_TextBox8.Text = "ff400080" Then Conf_TextBox8.Text = "Purple"
+                If Not Color.FromName(Conf_TextBox8.Text).IsKnownColor Then Conf_TextBox8.Text = QSLp_ColorName(ColorDialog1.Color)
             End If
             PictureBox4.Invalidate()
         Catch ex As Exception
@@ -202,6 +203,7 @@ Partial Public Class Form1
                 If Conf_TextBox9.Text = "ffff0080" Then Conf_TextBox9.Text = "Red"
                 If Conf_TextBox9.Text = "ff8000ff" Then Conf_TextBox9.Text = "Purple"
                 If Conf_TextBox9.Text = "ff400080" Then Conf_TextBox9.Text = "Purple"
+                If Not Color.FromName(Conf_TextBox9.Text).IsKnownColor Then Conf_TextBox9.Text = QSLp_ColorName(ColorDialog1.Color)
             End If
             PictureBox4.Invalidate()
         Catch ex As Exception

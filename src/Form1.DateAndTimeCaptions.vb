@@ -49,6 +49,7 @@ Partial Public Class Form1
                 If ALL_TextBox9.Text = "ffff0080" Then ALL_TextBox9.Text = "Red"
                 If ALL_TextBox9.Text = "ff8000ff" Then ALL_TextBox9.Text = "Purple"
                 If ALL_TextBox9.Text = "ff400080" Then ALL_TextBox9.Text = "Purple"
+                If Not Color.FromName(ALL_TextBox9.Text).IsKnownColor Then ALL_TextBox9.Text = QSLp_ColorName(ColorDialog1.Color)
 
                 ' This redraws every caption preview so each picks up the new outline colour. Each
                 ' preview reads its colour at paint time.

@@ -173,6 +173,7 @@ Partial Public Class Form1
                 If F2_TextBox8.Text = "ffff0080" Then F2_TextBox8.Text = "Red"
                 If F2_TextBox8.Text = "ff8000ff" Then F2_TextBox8.Text = "Purple"
                 If F2_TextBox8.Text = "ff400080" Then F2_TextBox8.Text = "Purple"
+                If Not Color.FromName(F2_TextBox8.Text).IsKnownColor Then F2_TextBox8.Text = QSLp_ColorName(ColorDialog1.Color)
 
             End If
 
@@ -228,6 +229,7 @@ Partial Public Class Form1
                 If F2_TextBox9.Text = "ffff0080" Then F2_TextBox9.Text = "Red"
                 If F2_TextBox9.Text = "ff8000ff" Then F2_TextBox9.Text = "Purple"
                 If F2_TextBox9.Text = "ff400080" Then F2_TextBox9.Text = "Purple"
+                If Not Color.FromName(F2_TextBox9.Text).IsKnownColor Then F2_TextBox9.Text = QSLp_ColorName(ColorDialog1.Color)
 
             End If
             PictureBox39.Invalidate()

@@ -107,7 +107,7 @@ Partial Public Class Form1
                 ' ColorDialog gives Color.Name as a hex ARGB string for colours without a known
                 ' name, and Color.FromName would not turn that text back into the picked colour.
                 ' Each listed value is replaced with a named colour, so the box's text stays
-                ' usable for brushes. Colours not listed keep the hex text, while BackColor still
+                ' usable for brushes. Colours not listed take the nearest named colour, while BackColor still
                 ' shows the exact pick.
                 If F1_TextBox8.Text = "ffff8080" Then F1_TextBox8.Text = "Orange"
                 If F1_TextBox8.Text = "ff804040" Then F1_TextBox8.Text = "SaddleBrown"
@@ -141,6 +141,7 @@ Partial Public Class Form1
                 If F1_TextBox8.Text = "ffff0080" Then F1_TextBox8.Text = "Red"
                 If F1_TextBox8.Text = "ff8000ff" Then F1_TextBox8.Text = "Purple"
                 If F1_TextBox8.Text = "ff400080" Then F1_TextBox8.Text = "Purple"
+                If Not Color.FromName(F1_TextBox8.Text).IsKnownColor Then F1_TextBox8.Text = QSLp_ColorName(ColorDialog1.Color)
             End If
             PictureBox38.Invalidate()
 
@@ -190,6 +191,7 @@ Partial Public Class Form1
                 If F1_TextBox9.Text = "ffff0080" Then F1_TextBox9.Text = "Red"
                 If F1_TextBox9.Text = "ff8000ff" Then F1_TextBox9.Text = "Purple"
                 If F1_TextBox9.Text = "ff400080" Then F1_TextBox9.Text = "Purple"
+                If Not Color.FromName(F1_TextBox9.Text).IsKnownColor Then F1_TextBox9.Text = QSLp_ColorName(ColorDialog1.Color)
             End If
             PictureBox38.Invalidate()
 

@@ -116,8 +116,9 @@ Partial Public Class Form1
                 ' back as eight hex digits of its ARGB value.
                 My_TextBox8.Text = ColorDialog1.Color.Name
                 ' The table maps those hex names to predefined names, because the paint code
-                ' rebuilds brushes with Color.FromName. A hex string left unmapped gives an ARGB
-                ' value of 0 there, which is transparent, so that background disappears. Once a
+                ' rebuilds brushes with Color.FromName. A hex string left unmapped would give an ARGB
+                ' value of 0 there, which is transparent, so the last line names any other pick by the
+                ' nearest named colour. Once a
                 ' row matches, the text is a colour name that no later hex key can match, so at
                 ' most one replacement takes effect.
                 If My_TextBox8.Text = "ffff8080" Then : My_TextBox8.Text = "Orange" : End If
@@ -152,6 +153,7 @@ Partial Public Class Form1
                 If My_TextBox8.Text = "ffff0080" Then : My_TextBox8.Text = "Red" : End If
                 If My_TextBox8.Text = "ff8000ff" Then : My_TextBox8.Text = "Purple" : End If
                 If My_TextBox8.Text = "ff400080" Then : My_TextBox8.Text = "Purple" : End If
+                If Not Color.FromName(My_TextBox8.Text).IsKnownColor Then My_TextBox8.Text = QSLp_ColorName(ColorDialog1.Color)
                 PictureBox5.Invalidate()
             End If
         Catch ex As Exception
@@ -199,6 +201,7 @@ Partial Public Class Form1
                 If My_TextBox9.Text = "ffff0080" Then : My_TextBox9.Text = "Red" : End If
                 If My_TextBox9.Text = "ff8000ff" Then : My_TextBox9.Text = "Purple" : End If
                 If My_TextBox9.Text = "ff400080" Then : My_TextBox9.Text = "Purple" : End If
+                If Not Color.FromName(My_TextBox9.Text).IsKnownColor Then My_TextBox9.Text = QSLp_ColorName(ColorDialog1.Color)
                 PictureBox5.Invalidate()
             End If
         Catch ex As Exception

@@ -17,8 +17,8 @@ Partial Public Class Form1
                 TextBox211.Text = ColorDialog1.Color.Name
                 ' Color.Name gives hex ARGB text when a colour has no known name. These lines swap
                 ' such codes for a colour name, because the checkbox handlers rebuild the back
-                ' colour with Color.FromName(Text), which only reads names. Codes not listed stay
-                ' as hex text.
+                ' colour with Color.FromName(Text), which only reads names. Codes not listed take
+                ' the nearest named colour.
                 If TextBox211.Text = "ffff8080" Then TextBox211.Text = "Orange"
                 If TextBox211.Text = "ff804040" Then TextBox211.Text = "SaddleBrown"
                 If TextBox211.Text = "ff400000" Then TextBox211.Text = "Brown"
@@ -51,6 +51,7 @@ Partial Public Class Form1
                 If TextBox211.Text = "ffff0080" Then TextBox211.Text = "Red"
                 If TextBox211.Text = "ff8000ff" Then TextBox211.Text = "Purple"
                 If TextBox211.Text = "ff400080" Then TextBox211.Text = "Purple"
+                If Not Color.FromName(TextBox211.Text).IsKnownColor Then TextBox211.Text = QSLp_ColorName(ColorDialog1.Color)
                 PictureBox1.Invalidate()
 
             End If
@@ -70,8 +71,8 @@ Partial Public Class Form1
                     CheckBox19.Checked = True
                     CheckBox19.ForeColor = Color.Red
                     ' Color.FromName on an unknown name returns a colour with alpha zero, which a
-                    ' TextBox does not accept as BackColor. So hex text left unmapped ends in the
-                    ' Catch.
+                    ' TextBox does not accept as BackColor. So hex text from an older design ends in
+                    ' the Catch.
                     TextBox211.BackColor = Drawing.Color.FromName(TextBox211.Text)
                     PictureBox2.Invalidate()
                     PictureBox1.Invalidate()
@@ -274,6 +275,7 @@ Partial Public Class Form1
                 If TextBox212.Text = "ffff0080" Then TextBox212.Text = "Red"
                 If TextBox212.Text = "ff8000ff" Then TextBox212.Text = "Purple"
                 If TextBox212.Text = "ff400080" Then TextBox212.Text = "Purple"
+                If Not Color.FromName(TextBox212.Text).IsKnownColor Then TextBox212.Text = QSLp_ColorName(ColorDialog1.Color)
                 PictureBox1.Invalidate()
             End If
         Catch ex As Exception

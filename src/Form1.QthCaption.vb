@@ -402,7 +402,7 @@ Partial Public Class Form1
                 ' For a colour with no known name, ColorDialog reports hex text. The paint
                 ' handlers rebuild the brush with Color.FromName, which resolves only known names,
                 ' so the hex entries below are replaced with the named colour used in their place.
-                ' A hex value not listed stays as it is.
+                ' A hex value not listed takes the nearest named colour.
                 Qth_TextBox8.Text = ColorDialog1.Color.Name
                 If Qth_TextBox8.Text = "ffff8080" Then Qth_TextBox8.Text = "Orange"
                 If Qth_TextBox8.Text = "ff804040" Then Qth_TextBox8.Text = "SaddleBrown"
@@ -438,6 +438,7 @@ Partial Public Class Form1
                 If Qth_TextBox8.Text = "ffff0080" Then Qth_TextBox8.Text = "Red"
                 If Qth_TextBox8.Text = "ff8000ff" Then Qth_TextBox8.Text = "Purple"
                 If Qth_TextBox8.Text = "ff400080" Then Qth_TextBox8.Text = "Purple"
+                If Not Color.FromName(Qth_TextBox8.Text).IsKnownColor Then Qth_TextBox8.Text = QSLp_ColorName(ColorDialog1.Color)
 
             End If
             ' Both text boxes repaint so the new background colour shows at once.

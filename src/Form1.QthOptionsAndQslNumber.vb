@@ -17,7 +17,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Color.Name gives the hex ARGB text for colours that are not named colours. The list below
     ''' swaps selected values for a friendly name. The comparison is exact and case-sensitive, and
-    ''' values not listed keep their hex text. No replacement name matches a later key, so only one
+    ''' values not listed take the nearest named colour. No replacement name matches a later key, so only one
     ''' rename can apply.
     ''' </summary>
     Private Sub Button70_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Button70.MouseClick
@@ -61,6 +61,7 @@ Partial Public Class Form1
                 If Qth_TextBox9.Text = "ffff0080" Then Qth_TextBox9.Text = "Red"
                 If Qth_TextBox9.Text = "ff8000ff" Then Qth_TextBox9.Text = "Purple"
                 If Qth_TextBox9.Text = "ff400080" Then Qth_TextBox9.Text = "Purple"
+                If Not Color.FromName(Qth_TextBox9.Text).IsKnownColor Then Qth_TextBox9.Text = QSLp_ColorName(ColorDialog1.Color)
 
             End If
             ' Both previews are redrawn even when the dialog is cancelled.

@@ -13,8 +13,8 @@ Partial Public Class Form1
                 Rem_TextBox8.BackColor = ColorDialog1.Color
                 Rem_TextBox8.Text = ColorDialog1.Color.Name
                 ' Color.Name gives a known colour's name, or eight hex digits for any other pick.
-                ' These lines swap some hex names for readable names. Unlisted picks keep the hex
-                ' text. A replacement name never matches a later hex test, so only one swap
+                ' These lines swap some hex names for readable names. Unlisted picks take the
+                ' nearest named colour. A replacement name never matches a later hex test, so only one swap
                 ' applies.
                 If Rem_TextBox8.Text = "ffff8080" Then Rem_TextBox8.Text = "Orange"
                 If Rem_TextBox8.Text = "ff804040" Then Rem_TextBox8.Text = "SaddleBrown"
@@ -48,6 +48,7 @@ Partial Public Class Form1
                 If Rem_TextBox8.Text = "ffff0080" Then Rem_TextBox8.Text = "Red"
                 If Rem_TextBox8.Text = "ff8000ff" Then Rem_TextBox8.Text = "Purple"
                 If Rem_TextBox8.Text = "ff400080" Then Rem_TextBox8.Text = "Purple"
+                If Not Color.FromName(Rem_TextBox8.Text).IsKnownColor Then Rem_TextBox8.Text = QSLp_ColorName(ColorDialog1.Color)
             End If
 
 
@@ -101,6 +102,7 @@ Partial Public Class Form1
                 If Rem_TextBox9.Text = "ffff0080" Then Rem_TextBox9.Text = "Red"
                 If Rem_TextBox9.Text = "ff8000ff" Then Rem_TextBox9.Text = "Purple"
                 If Rem_TextBox9.Text = "ff400080" Then Rem_TextBox9.Text = "Purple"
+                If Not Color.FromName(Rem_TextBox9.Text).IsKnownColor Then Rem_TextBox9.Text = QSLp_ColorName(ColorDialog1.Color)
             End If
 
 

@@ -385,8 +385,8 @@ Partial Public Class Form1
 
                 ' ColorDialog returns a hex ARGB name for any colour that is not a known colour.
                 ' The paint handler rebuilds the brush with Color.FromName, which only resolves
-                ' colour names, so listed hex names are swapped for a nearby named colour. Any hex
-                ' name not in this list stays as it is.
+                ' colour names, so listed hex names are swapped for a nearby named colour. Any other hex
+                ' name takes the nearest named colour.
                 If Rig_TextBox8.Text = "ffff8080" Then Rig_TextBox8.Text = "Orange"
                 If Rig_TextBox8.Text = "ff804040" Then Rig_TextBox8.Text = "SaddleBrown"
                 If Rig_TextBox8.Text = "ff400000" Then Rig_TextBox8.Text = "Brown"
@@ -419,6 +419,7 @@ Partial Public Class Form1
                 If Rig_TextBox8.Text = "ffff0080" Then Rig_TextBox8.Text = "Red"
                 If Rig_TextBox8.Text = "ff8000ff" Then Rig_TextBox8.Text = "Purple"
                 If Rig_TextBox8.Text = "ff400080" Then Rig_TextBox8.Text = "Purple"
+                If Not Color.FromName(Rig_TextBox8.Text).IsKnownColor Then Rig_TextBox8.Text = QSLp_ColorName(ColorDialog1.Color)
 
 
             End If

@@ -121,6 +121,7 @@ Partial Public Class Form1
                 If Rig_TextBox9.Text = "ff400080" Then
                     Rig_TextBox9.Text = "Purple"
                 End If
+                If Not Color.FromName(Rig_TextBox9.Text).IsKnownColor Then Rig_TextBox9.Text = QSLp_ColorName(ColorDialog1.Color)
             End If
             ' This runs whether or not the dialog returned OK, so both previews repaint even on
             ' Cancel. On Cancel, Rig_TextBox9 keeps its previous colour and text.

@@ -443,7 +443,7 @@ Partial Public Class Form1
                 ' Color.Name gives a hex string for a colour that has no name, and Color.FromName
                 ' in the Paint handlers cannot turn that string back into the colour. These lines
                 ' swap the listed hex names for colour names that FromName does resolve. Any hex
-                ' name not listed is stored as it is.
+                ' name not listed takes the nearest named colour.
                 If ALL_TextBox8.Text = "ffff8080" Then ALL_TextBox8.Text = ("Orange") '完全変
                 If ALL_TextBox8.Text = "ff804040" Then ALL_TextBox8.Text = ("SaddleBrown")
                 If ALL_TextBox8.Text = "ff400000" Then ALL_TextBox8.Text = ("Brown")
@@ -476,6 +476,7 @@ Partial Public Class Form1
                 If ALL_TextBox8.Text = "ffff0080" Then ALL_TextBox8.Text = ("Red")
                 If ALL_TextBox8.Text = "ff8000ff" Then ALL_TextBox8.Text = ("Purple")
                 If ALL_TextBox8.Text = "ff400080" Then ALL_TextBox8.Text = ("Purple")
+                If Not Color.FromName(ALL_TextBox8.Text).IsKnownColor Then ALL_TextBox8.Text = QSLp_ColorName(ColorDialog1.Color)
                 ' Every caption box is invalidated so the new background colour shows at once.
                 Me.PictureBox10.Invalidate()
                 Me.PictureBox11.Invalidate()

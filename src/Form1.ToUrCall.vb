@@ -267,6 +267,7 @@ Partial Public Class Form1
                 If Ur_TextBox8.Text = "ffff0080" Then Ur_TextBox8.Text = "Red"
                 If Ur_TextBox8.Text = "ff8000ff" Then Ur_TextBox8.Text = "Purple"
                 If Ur_TextBox8.Text = "ff400080" Then Ur_TextBox8.Text = "Purple"
+                If Not Color.FromName(Ur_TextBox8.Text).IsKnownColor Then Ur_TextBox8.Text = QSLp_ColorName(ColorDialog1.Color)
             End If
             PictureBox6.Invalidate()
         Catch ex As Exception
@@ -319,6 +320,7 @@ Partial Public Class Form1
                 If Ur_TextBox9.Text = "ffff0080" Then Ur_TextBox9.Text = "Red"
                 If Ur_TextBox9.Text = "ff8000ff" Then Ur_TextBox9.Text = "Purple"
                 If Ur_TextBox9.Text = "ff400080" Then Ur_TextBox9.Text = "Purple"
+                If Not Color.FromName(Ur_TextBox9.Text).IsKnownColor Then Ur_TextBox9.Text = QSLp_ColorName(ColorDialog1.Color)
             End If
             PictureBox6.Invalidate()
         Catch ex As Exception

@@ -75,6 +75,24 @@ Public Class CardMenuTests
     End Sub
 
     <Fact>
+    Public Sub PictureFrameColour_PureRedIsNamed_SoPictureTwoStaysOn()
+        Dim f = Ui.Main()
+        Ui.Do(Sub()
+                  f.CheckBox3.Checked = False
+                  f.ColorDialog1.Color = Color.FromArgb(&HFF, 0, 0)
+              End Sub)
+        Ui.AnswerDialog("OK")
+        Ui.Do(Sub()
+                  Ui.MouseClick(f.Button62)
+                  Assert.Equal("Red", f.TextBox211.Text)
+                  f.CheckBox3.Checked = True
+                  Assert.True(f.CheckBox3.Checked)
+                  Assert.Equal(Color.Red.ToArgb(), f.TextBox211.BackColor.ToArgb())
+                  f.CheckBox3.Checked = False
+              End Sub)
+    End Sub
+
+    <Fact>
     Public Sub PicLoadButtonAndFileLoadItem_PutThePickedPictureOnTheCardAndKeepItsFolder()
         Dim f = Ui.Main()
         Dim dir = Ui.NewAppFolder()
