@@ -4,9 +4,9 @@ Partial Public Class Form1
 
     Private Sub CheckBox8_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBox8.CheckedChanged
 
-        ' Clearing CheckBox9 raises its handler only when it was checked, and that handler clears
-        ' this box in turn. It runs to completion first, so the stacked layout set below is the
-        ' one that stays.
+        ' Only ticking the box sets the stacked layout. Clearing CheckBox9 then raises its
+        ' handler, which leaves this box ticked because CheckBox9 is no longer ticked.
+        If CheckBox8.Checked = False Then Exit Sub
         CheckBox9.Checked = False
 
         Try
@@ -42,9 +42,9 @@ Partial Public Class Form1
 
     Private Sub CheckBox9_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBox9.CheckedChanged
 
-        ' Clearing CheckBox8 raises its handler only when it was checked, and that handler clears
-        ' this box in turn. It runs first, so the side-by-side layout set below is the one that
-        ' stays.
+        ' Only ticking the box sets the side-by-side layout. Clearing CheckBox8 then raises its
+        ' handler, which leaves this box ticked because CheckBox8 is no longer ticked.
+        If CheckBox9.Checked = False Then Exit Sub
         CheckBox8.Checked = False
         Try
             CheckBox9.ForeColor = Color.Red

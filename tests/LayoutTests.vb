@@ -96,6 +96,15 @@ Public Class LayoutTests
                   f.Qth_CheckBox3.Checked = False
                   Ui.MouseClick(f.Qth_CheckBox3)
                   Assert.False(f.CheckBox11.Checked)
+                  f.CheckBox8.Checked = True
+                  f.CheckBox9.Checked = True
+                  Assert.True(f.CheckBox9.Checked)
+                  Assert.False(f.CheckBox8.Checked)
+                  Assert.Equal(New Point(f.PictureBox12.Right + 3, f.PictureBox12.Top), f.PictureBox13.Location)
+                  f.CheckBox8.Checked = True
+                  Assert.True(f.CheckBox8.Checked)
+                  Assert.False(f.CheckBox9.Checked)
+                  Assert.Equal(New Point(f.PictureBox12.Left, f.PictureBox12.Top + 30), f.PictureBox13.Location)
                   f.TabControl4.SelectedIndex = 1
                   f.Rig_CheckBox1.Checked = False
                   f.Rig_CheckBox1.Checked = True
