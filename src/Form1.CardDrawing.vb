@@ -3157,9 +3157,9 @@ Partial Public Class Form1
                     Card1.Dispose()
                 End If
 
-                ' Layout 6. DrawEllipse takes the corner and then width and height, so each size
-                ' here is computed from TY7 and TX7. Moving the grid right or down therefore also
-                ' makes these ellipses larger.
+                ' Layout 6. DrawEllipse takes the corner and then width and height, so each call
+                ' gives the span from its start to its end point: flat ellipses, drawn as rules,
+                ' that keep their size wherever the grid is moved.
                 If ComboBox3.SelectedIndex = 5 Then     '' Card 6
 
                     Dim TX70 As Integer = TextBox160.Text
@@ -3170,24 +3170,23 @@ Partial Public Class Form1
                     Dim Card1 As New Pen(CardC, CType(TextBox162.Text, Integer))
 
                     ''1
-                    g.DrawEllipse(Card1, TY7, TX7, TY7 + 200, TX7)
+                    g.DrawEllipse(Card1, TY7, TX7, 200, 0)
                     '''2
-                    g.DrawEllipse(Card1, TY7 + THW_QSL, TX7 + 40, TY7 + THW_Get_QSL, TX7 + 40)
-                    g.DrawEllipse(Card1, TY7 + THW_QSL, TX7 + 70, TY7 + THW_Get_QSL, TX7 + 70)
+                    g.DrawEllipse(Card1, TY7 + THW_QSL, TX7 + 40, THW_Get_QSL - THW_QSL, 0)
+                    g.DrawEllipse(Card1, TY7 + THW_QSL, TX7 + 70, THW_Get_QSL - THW_QSL, 0)
                     ''3
-                    g.DrawEllipse(Card1, TY7 + THW_GetTEISEI, TX7 + 40, TY7 + 190, TX7 + 40)
-                    g.DrawEllipse(Card1, TY7 + THW_GetTEISEI, TX7 + 70, TY7 + 190, TX7 + 70)
+                    g.DrawEllipse(Card1, TY7 + THW_GetTEISEI, TX7 + 40, 190 - THW_GetTEISEI, 0)
+                    g.DrawEllipse(Card1, TY7 + THW_GetTEISEI, TX7 + 70, 190 - THW_GetTEISEI, 0)
                     '''4
-                    g.DrawEllipse(Card1, TY7 + 200, TX7 + 40, TY7 + 260, TX7 + 40)
-                    ' Example with TY7 = 51 and TX7 = 102: this ellipse has its corner at x 251, y
-                    ' 172 and is 311 wide (51 + 260) by 172 high (102 + 70).
-                    g.DrawEllipse(Card1, TY7 + 200, TX7 + 70, TY7 + 260, TX7 + 70)
+                    g.DrawEllipse(Card1, TY7 + 200, TX7 + 40, 60, 0)
+                    ' Example with TY7 = 51 and TX7 = 102: this one runs from x 251 to 311 at y 172.
+                    g.DrawEllipse(Card1, TY7 + 200, TX7 + 70, 60, 0)
                     '''5
-                    g.DrawEllipse(Card1, TY7 + 270, TX7 + 40, TY7 + 370, TX7 + 40)
-                    g.DrawEllipse(Card1, TY7 + 270, TX7 + 70, TY7 + 370, TX7 + 70)
+                    g.DrawEllipse(Card1, TY7 + 270, TX7 + 40, 100, 0)
+                    g.DrawEllipse(Card1, TY7 + 270, TX7 + 70, 100, 0)
                     '''6
-                    g.DrawEllipse(Card1, TY7 + 380, TX7 + 40, TY7 + 480, TX7 + 40)
-                    g.DrawEllipse(Card1, TY7 + 380, TX7 + 70, TY7 + 480, TX7 + 70)
+                    g.DrawEllipse(Card1, TY7 + 380, TX7 + 40, 100, 0)
+                    g.DrawEllipse(Card1, TY7 + 380, TX7 + 70, 100, 0)
 
                     Card1.Dispose()
                 End If

@@ -28,6 +28,32 @@ Public Class QsoFrameTests
     End Sub
 
     <Fact>
+    Public Sub LayoutSix_DrawsItsRulesFromStartToEnd_WhereverTheGridIs()
+        Dim f = Ui.Main()
+        Ui.Do(Sub()
+                  Dim frameOn = f.CheckBox17.Checked
+                  Dim layout = f.ComboBox3.SelectedIndex
+                  f.CheckBox17.Checked = True
+                  f.ComboBox3.SelectedIndex = 5
+                  f.TextBox160.Text = "100"
+                  f.TextBox161.Text = "50"
+                  f.TextBox162.Text = "1"
+                  f.TextBox213.Text = "Red"
+                  f.PictureBox1.Image = New Bitmap(583, 397)
+                  Ui.Invoke(f, "QSLp_Print_SET")
+                  Dim card = DirectCast(f.PictureBox1.Image, Bitmap)
+                  Dim red = Function(x As Integer, y As Integer) card.GetPixel(x, y).ToArgb() = Color.Red.ToArgb()
+                  ' The grid's corner is at x 51, y 102; the second rule runs from x 61 to 161 at y 142.
+                  Assert.True(red(110, 142))
+                  Assert.False(red(166, 142))
+                  ' Read as width and height, the end point made that rule an ellipse reaching down to y 284.
+                  Assert.DoesNotContain(Linq.Enumerable.Range(0, 99), Function(i) red(136 + i Mod 11, 280 + i \ 11))
+                  f.ComboBox3.SelectedIndex = layout
+                  f.CheckBox17.Checked = frameOn
+              End Sub)
+    End Sub
+
+    <Fact>
     Public Sub RigSpinnersAndRigCaption_RedrawTheirText()
         Dim f = Ui.Main()
         Ui.Do(Sub()
