@@ -242,6 +242,7 @@ Partial Public Class Form1
             Case "ffff0080" : Return "Red"
             Case "ff8000ff", "ff400080" : Return "Purple"
         End Select
+        If c.IsKnownColor Then Return c.Name
         Dim Nearest As String = c.Name
         Dim Best As Integer = Integer.MaxValue
         For Each k As KnownColor In [Enum].GetValues(GetType(KnownColor))
