@@ -152,16 +152,25 @@ Public NotInheritable Class Ui
         AnswerDialog("Open", Sub(d) d.Controls.OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = file)
     End Sub
 
-    ''' <summary>Presses the named button of the next modal dialog that opens, after filling it in.</summary>
+    ''' <summary>
+    ''' Presses the named button of the next modal dialog that opens, after filling it in. Mono keeps
+    ''' a file dialog's form after it closes, hidden, so only a shown one counts, and it is answered
+    ''' on the next look, once the dialog has had time to list its folder.
+    ''' </summary>
     Public Shared Sub AnswerDialog(button As String, Optional fill As Action(Of Form) = Nothing)
         Dim t As New Thread(Sub()
+                                Dim seen As Form = Nothing
                                 For i = 1 To 100
                                     Thread.Sleep(100)
                                     Dim answered = CBool(Pump.Invoke(New Func(Of Boolean)(
                                         Function()
                                             For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
                                                 Dim press = FindButton(f, button)
-                                                If f.Modal AndAlso press IsNot Nothing Then
+                                                If f.Modal AndAlso f.Visible AndAlso press IsNot Nothing Then
+                                                    If f IsNot seen Then
+                                                        seen = f
+                                                        Return False
+                                                    End If
                                                     If fill IsNot Nothing Then fill(f)
                                                     press.PerformClick()
                                                     Return True
